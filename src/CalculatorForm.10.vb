@@ -144,21 +144,21 @@ out:    MsgBox("积分错误！", MsgBoxStyle.Exclamation)
                 If num < 0 Then Return -1
                 Return 0
             Case "fa"
-                Return EvaluateCustomFunction(My.Settings.fa, num)
+                Return EvaluateCustomFunction(My.Settings.CotangentFunction, num)
             Case "fb"
-                Return EvaluateCustomFunction(My.Settings.fb, num)
+                Return EvaluateCustomFunction(My.Settings.SecantFunction, num)
             Case "fc"
-                Return EvaluateCustomFunction(My.Settings.fc, num)
+                Return EvaluateCustomFunction(My.Settings.CosecantFunction, num)
             Case "fd"
-                Return EvaluateCustomFunction(My.Settings.fd, num)
+                Return EvaluateCustomFunction(My.Settings.SignFunction, num)
             Case "fe"
-                Return EvaluateCustomFunction(My.Settings.fe, num)
+                Return EvaluateCustomFunction(My.Settings.CustomFunctionE, num)
             Case "ff"
-                Return EvaluateCustomFunction(My.Settings.ff, num)
+                Return EvaluateCustomFunction(My.Settings.CustomFunctionF, num)
             Case "fg"
-                Return EvaluateCustomFunction(My.Settings.fg, num)
+                Return EvaluateCustomFunction(My.Settings.CustomFunctionG, num)
             Case "fh"
-                Return EvaluateCustomFunction(My.Settings.fh, num)
+                Return EvaluateCustomFunction(My.Settings.CustomFunctionH, num)
         End Select
         ' Any unlisted function name returns NaN.
         Return ans

@@ -234,7 +234,7 @@ Partial Class CalculatorForm
             GLDD = DD
             tYear = Year(DD)
             tMonth = Month(DD)
-            tDay = Day(DD)
+            tDay = DateAndTime.Day(DD)
             GetYLDate = GLDD
             Exit Function
         Else
@@ -327,13 +327,13 @@ Partial Class CalculatorForm
         If Me.ComboCun.Text = "整存整取" Or Me.ComboCun.Text = "教育储蓄" Then
             Select Case Me.ComboCunN.Text
                 Case "三月"
-                    Me.TextCunLilv.Text = My.Settings.lilvdbb
+                    Me.TextCunLilv.Text = My.Settings.DepositInterestRateB
                     Me._depositTerm = 3
                     ' Adding months clamps to the month's last day, so 30 November plus three
                     ' months gives the last day of February.
                     Me._maturityDate = DateAdd(DateInterval.Month, 3, DepositDatePicker.Value)
                 Case "半年"
-                    Me.TextCunLilv.Text = My.Settings.lilvdb
+                    Me.TextCunLilv.Text = My.Settings.DepositInterestRate
                     Me._depositTerm = 6
                     Me._maturityDate = DateAdd(DateInterval.Month, 6, DepositDatePicker.Value)
                 Case "一年"

@@ -42,7 +42,7 @@ Partial Class CalculatorForm
             Case "a" : If Optionshi.Checked Then Text1.Text = Text1.Text + "ａ" Else GoTo 2
             ' Inserts the last answer, using only the s part when Optionshi is checked and a()
             ' otherwise.
-            Case "A" : If Optionshi.Checked Then Text1.Text = Text1.Text + _answer.s Else Text1.Text = Text1.Text + _answer.a()
+            Case "A" : If Optionshi.Checked Then Text1.Text = Text1.Text + _answer.RealPart Else Text1.Text = Text1.Text + _answer.ToDisplayString()
             Case "b" : If Optionshi.Checked Then Text1.Text = Text1.Text + "abs" Else GoTo 2
             Case "c" : If Optionshi.Checked Then Text1.Text = Text1.Text + "cos" Else GoTo 2
             Case "C" : If Optionshi.Checked Then Text1.Text = Text1.Text + "acos" Else GoTo 2
@@ -53,7 +53,7 @@ Partial Class CalculatorForm
             ' the ｅ symbol added by the e key.
             Case "E" : Text1.Text = Text1.Text & Math.E
             Case "f" : My.Computer.Clipboard.Clear()
-                My.Computer.Clipboard.SetText(_answer.a())
+                My.Computer.Clipboard.SetText(_answer.ToDisplayString())
             ' Toggles between Optionfu and Optionshi.
             Case "F" : If Optionfu.Checked Then Optionshi.Checked = True Else Optionfu.Checked = True
             Case "g" : If Optionshi.Checked Then Text1.Text = Text1.Text + "sgn" Else GoTo 2
@@ -66,20 +66,20 @@ Partial Class CalculatorForm
                     ' The two infinity texts are stored as they are, because Val would turn them
                     ' into 0.
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryValue.s = Text2.Text
+                        MemoryValue.RealPart = Text2.Text
                     Else
                         ' If M already holds an infinity text, CDbl throws. The error handler then
                         ' reports it, and M keeps its old value.
-                        MemoryValue.s = CDbl(MemoryValue.s) + Val(Text2.Text)
+                        MemoryValue.RealPart = CDbl(MemoryValue.RealPart) + Val(Text2.Text)
                     End If
                     ' History lines are prepended, so Text9 always lists the newest entry first.
-                    Text9.Text = "存储器变量：M = " + MemoryValue.s + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：M = " + MemoryValue.RealPart + vbNewLine + Text9.Text
                 Else
                     ' Without Optionshi, both the s and x parts are added into M separately. A
                     ' non-numeric part makes CDbl throw.
-                    MemoryValue.s = CDbl(MemoryValue.s) + CDbl(_answer.s)
-                    MemoryValue.x = CDbl(MemoryValue.x) + CDbl(_answer.x)
-                    Text9.Text = "存储器变量：M = " + MemoryValue.a() + vbNewLine + Text9.Text
+                    MemoryValue.RealPart = CDbl(MemoryValue.RealPart) + CDbl(_answer.RealPart)
+                    MemoryValue.ImaginaryPart = CDbl(MemoryValue.ImaginaryPart) + CDbl(_answer.ImaginaryPart)
+                    Text9.Text = "存储器变量：M = " + MemoryValue.ToDisplayString() + vbNewLine + Text9.Text
                 End If
             ' Toggles between Option1 and Option2.
             Case "J" : If Option1.Checked = True Then Option2.Checked = True Else Option1.Checked = True
@@ -90,10 +90,10 @@ Partial Class CalculatorForm
             Case "m" : Text1.Text = Text1.Text + "ｍ"
             ' A stored infinity text is inserted as the ∞ or -∞ symbol in either mode. Only finite
             ' values differ between the s part and a().
-            Case "M" : If MemoryValue.s = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
-                ElseIf MemoryValue.s = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
-                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryValue.s
-                Else : Text1.Text = Text1.Text + MemoryValue.a()
+            Case "M" : If MemoryValue.RealPart = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
+                ElseIf MemoryValue.RealPart = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
+                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryValue.RealPart
+                Else : Text1.Text = Text1.Text + MemoryValue.ToDisplayString()
                 End If
             Case "n" : If Optionshi.Checked Then Text1.Text = Text1.Text + "htan" Else GoTo 2
             Case "N" : If Optionshi.Checked Then Text1.Text = Text1.Text + "aht" Else GoTo 2
@@ -112,70 +112,70 @@ Partial Class CalculatorForm
             Case ChrW(19)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryValue.s = Text2.Text
+                        MemoryValue.RealPart = Text2.Text
                     Else
-                        MemoryValue.s = Val(Text2.Text)
+                        MemoryValue.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：M = " + MemoryValue.s + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：M = " + MemoryValue.RealPart + vbNewLine + Text9.Text
                 Else
                     MemoryValue = _answer
-                    Text9.Text = "存储器变量：M = " + MemoryValue.a() + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：M = " + MemoryValue.ToDisplayString() + vbNewLine + Text9.Text
                 End If
             Case "t" : If Optionshi.Checked Then Text1.Text = Text1.Text + "tan" Else GoTo 2
             Case "T" : If Optionshi.Checked Then Text1.Text = Text1.Text + "atan" Else GoTo 2
             Case "u" : Text1.Text = Text1.Text + "ｕ"
-            Case "U" : If MemoryU.s = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
-                ElseIf MemoryU.s = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
-                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryU.s
-                Else : Text1.Text = Text1.Text + MemoryU.a()
+            Case "U" : If MemoryU.RealPart = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
+                ElseIf MemoryU.RealPart = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
+                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryU.RealPart
+                Else : Text1.Text = Text1.Text + MemoryU.ToDisplayString()
                 End If
             Case ChrW(21)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryU.s = Text2.Text
+                        MemoryU.RealPart = Text2.Text
                     Else
-                        MemoryU.s = Val(Text2.Text)
+                        MemoryU.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：U = " + MemoryU.s + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：U = " + MemoryU.RealPart + vbNewLine + Text9.Text
                 Else
                     MemoryU = _answer
-                    Text9.Text = "存储器变量：U = " + MemoryU.a() + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：U = " + MemoryU.ToDisplayString() + vbNewLine + Text9.Text
                 End If
             Case "v" : Text1.Text = Text1.Text + "ｖ"
-            Case "V" : If MemoryV.s = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
-                ElseIf MemoryV.s = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
-                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryV.s
-                Else : Text1.Text = Text1.Text + MemoryV.a()
+            Case "V" : If MemoryV.RealPart = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
+                ElseIf MemoryV.RealPart = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
+                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryV.RealPart
+                Else : Text1.Text = Text1.Text + MemoryV.ToDisplayString()
                 End If
             Case ChrW(22)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryV.s = Text2.Text
+                        MemoryV.RealPart = Text2.Text
                     Else
-                        MemoryV.s = Val(Text2.Text)
+                        MemoryV.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：V = " + MemoryV.s + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：V = " + MemoryV.RealPart + vbNewLine + Text9.Text
                 Else
                     MemoryV = _answer
-                    Text9.Text = "存储器变量：V = " + MemoryV.a() + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：V = " + MemoryV.ToDisplayString() + vbNewLine + Text9.Text
                 End If
             Case "w" : Text1.Text = Text1.Text + "ｗ"
-            Case "W" : If MemoryW.s = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
-                ElseIf MemoryW.s = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
-                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryW.s
-                Else : Text1.Text = Text1.Text + MemoryW.a()
+            Case "W" : If MemoryW.RealPart = "正无穷大" Then : Text1.Text = Text1.Text + "∞"
+                ElseIf MemoryW.RealPart = "负无穷大" Then : Text1.Text = Text1.Text + "-∞"
+                ElseIf Optionshi.Checked Then : Text1.Text = Text1.Text + MemoryW.RealPart
+                Else : Text1.Text = Text1.Text + MemoryW.ToDisplayString()
                 End If
             Case ChrW(23)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryW.s = Text2.Text
+                        MemoryW.RealPart = Text2.Text
                     Else
-                        MemoryW.s = Val(Text2.Text)
+                        MemoryW.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：W = " + MemoryW.s + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：W = " + MemoryW.RealPart + vbNewLine + Text9.Text
                 Else
                     MemoryW = _answer
-                    Text9.Text = "存储器变量：W = " + MemoryW.a() + vbNewLine + Text9.Text
+                    Text9.Text = "存储器变量：W = " + MemoryW.ToDisplayString() + vbNewLine + Text9.Text
                 End If
             Case "x" : If Optionshi.Checked Then Text1.Text = Text1.Text + "ｘ" Else GoTo 2
             ' The "→" If ends on this line, so the CheckDuo check below runs in both modes.
@@ -215,15 +215,15 @@ Partial Class CalculatorForm
                         MsgBox("请检查表达式！", MsgBoxStyle.Exclamation)
                     ElseIf J = "" Then
                     ElseIf Optionshi.Checked Then
-                        _answer.s = Evaluate(J, "0")
-                        Text2.Text = _answer.s
+                        _answer.RealPart = Evaluate(J, "0")
+                        Text2.Text = _answer.RealPart
                         ' The "无结果" result is still shown in Text2 but is not added to the
                         ' history.
-                        If _answer.s = "无结果" Then Else Text9.Text = Z + " = " + _answer.s + vbNewLine + Text9.Text
+                        If _answer.RealPart = "无结果" Then Else Text9.Text = Z + " = " + _answer.RealPart + vbNewLine + Text9.Text
                     Else
                         _answer = Evaluate(J)
-                        Text2.Text = _answer.a()
-                        Text9.Text = Z + " = " + _answer.a() + vbNewLine + Text9.Text
+                        Text2.Text = _answer.ToDisplayString()
+                        Text9.Text = Z + " = " + _answer.ToDisplayString() + vbNewLine + Text9.Text
                     End If
                 End If
             ' ChrW(127) is Ctrl+Backspace. It clears the whole history log.
@@ -240,18 +240,18 @@ Partial Class CalculatorForm
 #Region "计算器加载事件"
     Private Sub jsq_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' M always starts at 0, while U, V and W are restored from settings with both parts.
-        MemoryValue.s = "0" : MemoryValue.x = "0"
-        MemoryU.s = My.Settings.us : MemoryU.x = My.Settings.ux
-        MemoryV.s = My.Settings.vs : MemoryV.x = My.Settings.vx
-        MemoryW.s = My.Settings.ws : MemoryW.x = My.Settings.wx
-        _expression = 0 : _baseValueA = "" : jinzhiming = "（十进制）" : _answer.s = "0" : _answer.x = "0"
-        PrecisionUpDown.Value = My.Settings.Rdnup
-        TextShui.Text = My.Settings.Shuiqi
+        MemoryValue.RealPart = "0" : MemoryValue.ImaginaryPart = "0"
+        MemoryU.RealPart = My.Settings.UpperBoundS : MemoryU.ImaginaryPart = My.Settings.UpperBoundX
+        MemoryV.RealPart = My.Settings.WindowS : MemoryV.ImaginaryPart = My.Settings.WindowX
+        MemoryW.RealPart = My.Settings.ViewS : MemoryW.ImaginaryPart = My.Settings.ViewX
+        _expression = 0 : _baseValueA = "" : jinzhiming = "（十进制）" : _answer.RealPart = "0" : _answer.ImaginaryPart = "0"
+        PrecisionUpDown.Value = My.Settings.RoundUpDigits
+        TextShui.Text = My.Settings.TaxPeriod
         ' The drawing surface on hanbmp starts out cleared to white.
         _graphics = Graphics.FromImage(hanbmp) : _graphics.Clear(Color.White)
         ' The date pickers start at today's date.
         YearComboBox.Text = Now.Year : CBMonth.Text = Now.Month : CBday.Text = Now.Day
-        ComboCunN.Enabled = 0 : ComboCun.Text = "活期储蓄" : TextCunLv.Text = My.Settings.lxs
+        ComboCunN.Enabled = 0 : ComboCun.Text = "活期储蓄" : TextCunLv.Text = My.Settings.InterestSum
         LabelAbout.Text = "作者：" + "王小明     " + "邮箱：" + "author@calc.example     " + "版本：" +
             My.Application.Info.Version.ToString
     End Sub
@@ -327,9 +327,9 @@ Partial Class CalculatorForm
     Private Sub Com_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit0Button.MouseDown
         Digit0Button.Image = My.Resources.kuang2
         If Check1.Checked And CheckCun.Checked Then
-            Text1.Text = My.Settings.bds0
+            Text1.Text = My.Settings.Formula0
         ElseIf CheckCun.Checked Then
-            My.Settings.bds0 = Text1.Text
+            My.Settings.Formula0 = Text1.Text
             Text9.Text = "存储表达式[0] " + Text1.Text + vbNewLine + Text9.Text
             CheckCun.Checked = 0
         Else
@@ -345,7 +345,7 @@ Partial Class CalculatorForm
         Digit0Button.Image = My.Resources.kuang
         ' The hint shows whatever expression is currently saved in slot 0, so an empty slot shows
         ' nothing after the text.
-        LabelHelp.Text = " 数字键0；↑载入表达式" + My.Settings.bds0
+        LabelHelp.Text = " 数字键0；↑载入表达式" + My.Settings.Formula0
     End Sub
     ''' <summary>
     ''' Same three-way behaviour as Digit0Button, using saved expression slot 1.
@@ -353,9 +353,9 @@ Partial Class CalculatorForm
     Private Sub Com_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseDown
         Digit1Button.Image = My.Resources.kuang2
         If Check1.Checked And CheckCun.Checked Then
-            Text1.Text = My.Settings.bds1
+            Text1.Text = My.Settings.Formula1
         ElseIf CheckCun.Checked Then
-            My.Settings.bds1 = Text1.Text
+            My.Settings.Formula1 = Text1.Text
             Text9.Text = "存储表达式[1] " + Text1.Text + vbNewLine + Text9.Text
             CheckCun.Checked = 0
         Else
@@ -368,7 +368,7 @@ Partial Class CalculatorForm
     End Sub
     Private Sub Com_1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseMove
         Digit1Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键1；↑载入表达式" + My.Settings.bds1
+        LabelHelp.Text = " 数字键1；↑载入表达式" + My.Settings.Formula1
     End Sub
 
 #End Region

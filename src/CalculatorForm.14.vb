@@ -8,10 +8,10 @@ Partial Class CalculatorForm
         ' saves Text1 into bds2. Neither on, or ↑ alone, appends the digit. CheckCun stays on
         ' after a load, so the next digit key saves.
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds2
+            Text1.Text = My.Settings.Formula2
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds2 = Text1.Text
+                My.Settings.Formula2 = Text1.Text
                 ' The log is prepended, so the newest entry is at the top of Text9.
                 Text9.Text = "存储表达式[2] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
@@ -37,17 +37,17 @@ Partial Class CalculatorForm
         Digit2Button.Image = My.Resources.kuang
         ' The help text reads bds2 on every move, so it always shows the expression currently
         ' stored under this key.
-        LabelHelp.Text = " 数字键2；↑载入表达式" & My.Settings.bds2
+        LabelHelp.Text = " 数字键2；↑载入表达式" & My.Settings.Formula2
     End Sub
 
     Private Sub Com_3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseDown
         Digit3Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds3
+            Text1.Text = My.Settings.Formula3
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds3 = Text1.Text
+                My.Settings.Formula3 = Text1.Text
                 Text9.Text = "存储表达式[3] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -65,17 +65,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseMove
         Digit3Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键3；↑载入表达式" & My.Settings.bds3
+        LabelHelp.Text = " 数字键3；↑载入表达式" & My.Settings.Formula3
     End Sub
 
     Private Sub Com_4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseDown
         Digit4Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds4
+            Text1.Text = My.Settings.Formula4
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds4 = Text1.Text
+                My.Settings.Formula4 = Text1.Text
                 Text9.Text = "存储表达式[4] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -93,17 +93,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseMove
         Digit4Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键4；↑载入表达式" & My.Settings.bds4
+        LabelHelp.Text = " 数字键4；↑载入表达式" & My.Settings.Formula4
     End Sub
 
     Private Sub Com_5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseDown
         Digit5Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds5
+            Text1.Text = My.Settings.Formula5
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds5 = Text1.Text
+                My.Settings.Formula5 = Text1.Text
                 Text9.Text = "存储表达式[5] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -121,17 +121,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseMove
         Digit5Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键5；↑载入表达式" & My.Settings.bds5
+        LabelHelp.Text = " 数字键5；↑载入表达式" & My.Settings.Formula5
     End Sub
 
     Private Sub Com_6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseDown
         Digit6Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds6
+            Text1.Text = My.Settings.Formula6
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds6 = Text1.Text
+                My.Settings.Formula6 = Text1.Text
                 Text9.Text = "存储表达式[6] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -149,17 +149,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseMove
         Digit6Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键6；↑载入表达式" & My.Settings.bds6
+        LabelHelp.Text = " 数字键6；↑载入表达式" & My.Settings.Formula6
     End Sub
 
     Private Sub Com_7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseDown
         Digit7Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds7
+            Text1.Text = My.Settings.Formula7
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds7 = Text1.Text
+                My.Settings.Formula7 = Text1.Text
                 Text9.Text = "存储表达式[7] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -177,17 +177,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseMove
         Digit7Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键7；↑载入表达式" & My.Settings.bds7
+        LabelHelp.Text = " 数字键7；↑载入表达式" & My.Settings.Formula7
     End Sub
 
     Private Sub Com_8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseDown
         Digit8Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds8
+            Text1.Text = My.Settings.Formula8
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds8 = Text1.Text
+                My.Settings.Formula8 = Text1.Text
                 Text9.Text = "存储表达式[8] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -205,17 +205,17 @@ Partial Class CalculatorForm
 
     Private Sub Com_8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseMove
         Digit8Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键8；↑载入表达式" & My.Settings.bds8
+        LabelHelp.Text = " 数字键8；↑载入表达式" & My.Settings.Formula8
     End Sub
 
     Private Sub Com_9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseDown
         Digit9Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
-            Text1.Text = My.Settings.bds9
+            Text1.Text = My.Settings.Formula9
         Else
             If CheckCun.Checked = True Then
-                My.Settings.bds9 = Text1.Text
+                My.Settings.Formula9 = Text1.Text
                 Text9.Text = "存储表达式[9] " & Text1.Text & vbCrLf & Text9.Text
                 CheckCun.Checked = False
             Else
@@ -233,7 +233,7 @@ Partial Class CalculatorForm
 
     Private Sub Com_9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseMove
         Digit9Button.Image = My.Resources.kuang
-        LabelHelp.Text = " 数字键9；↑载入表达式" & My.Settings.bds9
+        LabelHelp.Text = " 数字键9；↑载入表达式" & My.Settings.Formula9
     End Sub
 
     Private Sub Com_a_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseDown
@@ -275,14 +275,14 @@ Partial Class CalculatorForm
                         ' and is not written to settings in this branch.
                         MemoryU.RealPart = Val(Text2.Text)
                     End If
-                    My.Settings.us = MemoryU.RealPart
+                    My.Settings.UpperBoundS = MemoryU.RealPart
                     Text9.Text = "存储器变量：U = " & MemoryU.RealPart & vbCrLf & Text9.Text
                 Else
 
                     ' U takes the last answer, and both parts are written to settings.
                     MemoryU = _answer
-                    My.Settings.us = MemoryU.RealPart
-                    My.Settings.ux = MemoryU.ImaginaryPart
+                    My.Settings.UpperBoundS = MemoryU.RealPart
+                    My.Settings.UpperBoundX = MemoryU.ImaginaryPart
                     Text9.Text = "存储器变量：U = " & MemoryU.ToDisplayString() & vbCrLf & Text9.Text
                 End If
                 CheckCun.Checked = False
@@ -337,13 +337,13 @@ L0:
                     Else
                         MemoryV.RealPart = Val(Text2.Text)
                     End If
-                    My.Settings.vs = MemoryV.RealPart
+                    My.Settings.WindowS = MemoryV.RealPart
                     Text9.Text = "存储器变量：V = " & MemoryV.RealPart & vbCrLf & Text9.Text
                 Else
 
                     MemoryV = _answer
-                    My.Settings.vs = MemoryV.RealPart
-                    My.Settings.vx = MemoryV.ImaginaryPart
+                    My.Settings.WindowS = MemoryV.RealPart
+                    My.Settings.WindowX = MemoryV.ImaginaryPart
                     Text9.Text = "存储器变量：V = " & MemoryV.ToDisplayString() & vbCrLf & Text9.Text
                 End If
                 CheckCun.Checked = False
@@ -394,12 +394,12 @@ L0:
                     Else
                         MemoryW.RealPart = Val(Text2.Text)
                     End If
-                    My.Settings.ws = MemoryW.RealPart
+                    My.Settings.ViewS = MemoryW.RealPart
                     Text9.Text = "存储器变量：W = " & MemoryW.RealPart & vbCrLf & Text9.Text
                 Else
                     MemoryW = _answer
-                    My.Settings.ws = MemoryW.RealPart
-                    My.Settings.wx = MemoryW.ImaginaryPart
+                    My.Settings.ViewS = MemoryW.RealPart
+                    My.Settings.ViewX = MemoryW.ImaginaryPart
                     Text9.Text = "存储器变量：W = " & MemoryW.ToDisplayString() & vbCrLf & Text9.Text
                 End If
                 CheckCun.Checked = False

@@ -16,7 +16,7 @@ Partial Friend Class CalculatorForm
         ElseIf CheckCun.Checked = True Then
             ' With CheckCun set, the ten stored expressions bds0 to bds9 are listed, numbered [0]
             ' to [9], at the top of the history.
-            Text9.Text = "[0]" & My.Settings.bds0 & vbCrLf & "[1]" & My.Settings.bds1 & vbCrLf & "[2]" & My.Settings.bds2 & vbCrLf & "[3]" & My.Settings.bds3 & vbCrLf & "[4]" & My.Settings.bds4 & vbCrLf & "[5]" & My.Settings.bds5 & vbCrLf & "[6]" & My.Settings.bds6 & vbCrLf & "[7]" & My.Settings.bds7 & vbCrLf & "[8]" & My.Settings.bds8 & vbCrLf & "[9]" & My.Settings.bds9 & vbCrLf & Text9.Text
+            Text9.Text = "[0]" & My.Settings.Formula0 & vbCrLf & "[1]" & My.Settings.Formula1 & vbCrLf & "[2]" & My.Settings.Formula2 & vbCrLf & "[3]" & My.Settings.Formula3 & vbCrLf & "[4]" & My.Settings.Formula4 & vbCrLf & "[5]" & My.Settings.Formula5 & vbCrLf & "[6]" & My.Settings.Formula6 & vbCrLf & "[7]" & My.Settings.Formula7 & vbCrLf & "[8]" & My.Settings.Formula8 & vbCrLf & "[9]" & My.Settings.Formula9 & vbCrLf & Text9.Text
             CheckCun.Checked = False
         Else
             Text1.Text &= "."
@@ -51,7 +51,7 @@ Partial Friend Class CalculatorForm
                     If Expression <> "" And Expression <> "Errh" Then
                         ' The setting holds the fixed prefix "0<∞$" followed by the normalized
                         ' expression.
-                        My.Settings.fe = "0<∞$" & Expression
+                        My.Settings.CustomFunctionE = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fe(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -66,7 +66,7 @@ Partial Friend Class CalculatorForm
                     Expression = Expression.Replace("x", "X")
                     Expression = Expression.Replace("ｘ", "X")
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.fa = "0<∞$" & Expression
+                        My.Settings.CotangentFunction = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fa(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -86,7 +86,7 @@ Partial Friend Class CalculatorForm
         FaButton.Image = My.Resources.kuang
         ' The help text for this button is read from the fas and fes settings rather than fixed
         ' text.
-        LabelHelp.Text = " " & My.Settings.fas & "，↑" & My.Settings.fes
+        LabelHelp.Text = " " & My.Settings.CotangentFunctionName & "，↑" & My.Settings.CustomFunctionEName
     End Sub
 
     Private Sub Com_Fd_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseDown
@@ -99,7 +99,7 @@ Partial Friend Class CalculatorForm
                     Expression = Expression.Replace("x", "X")
                     Expression = Expression.Replace("ｘ", "X")
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.fh = "0<∞$" & Expression
+                        My.Settings.CustomFunctionH = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fh(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -113,7 +113,7 @@ Partial Friend Class CalculatorForm
                     Expression = Expression.Replace("x", "X")
                     Expression = Expression.Replace("ｘ", "X")
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.fd = "0<∞$" & Expression
+                        My.Settings.SignFunction = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fd(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -130,7 +130,7 @@ Partial Friend Class CalculatorForm
 
     Private Sub Com_Fd_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseMove
         FunctionFdButton.Image = My.Resources.kuang
-        LabelHelp.Text = " " & My.Settings.fds & "，↑" & My.Settings.fhs
+        LabelHelp.Text = " " & My.Settings.SignFunctionName & "，↑" & My.Settings.CustomFunctionHName
     End Sub
 
     Private Sub Com_jia_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AddButton.MouseDown
@@ -495,16 +495,16 @@ Partial Friend Class CalculatorForm
                 If Optionshi.Checked Then
                     ' In real mode Evaluate takes a second argument and returns text. A "无结果"
                     ' result is shown but not written to the history.
-                    _answer.s = Evaluate(bd, "0")
-                    Text2.Text = _answer.s
+                    _answer.RealPart = Evaluate(bd, "0")
+                    Text2.Text = _answer.RealPart
                     ' History entries are prepended, so Text9 lists the newest calculation first.
-                    If _answer.s <> "无结果" Then Text9.Text = Ss & " = " & _answer.s & vbCrLf & Text9.Text
+                    If _answer.RealPart <> "无结果" Then Text9.Text = Ss & " = " & _answer.RealPart & vbCrLf & Text9.Text
                 Else
                     ' In complex mode the whole answer is replaced and a() gives its display text.
                     ' Every result is logged, with no "无结果" check.
                     _answer = Evaluate(bd)
-                    Text2.Text = _answer.a()
-                    Text9.Text = Ss & " = " & _answer.a() & vbCrLf & Text9.Text
+                    Text2.Text = _answer.ToDisplayString()
+                    Text9.Text = Ss & " = " & _answer.ToDisplayString() & vbCrLf & Text9.Text
                 End If
             End If
         End If
@@ -581,12 +581,12 @@ Partial Friend Class CalculatorForm
                 MsgBox("请检查表达式！", MsgBoxStyle.Exclamation)
             ElseIf Expression <> "" Then
                 If Optionshi.Checked Then
-                    _answer.s = Evaluate(Expression, "0")
-                    Text2.Text = _answer.s
-                    If _answer.s <> "无结果" Then Text9.Text = Text1.Text & " = " & Text2.Text & vbCrLf & Text9.Text
+                    _answer.RealPart = Evaluate(Expression, "0")
+                    Text2.Text = _answer.RealPart
+                    If _answer.RealPart <> "无结果" Then Text9.Text = Text1.Text & " = " & Text2.Text & vbCrLf & Text9.Text
                 Else
                     _answer = Evaluate(Expression)
-                    Text2.Text = _answer.a()
+                    Text2.Text = _answer.ToDisplayString()
                     Text9.Text = Text1.Text & " = " & Text2.Text & vbCrLf & Text9.Text
                 End If
             End If

@@ -52,42 +52,42 @@ Partial Class CalculatorForm
                     ' The two infinity captions are stored as text because Val would turn them
                     ' into 0.
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryValue.s = Text2.Text
+                        MemoryValue.RealPart = Text2.Text
                     Else
                         ' Val reads only the leading number of the text, so anything that doesn't
                         ' start with a number stores 0.
-                        MemoryValue.s = Val(Text2.Text)
+                        MemoryValue.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：M = " & MemoryValue.s & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：M = " & MemoryValue.RealPart & vbCrLf & Text9.Text
                 Else
                     ' In complex mode the whole result object is assigned, so both components are
                     ' kept, not just the displayed text.
                     MemoryValue = _answer
-                    Text9.Text = "存储器变量：M = " & MemoryValue.a & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：M = " & MemoryValue.ToDisplayString & vbCrLf & Text9.Text
                 End If
             Case Chr(21)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryU.s = Text2.Text
+                        MemoryU.RealPart = Text2.Text
                     Else
-                        MemoryU.s = Val(Text2.Text)
+                        MemoryU.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：U = " & MemoryU.s & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：U = " & MemoryU.RealPart & vbCrLf & Text9.Text
                 Else
                     MemoryU = _answer
-                    Text9.Text = "存储器变量：U = " & MemoryU.a & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：U = " & MemoryU.ToDisplayString & vbCrLf & Text9.Text
                 End If
             Case Chr(23)
                 If Optionshi.Checked Then
                     If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                        MemoryW.s = Text2.Text
+                        MemoryW.RealPart = Text2.Text
                     Else
-                        MemoryW.s = Val(Text2.Text)
+                        MemoryW.RealPart = Val(Text2.Text)
                     End If
-                    Text9.Text = "存储器变量：W = " & MemoryW.s & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：W = " & MemoryW.RealPart & vbCrLf & Text9.Text
                 Else
                     MemoryW = _answer
-                    Text9.Text = "存储器变量：W = " & MemoryW.a & vbCrLf & Text9.Text
+                    Text9.Text = "存储器变量：W = " & MemoryW.ToDisplayString & vbCrLf & Text9.Text
                 End If
 
         End Select
@@ -189,7 +189,7 @@ L1:     MsgBox("错误！", 48)
     Private Sub Com_FG_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseDown
 
         FunctionFgButton.Image = My.Resources.kuang2
-        D_FG.ShowDialog()
+        FunctionManagerForm.ShowDialog()
         Check1.Select()
         Check1.Checked = False
     End Sub
@@ -215,29 +215,29 @@ L1:     MsgBox("错误！", 48)
             If Optionshi.Checked Then
                 ' An infinity result overwrites M instead of being combined with it.
                 If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                    MemoryValue.s = Text2.Text
+                    MemoryValue.RealPart = Text2.Text
                 Else
-                    MemoryValue.s = MemoryValue.s * Val(Text2.Text)
+                    MemoryValue.RealPart = MemoryValue.RealPart * Val(Text2.Text)
                 End If
-                Text9.Text = "存储器变量：M = " & MemoryValue.s & vbCrLf & Text9.Text
+                Text9.Text = "存储器变量：M = " & MemoryValue.RealPart & vbCrLf & Text9.Text
             Else
                 MemoryValue = fscheng(MemoryValue, _answer)
-                Text9.Text = "存储器变量：M = " & MemoryValue.a & vbCrLf & Text9.Text
+                Text9.Text = "存储器变量：M = " & MemoryValue.ToDisplayString & vbCrLf & Text9.Text
             End If
             Check1.Checked = False
         Else
             If Optionshi.Checked Then
                 If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                    MemoryValue.s = Text2.Text
+                    MemoryValue.RealPart = Text2.Text
                 Else
-                    MemoryValue.s += Val(Text2.Text)
+                    MemoryValue.RealPart += Val(Text2.Text)
                 End If
-                Text9.Text = "存储器变量：M = " & MemoryValue.s & vbCrLf & Text9.Text
+                Text9.Text = "存储器变量：M = " & MemoryValue.RealPart & vbCrLf & Text9.Text
             Else
                 ' Complex addition is done separately on the s and x components.
-                MemoryValue.s = CDbl(MemoryValue.s) + CDbl(_answer.s)
-                MemoryValue.x = CDbl(MemoryValue.x) + CDbl(_answer.x)
-                Text9.Text = "存储器变量：M = " & MemoryValue.a & vbCrLf & Text9.Text
+                MemoryValue.RealPart = CDbl(MemoryValue.RealPart) + CDbl(_answer.RealPart)
+                MemoryValue.ImaginaryPart = CDbl(MemoryValue.ImaginaryPart) + CDbl(_answer.ImaginaryPart)
+                Text9.Text = "存储器变量：M = " & MemoryValue.ToDisplayString & vbCrLf & Text9.Text
             End If
             ' The statistics list always receives Val of the result text, whatever the mode.
             ' tongji recomputes afterwards.
@@ -259,7 +259,7 @@ L1:     MsgBox("错误！", 48)
     Private Sub Com_MJ_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseMove
 
         MemoryClearButton.Image = My.Resources.kuang
-        LabelHelp.Text = " 与存储器M相加并输入到统计计算中（J）；↑与存储器M相乘；" & "M = " & MemoryValue.a
+        LabelHelp.Text = " 与存储器M相加并输入到统计计算中（J）；↑与存储器M相乘；" & "M = " & MemoryValue.ToDisplayString
     End Sub
 
     Private Sub Com_MR_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseDown
@@ -269,27 +269,27 @@ L1:     MsgBox("错误！", 48)
         ' There are three branches: shifted inserts M's value into the expression, CheckCun stores
         ' the result into M, and otherwise the M variable token "ｍ" is inserted.
         If Check1.Checked = True Then
-            If MemoryValue.s = "正无穷大" Then
+            If MemoryValue.RealPart = "正无穷大" Then
                 ' Infinity values are inserted as the ∞ and -∞ tokens, not as the caption text.
                 Text1.Text &= "∞"
-            ElseIf MemoryValue.s = "负无穷大" Then
+            ElseIf MemoryValue.RealPart = "负无穷大" Then
                 Text1.Text &= "-∞"
             ElseIf Optionshi.Checked Then
-                Text1.Text &= MemoryValue.s
-            Else : Text1.Text &= MemoryValue.a
+                Text1.Text &= MemoryValue.RealPart
+            Else : Text1.Text &= MemoryValue.ToDisplayString
             End If
             Check1.Checked = False
         ElseIf CheckCun.Checked = True Then
             If Optionshi.Checked Then
                 If Text2.Text = "正无穷大" Or Text2.Text = "负无穷大" Then
-                    MemoryValue.s = Text2.Text
+                    MemoryValue.RealPart = Text2.Text
                 Else
-                    MemoryValue.s = Val(Text2.Text)
+                    MemoryValue.RealPart = Val(Text2.Text)
                 End If
-                Text9.Text = "存储器变量：M = " & MemoryValue.s & vbCrLf & Text9.Text
+                Text9.Text = "存储器变量：M = " & MemoryValue.RealPart & vbCrLf & Text9.Text
             Else
                 MemoryValue = _answer
-                Text9.Text = "存储器变量：M = " & MemoryValue.a & vbCrLf & Text9.Text
+                Text9.Text = "存储器变量：M = " & MemoryValue.ToDisplayString & vbCrLf & Text9.Text
             End If
             CheckCun.Checked = False
         Else
@@ -308,7 +308,7 @@ L1:     MsgBox("错误！", 48)
     Private Sub Com_MR_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseMove
 
         MemoryRecallButton.Image = My.Resources.kuang
-        LabelHelp.Text = " 存储器M（M）；↑输入数值（Shift+M）；赋值（Ctrl+S）；" & "M = " & MemoryValue.a
+        LabelHelp.Text = " 存储器M（M）；↑输入数值（Shift+M）；赋值（Ctrl+S）；" & "M = " & MemoryValue.ToDisplayString
     End Sub
 
     Private Sub Com_Fc_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseDown
@@ -326,7 +326,7 @@ L1:     MsgBox("错误！", 48)
                     ' CheckCun is still cleared.
                     If Expression <> "" And Expression <> "Errh" Then
                         ' fc and fg are both stored behind the same fixed prefix "0<∞$".
-                        My.Settings.fg = "0<∞$" & Expression
+                        My.Settings.CustomFunctionG = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fg(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -340,7 +340,7 @@ L1:     MsgBox("错误！", 48)
                     Expression = Expression.Replace("x", "X")
                     Expression = Expression.Replace("ｘ", "X")
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.fc = "0<∞$" & Expression
+                        My.Settings.CosecantFunction = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fc(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -360,7 +360,7 @@ L1:     MsgBox("错误！", 48)
     Private Sub Com_Fc_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseMove
 
         FunctionFcButton.Image = My.Resources.kuang
-        LabelHelp.Text = " " & My.Settings.fcs & "，↑" & My.Settings.fgs
+        LabelHelp.Text = " " & My.Settings.CosecantFunctionName & "，↑" & My.Settings.CustomFunctionGName
 
     End Sub
 
@@ -378,7 +378,7 @@ L1:     MsgBox("错误！", 48)
         Com_Copy.Image = My.Resources.kuang2
         ' Only the text of the current result goes to the clipboard.
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(_answer.a)
+        My.Computer.Clipboard.SetText(_answer.ToDisplayString)
         Check1.Select()
         Check1.Checked = False
     End Sub
@@ -434,17 +434,17 @@ L1:     MsgBox("错误！", 48)
         ' conversion.
         ComplexXBox.Text = Val(ComplexXBox.Text)
         TBfus.Text = Val(TBfus.Text)
-        _answer.s = TBfus.Text
-        _answer.x = ComplexXBox.Text
-        _answer.rh()
+        _answer.RealPart = TBfus.Text
+        _answer.ImaginaryPart = ComplexXBox.Text
+        _answer.ComputePolar()
         If PairCheckBox.Checked Then
             ' The angle is shown in π units or plain units depending on the π checkbox. Both
             ' values are rounded to 5 decimals.
-            ComplexRealBox.Text = Round(_answer.hp, 5)
+            ComplexRealBox.Text = Round(_answer.ArgumentOverPi, 5)
         Else
-            ComplexRealBox.Text = Round(_answer.h, 5)
+            ComplexRealBox.Text = Round(_answer.Argument, 5)
         End If
-        TBfur.Text = Round(_answer.r, 5)
+        TBfur.Text = Round(_answer.Modulus, 5)
         Exit Sub
 L1:     MsgBox("复数转换错误！", 48)
     End Sub
@@ -453,17 +453,17 @@ L1:     MsgBox("复数转换错误！", 48)
         On Error GoTo L1
         TBfur.Text = Val(TBfur.Text)
         ComplexRealBox.Text = Val(ComplexRealBox.Text)
-        _answer.r = Val(TBfur.Text)
+        _answer.Modulus = Val(TBfur.Text)
         If PairCheckBox.Checked Then
-            _answer.hp = Val(ComplexRealBox.Text)
+            _answer.ArgumentOverPi = Val(ComplexRealBox.Text)
             ' The π checkbox decides whether hp or h is read back by the conversion.
-            _answer.sxp()
+            _answer.ToCartesianOverPi()
         Else
-            _answer.h = Val(ComplexRealBox.Text)
-            _answer.sx()
+            _answer.Argument = Val(ComplexRealBox.Text)
+            _answer.ToCartesian()
         End If
-        TBfus.Text = Round(Val(_answer.s), 5)
-        ComplexXBox.Text = Round(Val(_answer.x), 5)
+        TBfus.Text = Round(Val(_answer.RealPart), 5)
+        ComplexXBox.Text = Round(Val(_answer.ImaginaryPart), 5)
         Exit Sub
 L1:     MsgBox("复数转换错误！", 48)
     End Sub
@@ -517,7 +517,7 @@ L1:     MsgBox("十六进制转换错误！", 48)
             Dim jz As String = Text_jz.Text
             If _baseValueA = "e" Then _baseValue = BIN_to_DEC(jz) Else _baseValue = _baseValueA & jz
             Text_jz.Text = Val(_baseValue)
-            _answer.s = Text_jz.Text
+            _answer.RealPart = Text_jz.Text
             _baseValueA = ""
             If Val(Text_jz.Text) <> 0 Then Text9.Text = jz & jinzhiming & " = " & Text_jz.Text & "(十进制)" & vbCrLf & Text9.Text
             jinzhiming = "（十进制）"
@@ -589,7 +589,7 @@ L1:     MsgBox("二进制转换错误！", 48)
             End If
 
             ' The original decimal input becomes the current result.
-            _answer.s = Text_jiao0.Text
+            _answer.RealPart = Text_jiao0.Text
             Text9.Text = Text_jiao0.Text & "° = " & Text_jiao1.Text & "°" & Text_jiao2.Text & "′" & _
             Text_jiao3.Text & "." & Text_jiao4.Text & "″" & vbCrLf & Text9.Text
         End If

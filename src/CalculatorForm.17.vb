@@ -367,7 +367,7 @@ L0:
         datei = "d"
     End Sub
 
-    Private Sub RBweekday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBweekday.CheckedChanged
+    Private Sub RBweekday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioWeekday.CheckedChanged
         LabelTJG.Text = "周"
         datei = "w"
     End Sub
@@ -382,7 +382,7 @@ L0:
         datei = "q"
     End Sub
 
-    Private Sub RByeah_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RByeah.CheckedChanged
+    Private Sub RByeah_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioYear.CheckedChanged
         LabelTJG.Text = "年"
         datei = "yyyy"
     End Sub

@@ -228,7 +228,7 @@ ErrorHandler:
     ''--选项菜单--
     Private Sub NUP_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrecisionUpDown.ValueChanged
         ' The chosen precision is saved to the user settings whenever it changes.
-        My.Settings.Rdnup = Convert.ToInt32(PrecisionUpDown.Value)
+        My.Settings.RoundUpDigits = Convert.ToInt32(PrecisionUpDown.Value)
     End Sub
 
 
@@ -249,8 +249,8 @@ ErrorHandler:
                 RadioCunXiSui.Text = "利 息 税："
                 ' Only the two demand-style types set TextCunLilv here. The other cases leave it
                 ' unchanged in this method.
-                TextCunLilv.Text = My.Settings.lilvh
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunLilv.Text = My.Settings.InterestRateH
+                TextCunHL.Text = My.Settings.InterestRateH
             Case "定活两便"
                 ComboCunN.Text = ""
                 ComboCunN.Enabled = False
@@ -260,8 +260,8 @@ ErrorHandler:
                 LabelCunHL.Text = "活期利率："
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
-                TextCunLilv.Text = My.Settings.lilvh
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunLilv.Text = My.Settings.InterestRateH
+                TextCunHL.Text = My.Settings.InterestRateH
             Case "通知存款"
                 ComboCunN.Enabled = True
                 ComboCunN.Text = "一天"
@@ -274,7 +274,7 @@ ErrorHandler:
                 LabelCunHL.Text = "活期利率："
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunHL.Text = My.Settings.InterestRateH
                 CB2bian()
             Case "整存整取"
                 ComboCunN.Enabled = True
@@ -287,7 +287,7 @@ ErrorHandler:
                 LabelCunHL.Text = "活期利率："
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunHL.Text = My.Settings.InterestRateH
                 CB2bian()
             Case "零存整取"
                 ComboCunN.Enabled = True
@@ -304,7 +304,7 @@ ErrorHandler:
                 LabelCunHL.Text = "活期利率："
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunHL.Text = My.Settings.InterestRateH
                 CB2bian()
             ' For this type, TextCunHL and its label hold the interest withdrawal interval in
             ' months (3 by default) instead of the demand rate.
@@ -336,7 +336,7 @@ ErrorHandler:
                 LabelCunHL.Text = "活期利率："
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
-                TextCunHL.Text = My.Settings.lilvh
+                TextCunHL.Text = My.Settings.InterestRateH
                 CB2bian()
             Case Else
                 ComboCunN.Enabled = False

@@ -58,11 +58,11 @@ Partial Friend Class CalculatorForm
                     TextCunLilv.Text = CStr(year1)
                     TextCunLixi.Text = CStr(Math.Round(CDbl(base * year1 * shijian / 36000), 2))
                 ElseIf shijian < 180 Then
-                    TextCunLilv.Text = CStr(My.Settings.lilvdbb)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvdbb * 0.6 * shijian / 36000), 2))
+                    TextCunLilv.Text = CStr(My.Settings.DepositInterestRateB)
+                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.DepositInterestRateB * 0.6 * shijian / 36000), 2))
                 ElseIf shijian < 360 Then
-                    TextCunLilv.Text = CStr(My.Settings.lilvdb)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvdb * 0.6 * shijian / 36000), 2))
+                    TextCunLilv.Text = CStr(My.Settings.DepositInterestRate)
+                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.DepositInterestRate * 0.6 * shijian / 36000), 2))
                 Else
                     TextCunLilv.Text = CStr(My.Settings.lilvd1)
                     TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvd1 * 0.6 * shijian / 36000), 2))
@@ -126,9 +126,9 @@ Partial Friend Class CalculatorForm
                 If (shijian < _depositTerm * 30) Then  '没有放够时间
                     TextCunLixi.Text = "0"
                     TextCunXiSui.Text = "0"
-                    TextCunLixiS.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvh * shijian / 36000 * 0.8), 2))
+                    TextCunLixiS.Text = CStr(Math.Round(CDbl(base * My.Settings.InterestRateH * shijian / 36000 * 0.8), 2))
                 Else
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvh * (shijian - _depositTerm * 30) / 36000 * 0.8), 2))  '这里实际上是到期后的利息。
+                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.InterestRateH * (shijian - _depositTerm * 30) / 36000 * 0.8), 2))  '这里实际上是到期后的利息。
                     TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                     ' Net payouts times the number of payouts (term / interval), plus net interest
                     ' for the days after maturity.
@@ -156,13 +156,13 @@ Partial Friend Class CalculatorForm
         End Select
         ' With no option checked, _answer.s keeps its previous value.
         If RadioCunHe.Checked = True Then
-            _answer.s = TextCunHe.Text
+            _answer.RealPart = TextCunHe.Text
         ElseIf RadioCunLixiS.Checked = True Then
-            _answer.s = TextCunLixiS.Text
+            _answer.RealPart = TextCunLixiS.Text
         ElseIf RadioCunXiSui.Checked = True Then
-            _answer.s = TextCunXiSui.Text
+            _answer.RealPart = TextCunXiSui.Text
         ElseIf RadioCunLixi.Checked = True Then
-            _answer.s = TextCunLixi.Text
+            _answer.RealPart = TextCunLixi.Text
         End If
         ' The newest entry goes on top. A category matching no Case leaves Y_n unset and adds a
         ' blank line.
@@ -215,16 +215,16 @@ L0:
             End If
         End If
         If RBDaimei.Checked = True Then
-            _answer.s = PrincipalInputTextBox.Text
+            _answer.RealPart = PrincipalInputTextBox.Text
         ElseIf RBDaiben.Checked = True Then
-            _answer.s = TermInputTextBox.Text
+            _answer.RealPart = TermInputTextBox.Text
         ElseIf (InterestOnlyRadio.Checked = True) Then
-            _answer.s = RateInputTextBox.Text
+            _answer.RealPart = RateInputTextBox.Text
         ElseIf RBDaixiz.Checked = True Then
-            _answer.s = ResultTextBox.Text
+            _answer.RealPart = ResultTextBox.Text
         Else
             ' This is the fallback when no other option is checked.
-            _answer.s = PaymentTextBox.Text
+            _answer.RealPart = PaymentTextBox.Text
         End If
 
         Exit Sub

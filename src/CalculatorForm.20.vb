@@ -19,9 +19,9 @@ Partial Friend Class CalculatorForm
             End If
         Else
             If Numnian.Value <= 5 Then
-                TBlilv.Text = My.Settings.dailvg5
+                TBlilv.Text = My.Settings.DailyRateG5
             Else
-                TBlilv.Text = My.Settings.dailvg5s
+                TBlilv.Text = My.Settings.DailyRateG5s
             End If
         End If
     End Sub
@@ -42,9 +42,9 @@ Partial Friend Class CalculatorForm
             End If
         Else
             If Numnian.Value <= 5 Then
-                TBlilv.Text = My.Settings.dailvg5
+                TBlilv.Text = My.Settings.DailyRateG5
             Else
-                TBlilv.Text = My.Settings.dailvg5s
+                TBlilv.Text = My.Settings.DailyRateG5s
             End If
         End If
     End Sub
@@ -85,7 +85,7 @@ L0:
         MsgBox("排列组合错误！", 48)
     End Sub
     Private Sub ButtonShuiSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShuiSave.Click
-        My.Settings.Shuiqi = Math.Abs(Val(TextShui.Text))
+        My.Settings.TaxPeriod = Math.Abs(Val(TextShui.Text))
         MsgBox("起征点数更改为：" & TextShui.Text, 64)
     End Sub
     ''' <summary>
@@ -94,16 +94,16 @@ L0:
     Private Sub ButtonCunSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCunSave.Click
         On Error GoTo L0
         If ComboCun.Text = "活期储蓄" Then
-            My.Settings.lilvh = Val(TextCunLilv.Text)
-            TextCunHL.Text = My.Settings.lilvh
+            My.Settings.InterestRateH = Val(TextCunLilv.Text)
+            TextCunHL.Text = My.Settings.InterestRateH
             MsgBox(ComboCun.Text & "利率更改为" & TextCunLilv.Text, 64)
         ElseIf ComboCun.Text = "整存整取" Or ComboCun.Text = "教育储蓄" Then
             ' A period not listed here saves no rate, but the confirmation message is still shown.
             Select Case ComboCunN.Text
                 Case "三月"
-                    My.Settings.lilvdbb = Math.Abs(Val(TextCunLilv.Text))
+                    My.Settings.DepositInterestRateB = Math.Abs(Val(TextCunLilv.Text))
                 Case "半年"
-                    My.Settings.lilvdb = Math.Abs(Val(TextCunLilv.Text))
+                    My.Settings.DepositInterestRate = Math.Abs(Val(TextCunLilv.Text))
                 Case "一年"
                     My.Settings.lilvd1 = Math.Abs(Val(TextCunLilv.Text))
                 Case "二年"
@@ -137,7 +137,7 @@ L0:
         End If
         ' The ratio in TextCunLv is saved on every path, even when the savings type matched none
         ' of the branches above.
-        My.Settings.lxs = Math.Abs(Val(TextCunLv.Text))
+        My.Settings.InterestSum = Math.Abs(Val(TextCunLv.Text))
         Exit Sub
 L0:
         MsgBox("请填入纯数字！", 48)
@@ -163,10 +163,10 @@ L0:
             End If
         Else
             If Numnian.Value <= 5 Then
-                My.Settings.dailvg5 = Math.Abs(Val(TBlilv.Text))
+                My.Settings.DailyRateG5 = Math.Abs(Val(TBlilv.Text))
                 MsgBox("公积金贷款利率（五年以下）更改为：" & TBlilv.Text, 64)
             Else
-                My.Settings.dailvg5s = Math.Abs(Val(TBlilv.Text))
+                My.Settings.DailyRateG5s = Math.Abs(Val(TBlilv.Text))
                 MsgBox("公积金贷款利率（五年以上）更改为：" & TBlilv.Text, 64)
             End If
         End If
@@ -319,7 +319,7 @@ L0:
                     ' An empty expression or "Errh" is not stored, and the saved function is left
                     ' as it was.
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.ff = "0<∞$" & Expression
+                        My.Settings.CustomFunctionF = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数ff(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     ' Both checkboxes are cleared after use, so the next click falls back to
@@ -333,7 +333,7 @@ L0:
                 If CheckCun.Checked Then
                     Expression = NormalizeExpression(Text1.Text, True) : Expression = Expression.Replace("x", "X") : Expression = Expression.Replace("ｘ", "X")
                     If Expression <> "" And Expression <> "Errh" Then
-                        My.Settings.fb = "0<∞$" & Expression
+                        My.Settings.SecantFunction = "0<∞$" & Expression
                         Text9.Text = "保存自定义函数fb(x)= " & Expression & vbCrLf & Text9.Text
                     End If
                     CheckCun.Checked = False
@@ -350,7 +350,7 @@ L0:
     End Sub
     Private Sub Com_Fb_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseMove
         FeedbackPictureBox.Image = My.Resources.kuang
-        LabelHelp.Text = " " & My.Settings.fbs & "，↑" & My.Settings.ffs
+        LabelHelp.Text = " " & My.Settings.SecantFunctionName & "，↑" & My.Settings.CustomFunctionFName
     End Sub
     Private Sub ComboCunN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboCunN.TextChanged
         CB2bian()

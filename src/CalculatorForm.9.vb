@@ -149,13 +149,13 @@ Partial Friend Class CalculatorForm
 						sm = "0"
 						i = i + 3
 					ElseIf Mid(s, i, 3) = "Ans" Or Mid(s, i, 3) = "ans" Then
-						sm = _answer.s
+						sm = _answer.RealPart
 						i = i + 2
 					Else
-						sm = _answer.s
+						sm = _answer.RealPart
 					End If
 				Case "ａ" 's的变量，此乃全角变量，以下a都是小写的
-					sm = _answer.s
+					sm = _answer.RealPart
 				Case "c" 'cos
 					If Mid(s, i, 3) = "cos" Then
 						hs(kh) = Mid(s, i, 3)
@@ -214,7 +214,7 @@ Partial Friend Class CalculatorForm
 						GoTo lbwz
 					End If
 				Case "ｍ", "M", "m" '拉氏常数 m
-					sm = MemoryValue.s
+					sm = MemoryValue.RealPart
 				Case "π", "P", "p" '有圆周率 P 啦！
 					' Constants and variables replace sm rather than multiply it, so "2p" gives pi
 					' alone.
@@ -256,11 +256,11 @@ Partial Friend Class CalculatorForm
 						GoTo lbwz
 					End If
 				Case "ｕ", "U", "u" '符号变量 U
-					sm = MemoryU.s 'MemoryU.s存储着我们需要的值。
+					sm = MemoryU.RealPart 'MemoryU.s存储着我们需要的值。
 				Case "ｖ", "V", "v" '符号变量 V
-					sm = MemoryV.s
+					sm = MemoryV.RealPart
 				Case "ｗ", "W", "w" '符号变量 W
-					sm = MemoryW.s
+					sm = MemoryW.RealPart
 				Case "ｘ", "X", "x" '无知变量 x
 					sm = sumx
 				Case "∞" '无穷大

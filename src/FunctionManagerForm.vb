@@ -16,21 +16,21 @@ Public Class FunctionManagerForm
     Private Function FG(ByVal s As String) As String
         Select Case s
             Case "fa(x)"
-                Return My.Settings.fa
+                Return My.Settings.CotangentFunction
             Case "fb(x)"
-                Return My.Settings.fb
+                Return My.Settings.SecantFunction
             Case "fc(x)"
-                Return My.Settings.fc
+                Return My.Settings.CosecantFunction
             Case "fd(x)"
-                Return My.Settings.fd
+                Return My.Settings.SignFunction
             Case "fe(x)"
-                Return My.Settings.fe
+                Return My.Settings.CustomFunctionE
             Case "ff(x)"
-                Return My.Settings.ff
+                Return My.Settings.CustomFunctionF
             Case "fg(x)"
-                Return My.Settings.fg
+                Return My.Settings.CustomFunctionG
             Case "fh(x)"
-                Return My.Settings.fh
+                Return My.Settings.CustomFunctionH
         End Select
         Return ""
     End Function
@@ -91,21 +91,21 @@ Public Class FunctionManagerForm
         Combx.Text = "1"
         Select Case CombFx.Text
             Case "fa(x)"
-                TextShuo.Text = My.Settings.fas
+                TextShuo.Text = My.Settings.CotangentFunctionName
             Case "fb(x)"
-                TextShuo.Text = My.Settings.fbs
+                TextShuo.Text = My.Settings.SecantFunctionName
             Case "fc(x)"
-                TextShuo.Text = My.Settings.fcs
+                TextShuo.Text = My.Settings.CosecantFunctionName
             Case "fd(x)"
-                TextShuo.Text = My.Settings.fds
+                TextShuo.Text = My.Settings.SignFunctionName
             Case "fe(x)"
-                TextShuo.Text = My.Settings.fes
+                TextShuo.Text = My.Settings.CustomFunctionEName
             Case "ff(x)"
-                TextShuo.Text = My.Settings.ffs
+                TextShuo.Text = My.Settings.CustomFunctionFName
             Case "fg(x)"
-                TextShuo.Text = My.Settings.fgs
+                TextShuo.Text = My.Settings.CustomFunctionGName
             Case "fh(x)"
-                TextShuo.Text = My.Settings.fhs
+                TextShuo.Text = My.Settings.CustomFunctionHName
         End Select
     End Sub '组合下拉框改变时的动作
     Private Sub Combx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combx.TextChanged
@@ -132,29 +132,29 @@ Public Class FunctionManagerForm
         Next
         Select Case CombFx.Text
             Case "fa(x)"
-                My.Settings.fa = saveBds
-                My.Settings.fas = TextShuo.Text
+                My.Settings.CotangentFunction = saveBds
+                My.Settings.CotangentFunctionName = TextShuo.Text
             Case "fb(x)"
-                My.Settings.fb = saveBds
-                My.Settings.fbs = TextShuo.Text
+                My.Settings.SecantFunction = saveBds
+                My.Settings.SecantFunctionName = TextShuo.Text
             Case "fc(x)"
-                My.Settings.fc = saveBds
-                My.Settings.fcs = TextShuo.Text
+                My.Settings.CosecantFunction = saveBds
+                My.Settings.CosecantFunctionName = TextShuo.Text
             Case "fd(x)"
-                My.Settings.fd = saveBds
-                My.Settings.fds = TextShuo.Text
+                My.Settings.SignFunction = saveBds
+                My.Settings.SignFunctionName = TextShuo.Text
             Case "fe(x)"
-                My.Settings.fe = saveBds
-                My.Settings.fes = TextShuo.Text
+                My.Settings.CustomFunctionE = saveBds
+                My.Settings.CustomFunctionEName = TextShuo.Text
             Case "ff(x)"
-                My.Settings.ff = saveBds
-                My.Settings.ffs = TextShuo.Text
+                My.Settings.CustomFunctionF = saveBds
+                My.Settings.CustomFunctionFName = TextShuo.Text
             Case "fg(x)"
-                My.Settings.fg = saveBds
-                My.Settings.fgs = TextShuo.Text
+                My.Settings.CustomFunctionG = saveBds
+                My.Settings.CustomFunctionGName = TextShuo.Text
             Case "fh(x)"
-                My.Settings.fh = saveBds
-                My.Settings.fhs = TextShuo.Text
+                My.Settings.CustomFunctionH = saveBds
+                My.Settings.CustomFunctionHName = TextShuo.Text
         End Select
     End Sub '保存运算
 
