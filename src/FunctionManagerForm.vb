@@ -38,7 +38,7 @@ Public Class FunctionManagerForm
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
-    Private Sub CombFx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CombFx.TextChanged
+    Private Sub CombFx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CombFx.TextChanged, CombFx.SelectedIndexChanged
         ' Starts at -1 so the first "<" or "=" marker fills index 0.
         n = -1
         For i = 0 To 9
@@ -108,7 +108,7 @@ Public Class FunctionManagerForm
                 TextShuo.Text = My.Settings.CustomFunctionHName
         End Select
     End Sub '组合下拉框改变时的动作
-    Private Sub Combx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combx.TextChanged
+    Private Sub Combx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combx.TextChanged, Combx.SelectedIndexChanged
         ' An empty Combx.Text gives Val 0, so l is clamped to the first interval.
         l = Val(Combx.Text) - 1
         If l < 0 Then l = 0

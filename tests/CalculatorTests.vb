@@ -11,7 +11,7 @@ Public Class CalculatorTests
                                main.Close()
                            End Sub
         t.Start()
-        App.MyProject.Application.Run(New String() {})
+        StartProgram()
         Assert.Equal(11, tabs)
     End Sub
 
@@ -39,5 +39,44 @@ Public Class CalculatorTests
         f.Text1.Text = "5"
         OnModal(Sub() Type(f, ">"), Sub(d) DirectCast(d, DialogBds).Cancel_Button.PerformClick())
         Assert.Equal("5", f.Text1.Text)
+    End Sub
+End Class
+
+Public Class NumberSymbolTests
+    <Fact>
+    Public Sub InfinityKeyAndDivisionByZero()
+        Dim f = NewForm()
+        f.Check1.Checked = True
+        Press(f.SecondaryButton)
+        Assert.Equal("∞", f.Text1.Text)
+        Press(f.Comdeng)
+        Assert.Equal("正无穷大", f.Text2.Text)
+        f.Text1.Text = "1/0"
+        Press(f.Comdeng)
+        Assert.Equal("正无穷大", f.Text2.Text)
+        f.Text1.Text = "1/∞"
+        Press(f.Comdeng)
+        Assert.Equal("0", f.Text2.Text)
+    End Sub
+End Class
+
+Public Class FunctionManagerTests
+    <Fact>
+    Public Sub BreakpointAndPieceAreSavedAndEvaluated()
+        Dim f = NewForm()
+        OnModal(Sub() Press(f.FunctionFgButton), Sub(d)
+                                                     Dim m = DirectCast(d, FunctionManagerForm)
+                                                     m.CombFx.SelectedIndex = 0
+                                                     m.BreakpointTextBox.Text = "5"
+                                                     m.ButtonJia.PerformClick()
+                                                     m.Combx.SelectedIndex = 0
+                                                     m.TextBds.Text = "x^2"
+                                                     m.ButtonSave.PerformClick()
+                                                     m.Close()
+                                                 End Sub)
+        Assert.Equal("1=5$X^2<∞$1/tanX", App.Settings.CotangentFunction)
+        f.Text1.Text = "fa(3) + fa(6)"
+        Press(f.Comdeng)
+        Assert.Equal(9 + 1 / Math.Tan(6), CDbl(f.Text2.Text), 6)
     End Sub
 End Class

@@ -5,15 +5,34 @@
 ''' own protected On... methods, so that each Handles clause runs as a user's input would run it.
 ''' </summary>
 Friend Module FormDriver
-    ''' <summary>A fresh default CalculatorForm, shown so that its Load handler has run.</summary>
+    Private started As Boolean
+
+    ''' <summary>Each run keeps its settings (user.config) in a folder of its own.</summary>
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(IO.Path.GetTempPath(), "calculator-tests-" & Guid.NewGuid().ToString("N")))
+    End Sub
+
+    ''' <summary>
+    ''' A fresh default CalculatorForm, shown so that its Load handler has run, behind My.Application's
+    ''' Startup as the program's start raises it.
+    ''' </summary>
     Function NewForm() As CalculatorForm
+        If Not started Then
+            started = True
+            Raise(App.MyProject.Application, "OnStartup", New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
+        End If
         App.MyProject.Forms.CalculatorForm = Nothing
         Dim f = App.MyProject.Forms.CalculatorForm
         f.Show()
         Return f
     End Function
 
-    Sub Raise(target As Control, method As String, e As EventArgs)
+    ''' <summary>The program's start: My.Application's Run, as the compiler's Sub Main calls it.</summary>
+    Sub StartProgram()
+        App.MyProject.Application.Run(New String() {})
+    End Sub
+
+    Sub Raise(target As Object, method As String, e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
@@ -30,9 +49,17 @@ Friend Module FormDriver
     ''' <summary>Runs open, which shows a modal window, and hands that window to inside once it is up.</summary>
     Sub OnModal(open As Action, inside As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
+        Dim failure As Exception = Nothing
         AddHandler t.Tick, Sub()
                                Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(w) w.Modal)
-                               If top IsNot Nothing Then t.Stop() : inside(top)
+                               If top Is Nothing Then Return
+                               t.Stop()
+                               Try
+                                   inside(top)
+                               Catch ex As Exception
+                                   failure = ex
+                                   top.Close()
+                               End Try
                            End Sub
         t.Start()
         Try
@@ -40,5 +67,6 @@ Friend Module FormDriver
         Finally
             t.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("in the modal window", failure)
     End Sub
 End Module
