@@ -32,8 +32,8 @@ Friend Module FormDriver
         App.MyProject.Application.Run(New String() {})
     End Sub
 
-    Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    Sub Raise(target As Object, method As String, ParamArray args As Object())
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 
     Sub Press(key As Control)
