@@ -277,7 +277,7 @@ Partial Class CalculatorForm
             Case "卡（cal）", "卡", "cal"
                 ResolveUnit.RealPart = 4.18675 : ResolveUnit.ImaginaryPart = 6
             Case "千瓦时（kW·h）", "千瓦时", "kW·h"
-                ResolveUnit.RealPart = 381.6 : ResolveUnit.ImaginaryPart = 6
+                ResolveUnit.RealPart = 3600000 : ResolveUnit.ImaginaryPart = 6
             Case "千克力米（kgf·m）", "千克力米", "kgf·m"
                 ResolveUnit.RealPart = 9.80665 : ResolveUnit.ImaginaryPart = 6
             ' Force is counted in newtons. 克力 is 1/1000 of 千克力.

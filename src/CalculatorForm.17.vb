@@ -104,20 +104,20 @@ L0:
         ' ratio, so two non-Fahrenheit units convert as value - Factor1 + Factor2.
         If tong1 = 8 And tong2 = 8 Then '温度
             ' A factor of 32 on either side sends the pair to the Fahrenheit formulas. These pick
-            ' a formula by unit name.
+            ' a formula by the factors: 32 Fahrenheit, 0 Celsius, 273.15 Kelvin.
             If Factor1 <> 32 And Factor2 <> 32 Then
                 TextZH2.Text = Val(TextZH1.Text) - Factor1 + Factor2
             Else
-                If ComboZH1.Text = "华氏度" Then
-                    Select Case ComboZH2.Text
-                        Case "摄氏度"
+                If Factor1 = 32 Then
+                    Select Case Factor2
+                        Case 0
                             TextZH2.Text = (5 / 9) * (Val(TextZH1.Text) - 32)
-                        Case "开尔文"
+                        Case 273.15
                             TextZH2.Text = (5 / 9) * (Val(TextZH1.Text) - 32) + 273.15
-                        Case "华氏度"
+                        Case 32
                             TextZH2.Text = Val(TextZH1.Text)
                     End Select
-                ElseIf ComboZH1.Text = "摄氏度" Then
+                ElseIf Factor1 = 0 Then
                     ' This branch and the next output Fahrenheit without checking ComboZH2. They
                     ' rely on the 32 factor being on the target side. For example, 100 Celsius
                     ' gives 212, and 300 Kelvin gives 80.33.
@@ -265,16 +265,16 @@ L0:
                 If Factor1 <> 32 And Factor2 <> 32 Then
                     TextZH2.Text = Val(TextZH1.Text) - Factor1 + Factor2
                 Else
-                    If ComboZH1.Text = "华氏度" Then
-                        Select Case ComboZH2.Text
-                            Case "摄氏度"
+                    If Factor1 = 32 Then
+                        Select Case Factor2
+                            Case 0
                                 TextZH2.Text = (5 / 9) * (Val(TextZH1.Text) - 32)
-                            Case "开尔文"
+                            Case 273.15
                                 TextZH2.Text = (5 / 9) * (Val(TextZH1.Text) - 32) + 273.15
-                            Case "华氏度"
+                            Case 32
                                 TextZH2.Text = Val(TextZH1.Text)
                         End Select
-                    ElseIf ComboZH1.Text = "摄氏度" Then
+                    ElseIf Factor1 = 0 Then
                         TextZH2.Text = Val(TextZH1.Text) * 9 / 5 + 32
                     Else
                         TextZH2.Text = (Val(TextZH1.Text) - 273.15) * 9 / 5 + 32
