@@ -13,8 +13,9 @@ Partial Friend Class CalculatorForm
 
 
     ''' <summary>
-    ''' Draws the axes, arrows, labels and ticks for x1..x2 and y1..y2 inside a 10..246 pixel
-    ''' square. Any error shows one generic message.
+    ''' Draws the axes, arrows, labels and ticks for x1..x2 and y1..y2. The axis lines run across
+    ''' the 10..246 pixel square and cross where MapToScreen puts the origin, or on the edge of its
+    ''' 27..227 area. Any error shows one generic message.
     ''' </summary>
     Private Sub ButtonHanZB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHanZB.Click
         On Error GoTo ErrHandling
@@ -71,26 +72,25 @@ Partial Friend Class CalculatorForm
         End If
         If x1 * x2 < 0 Then
             ' The y-axis sits at the fraction of the width where x is zero; e.g. x1=-5, x2=5 gives
-            ' 0.5*236+10 = 128.
-            ox1.X = Math.Abs(x1) / (x2 - x1) * (xx - ox) + ox
+            ' 0.5*200+27 = 127.
+            ox1.X = Math.Abs(x1) / (x2 - x1) * 200 + 27
         Else
             If x1 >= 0 Then
-                ox1.X = ox
+                ox1.X = 27
             Else
-                ox1.X = xx
+                ox1.X = 227
             End If
         End If
         If y1 * y2 < 0 Then
             ' Screen y grows downward, so the x-axis sits |y2|/(y2-y1) of the height below the
-            ' top; e.g. y1=-2, y2=6 gives 2/8*236+10 = 69.
-            oy1.Y = Math.Abs(y2) / (y2 - y1) * (oy - xy) + xy
+            ' top; e.g. y1=-2, y2=6 gives 6/8*200+27 = 177.
+            oy1.Y = Math.Abs(y2) / (y2 - y1) * 200 + 27
         Else
             If y1 >= 0 Then
-                ' With y all non-negative the x-axis goes on the bottom edge; xx and ox equal oy
-                ' and xy, so either name gives the same pixel.
-                oy1.Y = xx
+                ' With y all non-negative the x-axis goes on the bottom edge of the area.
+                oy1.Y = 227
             Else
-                oy1.Y = ox
+                oy1.Y = 27
             End If
         End If
         xa.X = xx

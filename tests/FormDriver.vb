@@ -46,6 +46,11 @@ Friend Module FormDriver
         Next
     End Sub
 
+    ''' <summary>Clicks the button of a dialog that shows this text, as a user would.</summary>
+    Sub Choose(dialog As Form, text As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
     ''' <summary>Runs open, which shows a modal window, and hands that window to inside once it is up.</summary>
     Sub OnModal(open As Action, inside As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
