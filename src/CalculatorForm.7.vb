@@ -297,16 +297,17 @@ errsqr:
                 Else
                     GoTo err
                 End If
-            ElseIf Mid(s, i, 3) = "Exp" Or Mid(s, i, 3) = "exp" Then
-                ' Exp may not follow an operand, so "2exp" is rejected. Both spellings are written
-                ' out as "Exp", which then counts as an operand.
+            ElseIf Mid(s, i, 3) = "Exp" Or Mid(s, i, 3) = "exp" Or Mid(s, i, 3) = "Eｘp" Or Mid(s, i, 3) = "eｘp" Then
+                ' Exp may not follow an operand, so "2exp" is rejected. Every spelling, the callers'
+                ' mapped "eｘp" too, is written out as the constant "ｅ", which then counts as an
+                ' operand.
                 If xk = TokenKind.Num Or xk = TokenKind.Bian Or xk = TokenKind.Other Then
                     GoTo err
                 End If
                 If xk = TokenKind.Num Then
                     NormalizeExpression = NormalizeExpression & "#"
                 End If
-                NormalizeExpression = NormalizeExpression & "Exp"
+                NormalizeExpression = NormalizeExpression & "ｅ"
                 i = i + 2
                 xk = TokenKind.Bian
             Else

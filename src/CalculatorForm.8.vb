@@ -249,6 +249,8 @@ Partial Friend Class CalculatorForm
                     Evaluate = MemoryValue
                 Case "p", "π", "P"
                     Evaluate.RealPart = System.Math.PI
+                Case "ｅ"
+                    Evaluate.RealPart = System.Math.E
                 Case "ｒ"
                     ' Randomize reseeds from the system timer before each draw. The value is
                     ' rounded to three decimals, so it lies between 0 and 1 inclusive.

@@ -5,8 +5,8 @@ Partial Friend Class CalculatorForm
 	''' <summary>
 	''' Single left-to-right pass. Each bracket level kh keeps its own pending state. Before an
 	''' operator, that state folds into sm from tightest to loosest: # multiplier, then function,
-	''' then power or root, then * / \, then + -. Any runtime error jumps to lbwz, including
-	''' brackets nested deeper than MaxBracketDepth.
+	''' then power or root, then * / \, then + -. Any runtime error jumps to lbwz. The per-level
+	''' arrays are sized by the length of s, which no bracket depth in s can exceed.
 	''' </summary>
 	Public Function Evaluate(ByVal s As String, Optional ByVal sumx As String = "0") As String
 		'　 s为表达式代码，sumx存放 x 的取值 ,Evaluate为结果。(看我是不是很客气)
@@ -15,8 +15,8 @@ Partial Friend Class CalculatorForm
 		Dim i As Integer
 		Dim c As String
 		Dim kh As Integer
-		Dim sum(MaxBracketDepth), md(MaxBracketDepth), jc(MaxBracketDepth), kd(MaxBracketDepth) As Double
-		Dim syf(MaxBracketDepth), mdf(MaxBracketDepth), jcf(MaxBracketDepth), hs(MaxBracketDepth), hsf(MaxBracketDepth) As String
+		Dim sum(Len(s)), md(Len(s)), jc(Len(s)), kd(Len(s)) As Double
+		Dim syf(Len(s)), mdf(Len(s)), jcf(Len(s)), hs(Len(s)), hsf(Len(s)) As String
 		' Starting at "0" lets a leading minus work, since "-5" becomes 0 - 5. Digits are
 		' appended, so "012" still parses as 12.
 		sm = "0"
@@ -172,9 +172,9 @@ Partial Friend Class CalculatorForm
 					Else
 						GoTo lbwz
 					End If
-				Case "E" 'E+ E- exp
-					' Only an explicit sign makes E an exponent: "1E+3" gives 1000, while a bare
-					' "E" is an error.
+				Case "E", "e" 'E+ E- exp
+					' Only an explicit sign makes E or e an exponent: "1E+3" gives 1000, while a
+					' bare "E" is an error. The constant e arrives as "ｅ".
 					If Mid(s, i + 1, 1) = "+" Or Mid(s, i + 1, 1) = "-" Then
 						sm = sm & Mid(s, i, 2)
 						i = i + 1
@@ -185,7 +185,7 @@ Partial Friend Class CalculatorForm
 					Else
 						GoTo lbwz
 					End If
-				Case "ｅ", "e" '有常数 e 啦！
+				Case "ｅ" '有常数 e 啦！
 					sm = CStr(Math.E)
 				Case "f" '函数
 					If Mid(s, i, 2) = "fa" Or Mid(s, i, 2) = "fb" Or Mid(s, i, 2) = "fc" Or Mid(s, i, 2) = "fd" Or Mid(s, i, 2) = "fe" Or Mid(s, i, 2) = "ff" Or Mid(s, i, 2) = "fg" Or Mid(s, i, 2) = "fh" Then

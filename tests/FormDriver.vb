@@ -23,6 +23,18 @@ Friend Module FormDriver
         End If
         App.MyProject.Forms.CalculatorForm = Nothing
         Dim f = App.MyProject.Forms.CalculatorForm
+        ' A message box or dialog that no test answers is closed after a few seconds, so that the
+        ' test goes on to fail instead of waiting for a user.
+        Dim seen As New Dictionary(Of Form, Date)
+        Dim watchdog As New Timer With {.Interval = 500}
+        AddHandler watchdog.Tick, Sub()
+                                      For Each w In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                          If Not seen.ContainsKey(w) Then seen(w) = Now
+                                          If Now - seen(w) > TimeSpan.FromSeconds(3) Then w.Close()
+                                      Next
+                                  End Sub
+        AddHandler f.Disposed, Sub() watchdog.Dispose()
+        watchdog.Start()
         f.Show()
         Return f
     End Function
