@@ -497,9 +497,9 @@ Errh:
         Expression = Text1.Text.Replace("X", "ｘ")
         Expression = Expression.Replace("x", "ｘ")
         ss = NormalizeExpression(Expression, False)
-        If Expression = "Errh" Then
+        If ss = "Errh" Then
             MsgBox("请检查表达式！", MsgBoxStyle.Exclamation)
-        ElseIf Expression <> "" Then
+        ElseIf ss <> "" Then
             If Optionshi.Checked = True Then
                 ' In real mode only RealPart is set; ImaginaryPart keeps whatever value it had.
                 _answer.RealPart = Evaluate(ss, "0")
