@@ -58,6 +58,16 @@ Friend Module FormDriver
         Next
     End Sub
 
+    ''' <summary>Brings the button's tab to the front, as a user must, and clicks it.</summary>
+    Sub Click(button As Button)
+        Dim page = button.Parent
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+        button.PerformClick()
+    End Sub
+
     ''' <summary>Clicks the button of a dialog that shows this text, as a user would.</summary>
     Sub Choose(dialog As Form, text As String)
         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
