@@ -10,6 +10,8 @@ Public Class LunarCalendarTests
         SetDate(f, 2024, 2, 10)
         f.ButtonTyin.PerformClick()
         Assert.Equal("甲辰（龙）年正月初一", f.TextTimeLi.Text)
+        f.ButtonWeek.PerformClick()
+        Assert.Equal("星期六", f.TextTimeLi.Text)
         SetDate(f, 2019, 2, 5)
         f.ButtonTyin.PerformClick()
         Assert.Equal("己亥（猪）年正月初一", f.TextTimeLi.Text)
