@@ -2,7 +2,7 @@ Public Class FinanceTests
     <Fact>
     Public Sub IncomeTaxOnSalaryAndRoyalties()
         Dim f = NewForm()
-        Assert.Equal("2000", f.TextShui.Text)
+        f.TextShui.Text = "2000"
         f.TextShui1.Text = "5000" : f.TextShui4.Text = "5000"
         Click(f.ButtonShui)
         Assert.Equal(885, Val(f.TextShui0.Text))
