@@ -1,10 +1,4 @@
 Public Class CalculatorJobTests
-    Private Shared Function Calc(f As CalculatorForm, expression As String) As String
-        f.Text1.Text = expression
-        Press(f.Comdeng)
-        Return f.Text2.Text
-    End Function
-
     <Fact>
     Public Sub MemoryMStoresAddsAndRecalls()
         Dim f = NewForm()

@@ -51,12 +51,8 @@ Public Class NumberSymbolTests
         Assert.Equal("∞", f.Text1.Text)
         Press(f.Comdeng)
         Assert.Equal("正无穷大", f.Text2.Text)
-        f.Text1.Text = "1/0"
-        Press(f.Comdeng)
-        Assert.Equal("正无穷大", f.Text2.Text)
-        f.Text1.Text = "1/∞"
-        Press(f.Comdeng)
-        Assert.Equal("0", f.Text2.Text)
+        Assert.Equal("正无穷大", Calc(f, "1/0"))
+        Assert.Equal("0", Calc(f, "1/∞"))
     End Sub
 End Class
 
@@ -75,8 +71,6 @@ Public Class FunctionManagerTests
                                                      m.Close()
                                                  End Sub)
         Assert.Equal("1=5$X^2<∞$1/tanX", App.Settings.CotangentFunction)
-        f.Text1.Text = "fa(3) + fa(6)"
-        Press(f.Comdeng)
-        Assert.Equal(9 + 1 / Math.Tan(6), CDbl(f.Text2.Text), 6)
+        Assert.Equal(9 + 1 / Math.Tan(6), CDbl(Calc(f, "fa(3) + fa(6)")), 6)
     End Sub
 End Class

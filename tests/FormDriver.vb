@@ -52,6 +52,13 @@ Friend Module FormDriver
         Raise(key, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>Types the expression into Text1 and presses the "=" key; returns what Text2 shows.</summary>
+    Function Calc(f As CalculatorForm, expression As String) As String
+        f.Text1.Text = expression
+        Press(f.Comdeng)
+        Return f.Text2.Text
+    End Function
+
     Sub Type(target As Control, keys As String)
         For Each c In keys
             Raise(target, "OnKeyPress", New KeyPressEventArgs(c))
