@@ -490,7 +490,7 @@ Errh:
 #Region "多线程代码"
     ''' <summary>
     ''' Runs on a worker thread. The result is left in _answer for BgWorker_RunWorkerCompleted to
-    ''' show on the UI thread.
+    ''' show on the UI thread; e.Result is True only when an expression was evaluated.
     ''' </summary>
     Private Sub BgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BgWorker.DoWork
         Dim ss As String
@@ -506,14 +506,16 @@ Errh:
             Else
                 _answer = Evaluate(ss)
             End If
+            e.Result = True
         End If
     End Sub
 
     Private Sub BgWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BgWorker.RunWorkerCompleted
-        ' e.Error holds any exception thrown in DoWork, and _answer is then not shown.
+        ' e.Error holds any exception thrown in DoWork, and _answer is then not shown; nor is it
+        ' when DoWork rejected the expression or had none.
         If Not (e.Error Is Nothing) Then
             MsgBox("错误：" + e.Error.Message)
-        Else
+        ElseIf e.Result Then
             If Optionshi.Checked Then
                 Text2.Text = _answer.RealPart
                 ' New entries go on top of the history. In real mode a "无结果" result is shown but

@@ -86,14 +86,21 @@ Public Class CalculatorJobTests
     <Fact>
     Public Sub BackgroundEvaluation()
         Dim f = NewForm()
-        f.Text1.Text = "∑1→1000[x]"
-        f.CheckDuo.Checked = True
-        Press(f.Comdeng)
-        Dim until = Now.AddSeconds(20)
-        Do Until f.CheckDuo.Enabled OrElse Now > until
-            Application.DoEvents()
-        Loop
+        Dim inBackground = Sub(expression As String)
+                               f.Text1.Text = expression
+                               f.CheckDuo.Checked = True
+                               Press(f.Comdeng)
+                               Dim until = Now.AddSeconds(20)
+                               Do Until f.CheckDuo.Enabled OrElse Now > until
+                                   Application.DoEvents()
+                               Loop
+                           End Sub
+        inBackground("∑1→1000[x]")
         Assert.Equal("500500", f.Text2.Text)
         Assert.StartsWith("∑1→1000[ｘ] = 500500", f.Text9.Text)
+        Dim history = f.Text9.Text
+        inBackground("3 + * 4")
+        Assert.Equal("500500", f.Text2.Text)
+        Assert.Equal(history, f.Text9.Text)
     End Sub
 End Class
