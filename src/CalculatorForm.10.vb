@@ -169,7 +169,7 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
     Public Function JieCeng(ByVal num As Double) As Double '求有理数的阶层
         Dim ans As Double = 1, k As Integer
         ' Only non-negative whole numbers have a factorial here. All others give NaN.
-        If (num < 0) Or (CInt(num) - num <> 0) Then Return Double.NaN
+        If (num < 0) Or (Fix(num) - num <> 0) Then Return Double.NaN
         ' 171! exceeds the largest Double, so anything above 170 is infinity.
         If num > 170 Then Return Double.PositiveInfinity
         For k = 1 To CInt(num)
@@ -234,8 +234,10 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
         Dim digits As String
         Dim mya As String = "零壹贰叁肆伍陆柒捌玖"
         Dim myb As String = "分角元拾佰仟万拾佰仟亿拾佰仟万" '只能表示万亿
-        If num > 10000000000000000 Then Return "超出范围的人民币值"
-        digits = num * 100 '分
+        ' The fifteen units reach 仟万亿, so ten 万亿 and more are out of range.
+        If num >= 10000000000000 Then Return "超出范围的人民币值"
+        ' Format writes the whole number of fen with no decimal point or exponent.
+        digits = Format(num * 100, "0") '分
         ' Each digit of the fen count takes its unit by its place from the right, so the last
         ' digit is always 分. Zero input leaves an empty string.
         ToChineseCurrency = ""
@@ -312,8 +314,7 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
         TextMaximum.Text = max
         TextMinimum.Text = min
         For i = 0 To _index
-            ' Signed differences cancel, so this sum is close to zero.
-            _deviationSum = num(i) - _average + _deviationSum '求差和
+            _deviationSum = Abs(num(i) - _average) + _deviationSum '求差和
             _divisor = (num(i) - _average) ^ 2 + _divisor '求差方和
         Next
         TextMeanDeviation.Text = _deviationSum / (_index + 1)

@@ -419,19 +419,25 @@ Partial Class CalculatorForm
             Dim cc As Double
             cc = bb - Val(Me.Text_jiao3.Text)
             ' A leftover fraction above one half rounds the seconds up and drops the decimals.
-            ' Reaching 60 seconds carries one into the minutes.
+            ' Reaching 60 seconds carries one into the minutes, and 60 minutes one degree away
+            ' from zero.
             If Math.Round(cc) = 1 Then
                 Me.Text_jiao4.Text = ""
                 bb = CDec(Me.Text_jiao3.Text) + 1
                 If bb = 60 Then
                     Me.Text_jiao3.Text = "0"
                     Me.Text_jiao2.Text = CDec(CDbl(Me.Text_jiao2.Text) + 1)
+                    If Me.Text_jiao2.Text = "60" Then
+                        Me.Text_jiao2.Text = "0"
+                        Me.Text_jiao1.Text = CDec(Me.Text_jiao1.Text) + Math.Sign(CDec(Me.Text2.Text))
+                    End If
                 Else
                     Me.Text_jiao3.Text = bb
                 End If
             Else
-                ' Takes the digits after the leading "0." of the fraction's text.
-                Me.Text_jiao4.Text = Mid(cc, 3, 4)
+                ' Takes the digits after the leading "0." of the fraction's text, written with no
+                ' exponent.
+                Me.Text_jiao4.Text = Mid(Format(cc, "0.##########"), 3, 4)
             End If
             Me.Text9.Text = Me.Text2.Text + "° = " + Me.Text_jiao1.Text + "°" + Me.Text_jiao2.Text + "′" + Me.Text_jiao3.Text + "." + Me.Text_jiao4.Text + "″" & vbCrLf & Me.Text9.Text
         End If

@@ -199,7 +199,7 @@ Partial Class CalculatorForm
                 ' The worker is started before CheckDuo is cleared. If RunWorkerAsync throws,
                 ' CheckDuo stays checked and enabled, so Enter can retry it.
                 If CheckDuo.Checked Then
-                    BgWorker.RunWorkerAsync()
+                    BgWorker.RunWorkerAsync(Text1.Text)
                     CheckDuo.Enabled = False
                     CheckDuo.Checked = False
                 Else

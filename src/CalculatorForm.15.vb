@@ -479,7 +479,7 @@ Partial Friend Class CalculatorForm
             ' RunWorkerAsync throws if the worker is still busy, so the checkbox that starts it is
             ' disabled and cleared here. A second press of = then takes the single-expression path
             ' below.
-            BgWorker.RunWorkerAsync()
+            BgWorker.RunWorkerAsync(Text1.Text)
             CheckDuo.Enabled = False
             CheckDuo.Checked = False
         Else

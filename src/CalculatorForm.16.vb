@@ -548,8 +548,10 @@ L1:     MsgBox("八进制转换错误！", 48)
             Dim jz As String = Text_jz.Text
             _baseValue = Val(_baseValueA & Text_jz.Text)
 
-            ' The value is rounded to a whole number before binary conversion.
-            Text_jz.Text = Val(DEC_to_BIN(Round(Val(_baseValue))))
+            ' The value is rounded to a whole number before binary conversion. The digits stay text,
+            ' and an empty result (zero or less) shows 0.
+            Text_jz.Text = DEC_to_BIN(Round(Val(_baseValue)))
+            If Text_jz.Text = "" Then Text_jz.Text = 0
 
             _baseValueA = "e"
             If Val(Text_jz.Text) <> 0 Then Text9.Text = jz & jinzhiming & " = " & Text_jz.Text & "(二进制)" & vbCrLf & Text9.Text
@@ -575,13 +577,18 @@ L1:     MsgBox("二进制转换错误！", 48)
             Text_jiao3.Text = Int(mf)
             Dim ms As Decimal = mf - Text_jiao3.Text
             ' Round on a Decimal rounds to even, so only a fraction above 0.5 carries a second. If
-            ' the seconds reach 60, they reset to 0 and the minutes go up by one.
+            ' the seconds reach 60, they reset to 0 and the minutes go up by one; 60 minutes carry
+            ' one degree away from zero.
             If Round(ms) = 1 Then
                 Text_jiao4.Text = ""
                 mf = Text_jiao3.Text + 1
                 If mf = 60 Then
                     Text_jiao3.Text = "0"
                     Text_jiao2.Text = Text_jiao2.Text + 1
+                    If Text_jiao2.Text = "60" Then
+                        Text_jiao2.Text = "0"
+                        Text_jiao1.Text = Text_jiao1.Text + Sign(CDec(Text_jiao0.Text))
+                    End If
                 Else : Text_jiao3.Text = mf
                 End If
 

@@ -45,12 +45,15 @@ L0:
 
     Private Sub Buttonclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonclear.Click
         ListTJ.Items.Clear()
+        tongji()
+        CopyStatisticToResult()
     End Sub
 
     Private Sub Button_TjCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_TjCopy.Click
         ' This copies the last result of whichever tool ran most recently, not only a statistic.
+        ' An empty result leaves the clipboard empty.
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(_answer.RealPart)
+        If _answer.RealPart <> "" Then My.Computer.Clipboard.SetText(_answer.RealPart)
     End Sub
 
     Private Sub TextTJ_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextTJ.KeyPress

@@ -219,7 +219,7 @@ Partial Friend Class CalculatorForm
             Loop
         End If
         ' Shows the bitmap at once; PictureHan_Paint repaints from the same bitmap later.
-        PictureHan.CreateGraphics.DrawImage(hanbmp, 0, 0)
+        Using g = PictureHan.CreateGraphics : g.DrawImage(hanbmp, 0, 0) : End Using
         ' Locking the range keeps later curves scaled by the same x1..y2 as these axes;
         ' ButtonHanC_Click unlocks it.
         ButtonHanZB.Enabled = False
@@ -239,7 +239,7 @@ ErrHandling:
     ''' </summary>
     Private Sub ButtonHanC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHanC.Click
         _graphics.Clear(Color.White)
-        PictureHan.CreateGraphics.DrawImage(hanbmp, 0, 0)
+        Using g = PictureHan.CreateGraphics : g.DrawImage(hanbmp, 0, 0) : End Using
         ButtonHanZB.Enabled = True
         TextHanX1.Enabled = True
         TextHanX2.Enabled = True
@@ -282,10 +282,10 @@ ErrHandling:
             y2 = Val(TextHanY2.Text)
         End If
         ' The range is cut into 200 steps, giving up to 201 samples; e.g. -5..5 gives a step of
-        ' 0.05.
+        ' 0.05. An empty range (x2 not above x1) draws nothing.
         k = (x2 - x1) / 200
         i = x1
-        Do While Val(i) <= x2
+        Do While k > 0 AndAlso Val(i) <= x2
             d = Evaluate(Expression, i)
             ' "无结果" stops the whole plot, not only this point.
             If d = "无结果" Then Exit Do
@@ -300,15 +300,14 @@ ErrHandling:
             End If
             i = CStr(CDbl(i) + k)
         Loop
-        PictureHan.CreateGraphics.DrawImage(hanbmp, 0, 0)
+        Using g = PictureHan.CreateGraphics : g.DrawImage(hanbmp, 0, 0) : End Using
         Exit Sub
 Errh:
         MsgBox("错误！请检查表达式！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub ButtonHanS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHanS.Click
-        SaveFile.ShowDialog()
-        If SaveFile.FileName <> "" Then
+        If SaveFile.ShowDialog() = DialogResult.OK Then
             ' FilterIndex is 1-based. Each case must match the order of the dialog's filter list,
             ' and any other index saves nothing.
             Select Case SaveFile.FilterIndex
@@ -489,14 +488,15 @@ Errh:
 #End Region
 #Region "多线程代码"
     ''' <summary>
-    ''' Runs on a worker thread. The result is left in _answer for BgWorker_RunWorkerCompleted to
-    ''' show on the UI thread; e.Result is True only when an expression was evaluated.
+    ''' Runs on a worker thread, on the text of Text1 that the UI thread hands over. The result is
+    ''' left in _answer for BgWorker_RunWorkerCompleted to show on the UI thread; e.Result holds the
+    ''' expression only when it was evaluated.
     ''' </summary>
     Private Sub BgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BgWorker.DoWork
-        Dim ss As String
-        Expression = Text1.Text.Replace("X", "ｘ")
-        Expression = Expression.Replace("x", "ｘ")
-        ss = NormalizeExpression(Expression, False)
+        Dim ss As String, bds As String
+        bds = e.Argument.Replace("X", "ｘ")
+        bds = bds.Replace("x", "ｘ")
+        ss = NormalizeExpression(bds, False)
         If ss = "Errh" Then
             MsgBox("请检查表达式！", MsgBoxStyle.Exclamation)
         ElseIf ss <> "" Then
@@ -506,7 +506,7 @@ Errh:
             Else
                 _answer = Evaluate(ss)
             End If
-            e.Result = True
+            e.Result = bds
         End If
     End Sub
 
@@ -515,15 +515,15 @@ Errh:
         ' when DoWork rejected the expression or had none.
         If Not (e.Error Is Nothing) Then
             MsgBox("错误：" + e.Error.Message)
-        ElseIf e.Result Then
+        ElseIf e.Result IsNot Nothing Then
             If Optionshi.Checked Then
                 Text2.Text = _answer.RealPart
                 ' New entries go on top of the history. In real mode a "无结果" result is shown but
                 ' not recorded.
-                If _answer.RealPart <> "无结果" Then Text9.Text = Expression & " = " & _answer.RealPart & vbCrLf & Text9.Text
+                If _answer.RealPart <> "无结果" Then Text9.Text = e.Result & " = " & _answer.RealPart & vbCrLf & Text9.Text
             Else
                 Text2.Text = _answer.ToDisplayString
-                Text9.Text = Expression & " = " & _answer.ToDisplayString & vbCrLf & Text9.Text
+                Text9.Text = e.Result & " = " & _answer.ToDisplayString & vbCrLf & Text9.Text
             End If
         End If
         ' Runs whether or not evaluation failed.
@@ -536,8 +536,9 @@ Errh:
 #End Region
     Private Sub ButtonJinC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonJinC.Click
         My.Computer.Clipboard.Clear()
-        ' Clipboard.SetText throws on an empty string, so TextJinEda must hold text.
-        My.Computer.Clipboard.SetText(TextJinEda.Text)
+        ' Clipboard.SetText throws on an empty string, so an empty TextJinEda leaves the clipboard
+        ' empty.
+        If TextJinEda.Text <> "" Then My.Computer.Clipboard.SetText(TextJinEda.Text)
     End Sub
 
 #Region "定义"
@@ -643,8 +644,8 @@ End Class
             ' Both parts are rounded to 6 decimals and stored as strings.
             RealPart = Math.Round(Modulus * Math.Cos(Argument), 6)
             ImaginaryPart = Math.Round(Modulus * Math.Sin(Argument), 6)
-            If RealPart < ImaginaryPart / 10000000000 And ImaginaryPart <> "0" Then RealPart = 0
-            If ImaginaryPart < RealPart / 10000000000 And RealPart <> "0" Then ImaginaryPart = 0
+            If Math.Abs(Val(RealPart)) < Math.Abs(Val(ImaginaryPart)) / 10000000000 And ImaginaryPart <> "0" Then RealPart = "0"
+            If Math.Abs(Val(ImaginaryPart)) < Math.Abs(Val(RealPart)) / 10000000000 And RealPart <> "0" Then ImaginaryPart = "0"
         End Sub
 
         Sub ToCartesianOverPi() '由r，h主值得到实部，虚部

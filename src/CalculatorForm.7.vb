@@ -511,6 +511,8 @@ errsqr:
                 End If
                 ' Skips the variable letter. "dx" itself adds nothing to the output.
                 i = i + 1
+            Else
+                GoTo err
             End If
             GoTo br
 空格:

@@ -103,6 +103,14 @@ Partial Friend Class CalculatorForm
                         Evaluate.RealPart = "0"
                     End If
                 Case "+", "-"
+                    ' A sign straight after *, / or ^ is the sign of the next operand, kept as a -1
+                    ' or 1 multiplier the way # keeps one: "2*-3" gives -6.
+                    If i > 1 AndAlso InStr("*/^", Mid(s, i - 1, 1)) > 0 Then
+                        f4(fu) = "#"
+                        fs4(fu).RealPart = c & "1"
+                        fs4(fu).ImaginaryPart = "0"
+                        Continue For
+                    End If
                     If f4(fu) = "#" Then
                         Evaluate = Me.fscheng(fs4(fu), Evaluate)
                     End If

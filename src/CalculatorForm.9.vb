@@ -35,6 +35,13 @@ Partial Friend Class CalculatorForm
 				Case ".", "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
 					sm = sm & c
 				Case "+", "-" '加减统一处理
+					' A sign straight after * / \ ^ or √ is the sign of the next operand, kept as a
+					' -1 or 1 multiplier the way # keeps one: "2*-3" gives -6 and "2^-1" gives 0.5.
+					If i > 1 AndAlso InStr("*/\^√", Mid(s, i - 1, 1)) > 0 Then
+						hsf(kh) = "#"
+						kd(kh) = CDbl(c & "1")
+						Continue For
+					End If
 					If hsf(kh) = "#" Then '如有加法,处理口袋里的数!
 						sm = CStr(kd(kh) * CDbl(sm))
 					End If

@@ -172,7 +172,7 @@ Public Class FunctionManagerForm
                 End If
 
                 If Val(BreakpointTextBox.Text) > Val(fdyy(i)) Then
-                    l = i - 1
+                    l = i + 1
                 End If
 
             Next

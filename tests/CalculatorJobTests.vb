@@ -86,21 +86,28 @@ Public Class CalculatorJobTests
     <Fact>
     Public Sub BackgroundEvaluation()
         Dim f = NewForm()
-        Dim inBackground = Sub(expression As String)
+        Dim inBackground = Sub(expression As String, meanwhile As Action)
                                f.Text1.Text = expression
                                f.CheckDuo.Checked = True
                                Press(f.Comdeng)
+                               meanwhile?.Invoke()
                                Dim until = Now.AddSeconds(20)
                                Do Until f.CheckDuo.Enabled OrElse Now > until
                                    Application.DoEvents()
                                Loop
                            End Sub
-        inBackground("∑1→1000[x]")
+        inBackground("∑1→1000[x]", Nothing)
         Assert.Equal("500500", f.Text2.Text)
         Assert.StartsWith("∑1→1000[ｘ] = 500500", f.Text9.Text)
         Dim history = f.Text9.Text
-        inBackground("3 + * 4")
+        inBackground("3 + * 4", Nothing)
         Assert.Equal("500500", f.Text2.Text)
         Assert.Equal(history, f.Text9.Text)
+        ' The worker keeps the expression it was started with while the graph tab plots another.
+        inBackground("∏1→5[x]", Sub()
+                                    f.TextHanX.Text = "x"
+                                    Click(f.ButtonHanTX)
+                                End Sub)
+        Assert.StartsWith("∏1→5[ｘ] = 120", f.Text9.Text)
     End Sub
 End Class

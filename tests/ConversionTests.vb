@@ -40,6 +40,11 @@ Public Class ConversionTabTests
         f.Radio_jz10.Checked = True
         Assert.Equal("255", f.Text_jz.Text)
         Assert.StartsWith("377（八进制） = 255(十进制)", f.Text9.Text)
+        f.Text_jz.Text = "40000"
+        f.Radio_jz2.Checked = True
+        Assert.Equal("1001110001000000", f.Text_jz.Text)
+        f.Radio_jz10.Checked = True
+        Assert.Equal("40000", f.Text_jz.Text)
     End Sub
 
     <Fact>
@@ -55,6 +60,10 @@ Public Class ConversionTabTests
         f.TBfur.Text = "2" : f.ComplexRealBox.Text = "0.5"
         Click(f.Button_fu2)
         Assert.Equal({"0", "2"}, {f.TBfus.Text, f.ComplexXBox.Text})
+        f.PairCheckBox.Checked = False
+        f.TBfur.Text = "1" : f.ComplexRealBox.Text = CStr(0.75 * Math.PI)
+        Click(f.Button_fu2)
+        Assert.Equal({"-0.70711", "0.70711"}, {f.TBfus.Text, f.ComplexXBox.Text})
         Click(f.Button_fu)
         Assert.Equal("", f.TBfur.Text & f.ComplexRealBox.Text & f.TBfus.Text & f.ComplexXBox.Text)
     End Sub
@@ -117,6 +126,8 @@ Public Class OtherTabTests
     <Fact>
     Public Sub ChineseMoneyAmountAndCopy()
         Dim f = NewForm()
+        Click(f.ButtonJinC)
+        Assert.Equal("", Clipboard.GetText())
         f.TextJinExiao.Text = "1005.3"
         Click(f.ButtonJinE)
         Assert.Equal("壹仟零伍元叁角", f.TextJinEda.Text)

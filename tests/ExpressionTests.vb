@@ -8,6 +8,7 @@ Public Class ExpressionTests
         Assert.Equal("1500", Calc(f, "1.5E+3"))
         Assert.Equal("0.002", Calc(f, "2e-3"))
         Assert.Equal("2", Calc(f, "ans*1000"))
+        Assert.Equal("-5.5", Calc(f, "2*-3 + 2^-1"))
         Assert.Equal(Math.E, CDbl(Calc(f, "exp")), 12)
         Assert.Equal(Math.E * 2, CDbl(Calc(f, "2ｅ")), 12)
     End Sub
@@ -17,6 +18,7 @@ Public Class ExpressionTests
         Dim f = NewForm()
         f.Optionfu.Checked = True
         Assert.Equal("-5+10i", Calc(f, "(1+2i)*(3+4i)"))
+        Assert.Equal("-6i", Calc(f, "2*-3i"))
         Assert.Equal(Math.E, CDbl(Calc(f, "ｅ")), 12)
         Assert.EndsWith("+i", Calc(f, "2ｅ + i"))
         Assert.Equal(2 * Math.E, CDbl(f.Text2.Text.Replace("+i", "")), 12)

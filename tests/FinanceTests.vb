@@ -64,9 +64,15 @@ Public Class StatisticsAndDateTests
         f.ListTJ.SelectedIndex = 8
         f.RadioTJBZC.Checked = True
         Click(f.Buttonshan)
-        Assert.Equal({"40", "5", "2", "9", "2"}, {f.TextTJZH.Text, f.TextMean.Text, f.TextStdDeviation.Text, f.TextMaximum.Text, f.TextMinimum.Text})
+        Assert.Equal({"40", "5", "1.5", "2", "9", "2"}, {f.TextTJZH.Text, f.TextMean.Text, f.TextMeanDeviation.Text, f.TextStdDeviation.Text, f.TextMaximum.Text, f.TextMinimum.Text})
         Click(f.Button_TjCopy)
         Assert.Equal("2", Clipboard.GetText())
+        ' A conversion between units of two quantities leaves an empty result to copy.
+        f.Tab_jsq.SelectedTab = f.TabPDanwei
+        f.ComboZH1.Text = "km" : f.ComboZH2.Text = "J"
+        f.Button_ZH.PerformClick()
+        Click(f.Button_TjCopy)
+        Assert.Equal("", Clipboard.GetText())
         Click(f.Buttonclear)
         Assert.Equal(0, f.ListTJ.Items.Count)
     End Sub

@@ -24,6 +24,13 @@ Public Class GraphTests
             ' (2,4) maps to (107,107), a point of the curve and of neither axis.
             Assert.True(red(107, 107))
         End Using
+        ' Cancelling the dialog the next time writes nothing, not even to the name saved before.
         IO.File.Delete(file)
+        OnModal(Sub() f.ButtonHanS.PerformClick(), Sub(d) d.Close())
+        Assert.False(IO.File.Exists(file))
+        ' A range of one x value has no step: the plot returns at once instead of looping.
+        Click(f.ButtonHanC)
+        f.TextHanX1.Text = "1" : f.TextHanX2.Text = "1"
+        f.ButtonHanTX.PerformClick()
     End Sub
 End Class
