@@ -1113,9 +1113,9 @@ Partial Class CalculatorForm
         Me.Com_abs.Location = New System.Drawing.Point(149, 143)
         Me.Com_abs.Name = "Com_abs"
         Me.Com_abs.Size = New System.Drawing.Size(41, 25)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeMathStatisticsUnitTabs()
+        InitializeDateMoneyTabs()
+        InitializeToolTabs()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Friend Class CalculatorForm
 #Region " Windows 窗体设计器生成的代码 "
 
     '该调用是 Windows 窗体设计器所必需的。
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeDateMoneyTabs()
         '
         'TextZH1
         '
