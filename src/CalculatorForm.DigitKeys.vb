@@ -1,7 +1,7 @@
 Partial Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub Com_2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit2Button.MouseDown
+    Private Sub Digit2Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit2Button.MouseDown
         Digit2Button.Image = My.Resources.kuang2
 
         ' Both boxes on loads bds2 and replaces Text1 instead of appending to it. CheckCun alone
@@ -25,7 +25,7 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit2Button.MouseLeave
+    Private Sub Digit2Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit2Button.MouseLeave
         Digit2Button.Image = My.Resources.null
     End Sub
 
@@ -33,14 +33,14 @@ Partial Class CalculatorForm
     ''' MouseMove fires again whenever the pointer moves. The pressed frame kuang2 set on MouseDown
     ''' is therefore replaced by kuang at the next move, and MouseLeave clears it to null.
     ''' </summary>
-    Private Sub Com_2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit2Button.MouseMove
+    Private Sub Digit2Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit2Button.MouseMove
         Digit2Button.Image = My.Resources.kuang
         ' The help text reads bds2 on every move, so it always shows the expression currently
         ' stored under this key.
         LabelHelp.Text = " 数字键2；↑载入表达式" & My.Settings.Formula2
     End Sub
 
-    Private Sub Com_3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseDown
+    Private Sub Digit3Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseDown
         Digit3Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -59,16 +59,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit3Button.MouseLeave
+    Private Sub Digit3Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit3Button.MouseLeave
         Digit3Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseMove
+    Private Sub Digit3Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit3Button.MouseMove
         Digit3Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键3；↑载入表达式" & My.Settings.Formula3
     End Sub
 
-    Private Sub Com_4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseDown
+    Private Sub Digit4Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseDown
         Digit4Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -87,16 +87,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit4Button.MouseLeave
+    Private Sub Digit4Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit4Button.MouseLeave
         Digit4Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseMove
+    Private Sub Digit4Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit4Button.MouseMove
         Digit4Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键4；↑载入表达式" & My.Settings.Formula4
     End Sub
 
-    Private Sub Com_5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseDown
+    Private Sub Digit5Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseDown
         Digit5Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -115,16 +115,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit5Button.MouseLeave
+    Private Sub Digit5Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit5Button.MouseLeave
         Digit5Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseMove
+    Private Sub Digit5Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit5Button.MouseMove
         Digit5Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键5；↑载入表达式" & My.Settings.Formula5
     End Sub
 
-    Private Sub Com_6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseDown
+    Private Sub Digit6Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseDown
         Digit6Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -143,16 +143,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit6Button.MouseLeave
+    Private Sub Digit6Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit6Button.MouseLeave
         Digit6Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseMove
+    Private Sub Digit6Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit6Button.MouseMove
         Digit6Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键6；↑载入表达式" & My.Settings.Formula6
     End Sub
 
-    Private Sub Com_7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseDown
+    Private Sub Digit7Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseDown
         Digit7Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -171,16 +171,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit7Button.MouseLeave
+    Private Sub Digit7Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit7Button.MouseLeave
         Digit7Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseMove
+    Private Sub Digit7Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit7Button.MouseMove
         Digit7Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键7；↑载入表达式" & My.Settings.Formula7
     End Sub
 
-    Private Sub Com_8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseDown
+    Private Sub Digit8Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseDown
         Digit8Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -199,16 +199,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit8Button.MouseLeave
+    Private Sub Digit8Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit8Button.MouseLeave
         Digit8Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseMove
+    Private Sub Digit8Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit8Button.MouseMove
         Digit8Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键8；↑载入表达式" & My.Settings.Formula8
     End Sub
 
-    Private Sub Com_9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseDown
+    Private Sub Digit9Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseDown
         Digit9Button.Image = My.Resources.kuang2
 
         If Check1.Checked = True And CheckCun.Checked = True Then
@@ -227,16 +227,16 @@ Partial Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit9Button.MouseLeave
+    Private Sub Digit9Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit9Button.MouseLeave
         Digit9Button.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseMove
+    Private Sub Digit9Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit9Button.MouseMove
         Digit9Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键9；↑载入表达式" & My.Settings.Formula9
     End Sub
 
-    Private Sub Com_a_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseDown
+    Private Sub FunctionAButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseDown
         ' Any runtime error jumps to L0 and shows a generic message. Changes made before the
         ' failing line stay in place, and Check1 keeps its state because the clearing lines are
         ' skipped.
@@ -298,11 +298,11 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub Com_a_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionAButton.MouseLeave
+    Private Sub FunctionAButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionAButton.MouseLeave
         FunctionAButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_a_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseMove
+    Private Sub FunctionAButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseMove
         FunctionAButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器U（U）；↑直接输入数值（Shift+U）；赋值（Ctrl+U）；U = " & MemoryU.ToDisplayString()
     End Sub
@@ -311,7 +311,7 @@ L0:
     ''' This handler serves memory V, with the same rules as U. It uses settings vs and vx and types
     ''' the full-width ｖ.
     ''' </summary>
-    Private Sub Com_b_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseDown
+    Private Sub BackspaceButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseDown
         On Error GoTo L0
         BackspaceButton.Image = My.Resources.kuang2
 
@@ -357,11 +357,11 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub Com_b_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackspaceButton.MouseLeave
+    Private Sub BackspaceButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackspaceButton.MouseLeave
         BackspaceButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_b_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseMove
+    Private Sub BackspaceButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseMove
         BackspaceButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器V（V）；↑直接输入数值（Shift+V）；赋值（Ctrl+V）；V = " & MemoryV.ToDisplayString()
     End Sub
@@ -370,7 +370,7 @@ L0:
     ''' This handler serves memory W, with the same rules as U. It uses settings ws and wx and types
     ''' the full-width ｗ.
     ''' </summary>
-    Private Sub Com_c_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseDown
+    Private Sub ClearButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseDown
         On Error GoTo L0
         ClearButton.Image = My.Resources.kuang2
         If Check1.Checked = True Then
@@ -413,11 +413,11 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub Com_c_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.MouseLeave
+    Private Sub ClearButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.MouseLeave
         ClearButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_c_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseMove
+    Private Sub ClearButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseMove
         ClearButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器W（W）；↑直接输入数值（Shift+W）；赋值（Ctrl+W）；W = " & MemoryW.ToDisplayString()
     End Sub
@@ -426,7 +426,7 @@ L0:
     ''' This acts only when Optionshi is checked. Otherwise nothing is inserted, and Check1 stays on
     ''' with focus unchanged.
     ''' </summary>
-    Private Sub Com_d_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseDown
+    Private Sub DeleteButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseDown
         DeleteButton.Image = My.Resources.kuang2
         If Optionshi.Checked = True Then
             ' With ↑ it types the step separator "|"; otherwise it types "→" between the lower and
@@ -445,11 +445,11 @@ L0:
         End If
     End Sub
 
-    Private Sub Com_d_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButton.MouseLeave
+    Private Sub DeleteButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButton.MouseLeave
         DeleteButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_d_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseMove
+    Private Sub DeleteButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseMove
         DeleteButton.Image = My.Resources.kuang
         LabelHelp.Text = " 连接符：下限→上限（Shift+X）；↑|步长（Shift+\）（步长值可省略）"
     End Sub
@@ -508,7 +508,7 @@ L0:
     ''' The answer key has no store path, so CheckCun is ignored. Without ↑ it types the full-width
     ''' ａ.
     ''' </summary>
-    Private Sub Com_ans_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnsButton.MouseDown
+    Private Sub AnsButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnsButton.MouseDown
         AnsButton.Image = My.Resources.kuang2
         ' The infinity markers and the Optionshi choice between the real part and ToDisplayString
         ' follow the same rules as the memory keys.
@@ -531,11 +531,11 @@ L0:
         Check1.Select()
     End Sub
 
-    Private Sub Com_ans_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AnsButton.MouseLeave
+    Private Sub AnsButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AnsButton.MouseLeave
         AnsButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_ans_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnsButton.MouseMove
+    Private Sub AnsButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnsButton.MouseMove
         AnsButton.Image = My.Resources.kuang
         LabelHelp.Text = " 结果存储器（A）；↑直接输入数值（Shift+A）；Ans = " & _answer.ToDisplayString()
     End Sub
@@ -636,7 +636,7 @@ L0:
         LabelHelp.Text = " 乘方运算（Shift+6）"
     End Sub
 
-    Private Sub Com_chu_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DivideButton.MouseDown
+    Private Sub DivideButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DivideButton.MouseDown
         DivideButton.Image = My.Resources.kuang2
         ' Like multiplication, this types three characters, so backspace needs three presses to
         ' remove it.
@@ -645,11 +645,11 @@ L0:
         Check1.Checked = False
     End Sub
 
-    Private Sub Com_chu_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DivideButton.MouseLeave
+    Private Sub DivideButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DivideButton.MouseLeave
         DivideButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_chu_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DivideButton.MouseMove
+    Private Sub DivideButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DivideButton.MouseMove
         DivideButton.Image = My.Resources.kuang
         LabelHelp.Text = " 除法运算（/）"
     End Sub

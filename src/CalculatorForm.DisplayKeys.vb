@@ -110,7 +110,7 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 信息栏"
     End Sub
 
-    Private Sub com_ej_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseDown
+    Private Sub SecondaryButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseDown
 
         SecondaryButton.Image = My.Resources.kuang2
         ' Check1 works as the Shift toggle: when checked, the ↑ function runs and the toggle is
@@ -124,18 +124,18 @@ L1:     MsgBox("错误！", 48)
         Check1.Checked = False
     End Sub
 
-    Private Sub com_ej_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.MouseLeave
+    Private Sub SecondaryButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.MouseLeave
 
         SecondaryButton.Image = My.Resources.null
     End Sub
 
-    Private Sub com_ej_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseMove
+    Private Sub SecondaryButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseMove
 
         SecondaryButton.Image = My.Resources.kuang
         LabelHelp.Text = " 采用科学计数法输入数值（；），如1.2345E+67表示1.2345*10^56；↑正无穷大（Shift+I）"
     End Sub
 
-    Private Sub Com_mo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseDown
+    Private Sub ModeButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseDown
 
         ModeButton.Image = My.Resources.kuang2
         ' Both symbols are inserted only in real mode. In complex mode the button does nothing and
@@ -150,12 +150,12 @@ L1:     MsgBox("错误！", 48)
         Check1.Select()
     End Sub
 
-    Private Sub Com_mo_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeButton.MouseLeave
+    Private Sub ModeButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeButton.MouseLeave
 
         ModeButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_mo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseMove
+    Private Sub ModeButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseMove
 
         ModeButton.Image = My.Resources.kuang
         LabelHelp.Text = " 取模运算（\），求两数相除后的余数；↑dx（Shift+3），积分：∫下限→上限[表达式]dx"
@@ -186,7 +186,7 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 实数运算，快捷键为Shift+F"
     End Sub
 
-    Private Sub Com_FG_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseDown
+    Private Sub FunctionFgButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseDown
 
         FunctionFgButton.Image = My.Resources.kuang2
         FunctionManagerForm.ShowDialog()
@@ -194,18 +194,18 @@ L1:     MsgBox("错误！", 48)
         Check1.Checked = False
     End Sub
 
-    Private Sub Com_FG_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFgButton.MouseLeave
+    Private Sub FunctionFgButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFgButton.MouseLeave
 
         FunctionFgButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_FG_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseMove
+    Private Sub FunctionFgButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseMove
 
         FunctionFgButton.Image = My.Resources.kuang
         LabelHelp.Text = " 自定义函数管理"
     End Sub
 
-    Private Sub Com_MJ_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseDown
+    Private Sub MemoryClearButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseDown
 
         On Error GoTo L1
         MemoryClearButton.Image = My.Resources.kuang2
@@ -250,19 +250,19 @@ L1:     MsgBox("错误！", 48)
 L1:     MsgBox("错误！", 48)
     End Sub
 
-    Private Sub Com_MJ_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryClearButton.MouseLeave
+    Private Sub MemoryClearButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryClearButton.MouseLeave
 
         MemoryClearButton.Image = My.Resources.null
 
     End Sub
 
-    Private Sub Com_MJ_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseMove
+    Private Sub MemoryClearButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseMove
 
         MemoryClearButton.Image = My.Resources.kuang
         LabelHelp.Text = " 与存储器M相加并输入到统计计算中（J）；↑与存储器M相乘；" & "M = " & MemoryValue.ToDisplayString
     End Sub
 
-    Private Sub Com_MR_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseDown
+    Private Sub MemoryRecallButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseDown
 
         On Error GoTo L1
         MemoryRecallButton.Image = My.Resources.kuang2
@@ -300,18 +300,18 @@ L1:     MsgBox("错误！", 48)
 L1:     MsgBox("错误！", 48)
     End Sub
 
-    Private Sub Com_MR_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryRecallButton.MouseLeave
+    Private Sub MemoryRecallButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryRecallButton.MouseLeave
 
         MemoryRecallButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_MR_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseMove
+    Private Sub MemoryRecallButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryRecallButton.MouseMove
 
         MemoryRecallButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器M（M）；↑输入数值（Shift+M）；赋值（Ctrl+S）；" & "M = " & MemoryValue.ToDisplayString
     End Sub
 
-    Private Sub Com_Fc_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseDown
+    Private Sub FunctionFcButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseDown
 
         FunctionFcButton.Image = My.Resources.kuang2
         ' Custom function storage and insertion work only in real mode.
@@ -352,12 +352,12 @@ L1:     MsgBox("错误！", 48)
         Check1.Select()
     End Sub
 
-    Private Sub Com_Fc_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFcButton.MouseLeave
+    Private Sub FunctionFcButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFcButton.MouseLeave
 
         FunctionFcButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_Fc_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseMove
+    Private Sub FunctionFcButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFcButton.MouseMove
 
         FunctionFcButton.Image = My.Resources.kuang
         LabelHelp.Text = " " & My.Settings.CosecantFunctionName & "，↑" & My.Settings.CustomFunctionGName
@@ -415,7 +415,7 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 输出剪贴板中的数值（Z）"
     End Sub
 
-    Private Sub CBPai_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PairCheckBox.CheckedChanged
+    Private Sub PairCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PairCheckBox.CheckedChanged
         If PairCheckBox.Checked Then
             LabelFs04.Text = "π+"
             LabelFs06.Text = "π)"
@@ -468,7 +468,7 @@ L1:     MsgBox("复数转换错误！", 48)
 L1:     MsgBox("复数转换错误！", 48)
     End Sub
 
-    Private Sub TBfuh_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComplexRealBox.TextChanged
+    Private Sub ComplexRealBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComplexRealBox.TextChanged
         ' The angle is mirrored into two other boxes so they always match.
         ComplexRealBox2.Text = ComplexRealBox.Text
         ComplexRealBox1.Text = ComplexRealBox.Text

@@ -1,7 +1,7 @@
 Partial Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub jsq_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub CalculatorForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Any runtime error in a key handler jumps to the generic message and ends the handler.
         ' Changes made before the failing statement stay in place.
         On Error GoTo 1
@@ -238,7 +238,7 @@ Partial Class CalculatorForm
         GoTo 2
     End Sub
 #Region "计算器加载事件"
-    Private Sub jsq_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CalculatorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' M always starts at 0, while U, V and W are restored from settings with both parts.
         MemoryValue.RealPart = "0" : MemoryValue.ImaginaryPart = "0"
         MemoryU.RealPart = My.Settings.UpperBoundS : MemoryU.ImaginaryPart = My.Settings.UpperBoundX
@@ -324,7 +324,7 @@ Partial Class CalculatorForm
     ''' expression 0. With CheckCun alone, it saves Text1 into that slot and ends store mode.
     ''' Otherwise it types the digit.
     ''' </summary>
-    Private Sub Com_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit0Button.MouseDown
+    Private Sub Digit0Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit0Button.MouseDown
         Digit0Button.Image = My.Resources.kuang2
         If Check1.Checked And CheckCun.Checked Then
             Text1.Text = My.Settings.Formula0
@@ -338,10 +338,10 @@ Partial Class CalculatorForm
         ' Check1 acts as a one-shot shift and is cleared after every press, whichever branch ran.
         Check1.Checked = 0 : Check1.Select()
     End Sub
-    Private Sub Com_0_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit0Button.MouseLeave
+    Private Sub Digit0Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit0Button.MouseLeave
         Digit0Button.Image = My.Resources.null
     End Sub
-    Private Sub Com_0_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit0Button.MouseMove
+    Private Sub Digit0Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit0Button.MouseMove
         Digit0Button.Image = My.Resources.kuang
         ' The hint shows whatever expression is currently saved in slot 0, so an empty slot shows
         ' nothing after the text.
@@ -350,7 +350,7 @@ Partial Class CalculatorForm
     ''' <summary>
     ''' Same three-way behaviour as Digit0Button, using saved expression slot 1.
     ''' </summary>
-    Private Sub Com_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseDown
+    Private Sub Digit1Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseDown
         Digit1Button.Image = My.Resources.kuang2
         If Check1.Checked And CheckCun.Checked Then
             Text1.Text = My.Settings.Formula1
@@ -363,10 +363,10 @@ Partial Class CalculatorForm
         End If
         Check1.Checked = 0 : Check1.Select()
     End Sub
-    Private Sub Com_1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit1Button.MouseLeave
+    Private Sub Digit1Button_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit1Button.MouseLeave
         Digit1Button.Image = My.Resources.null
     End Sub
-    Private Sub Com_1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseMove
+    Private Sub Digit1Button_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Digit1Button.MouseMove
         Digit1Button.Image = My.Resources.kuang
         LabelHelp.Text = " 数字键1；↑载入表达式" + My.Settings.Formula1
     End Sub

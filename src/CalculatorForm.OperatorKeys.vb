@@ -33,7 +33,7 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 小数点（.）；↑通过列表载入已存储的表达式（Shift+.）"
     End Sub
 
-    Private Sub Com_Fa_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseDown
+    Private Sub FaButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseDown
         FaButton.Image = My.Resources.kuang2
         ' Custom functions exist only in real mode. In complex mode the button does nothing but
         ' move focus back to Check1.
@@ -78,18 +78,18 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_Fa_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FaButton.MouseLeave
+    Private Sub FaButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FaButton.MouseLeave
         FaButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_Fa_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseMove
+    Private Sub FaButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseMove
         FaButton.Image = My.Resources.kuang
         ' The help text for this button is read from the fas and fes settings rather than fixed
         ' text.
         LabelHelp.Text = " " & My.Settings.CotangentFunctionName & "，↑" & My.Settings.CustomFunctionEName
     End Sub
 
-    Private Sub Com_Fd_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseDown
+    Private Sub FunctionFdButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseDown
         FunctionFdButton.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             ' Same scheme as the fa button: shifted it saves or inserts fh, unshifted fd.
@@ -124,16 +124,16 @@ Partial Friend Class CalculatorForm
         End If
         Check1.Select()
     End Sub
-    Private Sub Com_Fd_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFdButton.MouseLeave
+    Private Sub FunctionFdButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFdButton.MouseLeave
         FunctionFdButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_Fd_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseMove
+    Private Sub FunctionFdButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFdButton.MouseMove
         FunctionFdButton.Image = My.Resources.kuang
         LabelHelp.Text = " " & My.Settings.SignFunctionName & "，↑" & My.Settings.CustomFunctionHName
     End Sub
 
-    Private Sub Com_jia_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AddButton.MouseDown
+    Private Sub AddButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AddButton.MouseDown
         AddButton.Image = My.Resources.kuang2
         ' A bare sign is entered at the start or right after "(", where it can only be a sign.
         ' Elsewhere the operator is padded with spaces.
@@ -146,11 +146,11 @@ Partial Friend Class CalculatorForm
         Check1.Checked = False
     End Sub
 
-    Private Sub Com_jia_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton.MouseLeave
+    Private Sub AddButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton.MouseLeave
         AddButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_jia_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AddButton.MouseMove
+    Private Sub AddButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AddButton.MouseMove
         AddButton.Image = My.Resources.kuang
         LabelHelp.Text = " 加法运算，（+）或（=）"
     End Sub
@@ -263,7 +263,7 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 定积分计算（Shift+4）：∫下限→上限|分段数[表达式]dx"
     End Sub
 
-    Private Sub Com_ln_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NaturalLogButton.MouseDown
+    Private Sub NaturalLogButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NaturalLogButton.MouseDown
         NaturalLogButton.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             If Check1.Checked = True Then
@@ -276,16 +276,16 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_ln_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NaturalLogButton.MouseLeave
+    Private Sub NaturalLogButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NaturalLogButton.MouseLeave
         NaturalLogButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_ln_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NaturalLogButton.MouseMove
+    Private Sub NaturalLogButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NaturalLogButton.MouseMove
         NaturalLogButton.Image = My.Resources.kuang
         LabelHelp.Text = " 自然对数（L）；↑常用对数（Shift+L）"
     End Sub
 
-    Private Sub Com_pi_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PiButton.MouseDown
+    Private Sub PiButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PiButton.MouseDown
         PiButton.Image = My.Resources.kuang2
         ' π and ｅ are entered in both real and complex mode.
         If Check1.Checked = True Then
@@ -297,16 +297,16 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_pi_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PiButton.MouseLeave
+    Private Sub PiButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PiButton.MouseLeave
         PiButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_pi_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PiButton.MouseMove
+    Private Sub PiButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PiButton.MouseMove
         PiButton.Image = My.Resources.kuang
         LabelHelp.Text = " 圆周率π=3.14159265358979（P）；↑自然常数e=2.71828182845905（E）"
     End Sub
 
-    Private Sub Com_ran_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RandomButton.MouseDown
+    Private Sub RandomButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RandomButton.MouseDown
         RandomButton.Image = My.Resources.kuang2
 
         If Check1.Checked = True Then
@@ -320,11 +320,11 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_ran_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RandomButton.MouseLeave
+    Private Sub RandomButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RandomButton.MouseLeave
         RandomButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_ran_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RandomButton.MouseMove
+    Private Sub RandomButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RandomButton.MouseMove
         RandomButton.Image = My.Resources.kuang
         LabelHelp.Text = " 随机小数（N）；↑四舍五入到指定位数（Shift+N），小数位数由上边的数值框设定"
     End Sub
@@ -371,7 +371,7 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 正弦函数（S），↑双曲正弦（H）"
     End Sub
 
-    Private Sub Com_Deg_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseDown
+    Private Sub DegreeModeButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseDown
         DegreeModeButton.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             If Check1.Checked = True Then
@@ -384,11 +384,11 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_Deg_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreeModeButton.MouseLeave
+    Private Sub DegreeModeButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreeModeButton.MouseLeave
         DegreeModeButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_Deg_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseMove
+    Private Sub DegreeModeButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseMove
         DegreeModeButton.Image = My.Resources.kuang
         LabelHelp.Text = " 弧度转角度函数（D），↑角度转弧度函数（Shift+D）"
     End Sub
@@ -453,7 +453,7 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 采用科学计数法输入数值（’），如1.2345E-67表示1.2345*10^(-56)"
     End Sub
 
-    Private Sub Com_i_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImaginaryUnitButton.MouseDown
+    Private Sub ImaginaryUnitButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImaginaryUnitButton.MouseDown
         ImaginaryUnitButton.Image = My.Resources.kuang2
         ' The same button enters the variable ｘ in real mode and the imaginary unit i in complex
         ' mode.
@@ -464,11 +464,11 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub Com_i_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImaginaryUnitButton.MouseLeave
+    Private Sub ImaginaryUnitButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImaginaryUnitButton.MouseLeave
         ImaginaryUnitButton.Image = My.Resources.null
     End Sub
 
-    Private Sub Com_i_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImaginaryUnitButton.MouseMove
+    Private Sub ImaginaryUnitButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ImaginaryUnitButton.MouseMove
         ImaginaryUnitButton.Image = My.Resources.kuang
         LabelHelp.Text = " 实数运算状态时为自变量x（X）；复数运算状态时为虚数i（I）"
     End Sub

@@ -174,7 +174,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RBti_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeRadio.CheckedChanged
+    Private Sub VolumeRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeRadio.CheckedChanged
         If VolumeRadio.Checked Then
             Me.GroupZH.Text = "体积/容积"
             Me.ComboZH1.Text = "立方米"
@@ -187,7 +187,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RBzhi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MassRadio.CheckedChanged
+    Private Sub MassRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MassRadio.CheckedChanged
         If MassRadio.Checked Then
             Me.GroupZH.Text = "质量"
             Me.ComboZH1.Text = "砘"
@@ -213,7 +213,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RBya_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PressureRadio.CheckedChanged
+    Private Sub PressureRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PressureRadio.CheckedChanged
         If PressureRadio.Checked Then
             Me.GroupZH.Text = "压强"
             Me.ComboZH1.Text = "标准大气压"
@@ -226,7 +226,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RBre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeatRadio.CheckedChanged
+    Private Sub HeatRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeatRadio.CheckedChanged
         If HeatRadio.Checked Then
             Me.GroupZH.Text = "热功"
             Me.ComboZH1.Text = "卡"
@@ -239,7 +239,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RBli_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForceRadio.CheckedChanged
+    Private Sub ForceRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForceRadio.CheckedChanged
         If ForceRadio.Checked Then
             Me.GroupZH.Text = "力"
             Me.ComboZH1.Text = "千克力"
@@ -370,7 +370,7 @@ L0:
         datei = "d"
     End Sub
 
-    Private Sub RBweekday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioWeekday.CheckedChanged
+    Private Sub RadioWeekday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioWeekday.CheckedChanged
         LabelTJG.Text = "周"
         datei = "w"
     End Sub
@@ -385,7 +385,7 @@ L0:
         datei = "q"
     End Sub
 
-    Private Sub RByeah_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioYear.CheckedChanged
+    Private Sub RadioYear_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioYear.CheckedChanged
         LabelTJG.Text = "年"
         datei = "yyyy"
     End Sub

@@ -226,7 +226,7 @@ ErrorHandler:
 
 
     ''--选项菜单--
-    Private Sub NUP_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrecisionUpDown.ValueChanged
+    Private Sub PrecisionUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrecisionUpDown.ValueChanged
         ' The chosen precision is saved to the user settings whenever it changes.
         My.Settings.RoundUpDigits = Convert.ToInt32(PrecisionUpDown.Value)
     End Sub

@@ -51,7 +51,7 @@ Partial Friend Class CalculatorForm
     Private Sub RBjin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBjin.CheckedChanged
         If RBjin.Checked Then RBDaimei.Text = "当月还本付息："
     End Sub
-    Private Sub RBxi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EqualInterestRadio.CheckedChanged
+    Private Sub EqualInterestRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EqualInterestRadio.CheckedChanged
         If EqualInterestRadio.Checked Then RBDaimei.Text = "每月还本付息："
     End Sub
     Private Sub ButtonPailie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPailie.Click
@@ -308,7 +308,7 @@ L0:
     ''' Check1 picks ff instead of fb. CheckCun picks saving the current expression instead of
     ''' inserting the function name into the input.
     ''' </summary>
-    Private Sub Com_Fb_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseDown
+    Private Sub FeedbackPictureBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseDown
         FeedbackPictureBox.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             If Check1.Checked Then
@@ -345,10 +345,10 @@ L0:
         End If
         Check1.Select()
     End Sub
-    Private Sub Com_Fb_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FeedbackPictureBox.MouseLeave
+    Private Sub FeedbackPictureBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FeedbackPictureBox.MouseLeave
         FeedbackPictureBox.Image = My.Resources.null
     End Sub
-    Private Sub Com_Fb_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseMove
+    Private Sub FeedbackPictureBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseMove
         FeedbackPictureBox.Image = My.Resources.kuang
         LabelHelp.Text = " " & My.Settings.SecantFunctionName & "，↑" & My.Settings.CustomFunctionFName
     End Sub
