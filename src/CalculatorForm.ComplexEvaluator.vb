@@ -5,9 +5,9 @@ Partial Friend Class CalculatorForm
     ''' example, (1+2i)/(3+4i) gives 11/25 = 0.44 real and 2/25 = 0.08 imaginary. A zero fs2 makes
     ''' the denominator 0. Evaluate passes the pending left operand as fs1.
     ''' </summary>
-    Public Function fschu(ByVal fs1 As fushu, ByVal fs2 As fushu) As fushu
-        fschu.RealPart = (CDbl(fs1.RealPart) * CDbl(fs2.RealPart) + CDbl(fs1.ImaginaryPart) * CDbl(fs2.ImaginaryPart)) / (CDbl(fs2.RealPart) ^ 2 + CDbl(fs2.ImaginaryPart) ^ 2)
-        fschu.ImaginaryPart = (CDbl(fs1.ImaginaryPart) * CDbl(fs2.RealPart) - CDbl(fs1.RealPart) * CDbl(fs2.ImaginaryPart)) / (CDbl(fs2.RealPart) ^ 2 + CDbl(fs2.ImaginaryPart) ^ 2)
+    Public Function DivideComplex(ByVal fs1 As fushu, ByVal fs2 As fushu) As fushu
+        DivideComplex.RealPart = (CDbl(fs1.RealPart) * CDbl(fs2.RealPart) + CDbl(fs1.ImaginaryPart) * CDbl(fs2.ImaginaryPart)) / (CDbl(fs2.RealPart) ^ 2 + CDbl(fs2.ImaginaryPart) ^ 2)
+        DivideComplex.ImaginaryPart = (CDbl(fs1.ImaginaryPart) * CDbl(fs2.RealPart) - CDbl(fs1.RealPart) * CDbl(fs2.ImaginaryPart)) / (CDbl(fs2.RealPart) ^ 2 + CDbl(fs2.ImaginaryPart) ^ 2)
     End Function
     Public Function ComplexPower(ByVal fs1 As fushu, ByVal fs2 As fushu) As fushu
         ComplexPower.RealPart = "0"
@@ -112,7 +112,7 @@ Partial Friend Class CalculatorForm
                         Continue For
                     End If
                     If f4(fu) = "#" Then
-                        Evaluate = Me.fscheng(fs4(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs4(fu), Evaluate)
                     End If
                     f4(fu) = ""
                     fs4(fu).RealPart = "1"
@@ -124,9 +124,9 @@ Partial Friend Class CalculatorForm
                     fs3(fu).RealPart = "1"
                     fs3(fu).ImaginaryPart = "0"
                     If f2(fu) = "*" Then
-                        Evaluate = Me.fscheng(fs2(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs2(fu), Evaluate)
                     ElseIf f2(fu) = "/" Then
-                        Evaluate = Me.fschu(fs2(fu), Evaluate)
+                        Evaluate = Me.DivideComplex(fs2(fu), Evaluate)
                     End If
                     f2(fu) = ""
                     fs2(fu).RealPart = "1"
@@ -142,7 +142,7 @@ Partial Friend Class CalculatorForm
                     f1(fu) = c
                 Case "*", "/"
                     If f4(fu) = "#" Then
-                        Evaluate = Me.fscheng(fs4(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs4(fu), Evaluate)
                     End If
                     f4(fu) = ""
                     fs4(fu).RealPart = "1"
@@ -154,9 +154,9 @@ Partial Friend Class CalculatorForm
                     fs3(fu).RealPart = "1"
                     fs3(fu).ImaginaryPart = "0"
                     If f2(fu) = "*" Then
-                        Evaluate = Me.fscheng(fs2(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs2(fu), Evaluate)
                     ElseIf f2(fu) = "/" Then
-                        Evaluate = Me.fschu(fs2(fu), Evaluate)
+                        Evaluate = Me.DivideComplex(fs2(fu), Evaluate)
                     End If
                     fs2(fu) = Evaluate
                     Evaluate.RealPart = "0"
@@ -164,7 +164,7 @@ Partial Friend Class CalculatorForm
                     f2(fu) = c
                 Case "^"
                     If f4(fu) = "#" Then
-                        Evaluate = Me.fscheng(fs4(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs4(fu), Evaluate)
                     End If
                     f4(fu) = ""
                     fs4(fu).RealPart = "1"
@@ -178,7 +178,7 @@ Partial Friend Class CalculatorForm
                     f3(fu) = c
                 Case "#"
                     If f4(fu) = "#" Then
-                        Evaluate = Me.fscheng(fs4(fu), Evaluate)
+                        Evaluate = Me.MultiplyComplex(fs4(fu), Evaluate)
                     End If
                     fs4(fu) = Evaluate
                     Evaluate.RealPart = "0"
@@ -209,15 +209,15 @@ Partial Friend Class CalculatorForm
                     ' marker.
                     If fu > 0 Then
                         If f4(fu) = "#" Then
-                            Evaluate = Me.fscheng(fs4(fu), Evaluate)
+                            Evaluate = Me.MultiplyComplex(fs4(fu), Evaluate)
                         End If
                         If f3(fu) = "^" Then
                             Evaluate = Me.ComplexPower(fs3(fu), Evaluate)
                         End If
                         If f2(fu) = "*" Then
-                            Evaluate = Me.fscheng(fs2(fu), Evaluate)
+                            Evaluate = Me.MultiplyComplex(fs2(fu), Evaluate)
                         ElseIf f2(fu) = "/" Then
-                            Evaluate = Me.fschu(fs2(fu), Evaluate)
+                            Evaluate = Me.DivideComplex(fs2(fu), Evaluate)
                         End If
                         If f1(fu) = "+" Then
                             Evaluate = Me.AddComplex(fs1(fu), Evaluate)
@@ -306,15 +306,15 @@ Partial Friend Class CalculatorForm
         ' appended to s, which is ByRef. So "2*(3+4" returns 14 and leaves s as "2*(3+4)".
         For j = fu To 0 Step -1
             If f4(j) = "#" Then
-                Evaluate = Me.fscheng(fs4(j), Evaluate)
+                Evaluate = Me.MultiplyComplex(fs4(j), Evaluate)
             End If
             If f3(j) = "^" Then
                 Evaluate = Me.ComplexPower(fs3(j), Evaluate)
             End If
             If f2(j) = "*" Then
-                Evaluate = Me.fscheng(fs2(j), Evaluate)
+                Evaluate = Me.MultiplyComplex(fs2(j), Evaluate)
             ElseIf f2(j) = "/" Then
-                Evaluate = Me.fschu(fs2(j), Evaluate)
+                Evaluate = Me.DivideComplex(fs2(j), Evaluate)
             End If
             If f1(j) = "+" Then
                 Evaluate = Me.AddComplex(fs1(j), Evaluate)

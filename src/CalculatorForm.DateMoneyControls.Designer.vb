@@ -25,7 +25,7 @@ Partial Class CalculatorForm
     Friend WithEvents RBday As System.Windows.Forms.RadioButton
     Friend WithEvents TextTJG As System.Windows.Forms.TextBox
     Friend WithEvents ButtonTS As System.Windows.Forms.Button
-    Friend WithEvents DatePickerTwo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents EndDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents StartDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents CheckTmo As System.Windows.Forms.CheckBox
     Friend WithEvents CheckTShou As System.Windows.Forms.CheckBox
@@ -72,7 +72,7 @@ Partial Class CalculatorForm
     Friend WithEvents TextCunLilv As System.Windows.Forms.TextBox
     Friend WithEvents LabelCunZl As System.Windows.Forms.Label
     Friend WithEvents LabelCunLilv As System.Windows.Forms.Label
-    Friend WithEvents DepositPickerSecond As System.Windows.Forms.DateTimePicker
+    Friend WithEvents WithdrawalDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents LabelCunzi As System.Windows.Forms.Label
     Friend WithEvents DepositDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents LabelCun As System.Windows.Forms.Label

@@ -42,7 +42,7 @@ Partial Friend Class CalculatorForm
         Me.GroupTime2.Controls.Add(Me.RBday)
         Me.GroupTime2.Controls.Add(Me.TextTJG)
         Me.GroupTime2.Controls.Add(Me.ButtonTS)
-        Me.GroupTime2.Controls.Add(Me.DatePickerTwo)
+        Me.GroupTime2.Controls.Add(Me.EndDatePicker)
         Me.GroupTime2.Controls.Add(Me.StartDatePicker)
         Me.GroupTime2.Location = New System.Drawing.Point(270, 6)
         Me.GroupTime2.Name = "GroupTime2"
@@ -170,12 +170,12 @@ Partial Friend Class CalculatorForm
         Me.ButtonTS.Text = "总共"
         Me.ButtonTS.UseVisualStyleBackColor = True
         '
-        'DatePickerTwo
+        'EndDatePicker
         '
-        Me.DatePickerTwo.Location = New System.Drawing.Point(110, 69)
-        Me.DatePickerTwo.Name = "DatePickerTwo"
-        Me.DatePickerTwo.Size = New System.Drawing.Size(109, 21)
-        Me.DatePickerTwo.TabIndex = 15
+        Me.EndDatePicker.Location = New System.Drawing.Point(110, 69)
+        Me.EndDatePicker.Name = "EndDatePicker"
+        Me.EndDatePicker.Size = New System.Drawing.Size(109, 21)
+        Me.EndDatePicker.TabIndex = 15
         '
         'StartDatePicker
         '
@@ -734,7 +734,7 @@ Partial Friend Class CalculatorForm
         Me.TabPCunkuan.Controls.Add(Me.LabelCunZl)
         Me.TabPCunkuan.Controls.Add(Me.LabelCunLv)
         Me.TabPCunkuan.Controls.Add(Me.LabelCunLilv)
-        Me.TabPCunkuan.Controls.Add(Me.DepositPickerSecond)
+        Me.TabPCunkuan.Controls.Add(Me.WithdrawalDatePicker)
         Me.TabPCunkuan.Controls.Add(Me.LabelCunzi)
         Me.TabPCunkuan.Controls.Add(Me.DepositDatePicker)
         Me.TabPCunkuan.Controls.Add(Me.LabelCun)
@@ -967,12 +967,12 @@ Partial Friend Class CalculatorForm
         Me.LabelCunLilv.TabIndex = 30
         Me.LabelCunLilv.Text = "年利率 %："
         '
-        'DepositPickerSecond
+        'WithdrawalDatePicker
         '
-        Me.DepositPickerSecond.Location = New System.Drawing.Point(331, 17)
-        Me.DepositPickerSecond.Name = "DepositPickerSecond"
-        Me.DepositPickerSecond.Size = New System.Drawing.Size(112, 21)
-        Me.DepositPickerSecond.TabIndex = 29
+        Me.WithdrawalDatePicker.Location = New System.Drawing.Point(331, 17)
+        Me.WithdrawalDatePicker.Name = "WithdrawalDatePicker"
+        Me.WithdrawalDatePicker.Size = New System.Drawing.Size(112, 21)
+        Me.WithdrawalDatePicker.TabIndex = 29
         '
         'LabelCunzi
         '
@@ -1019,12 +1019,12 @@ Partial Friend Class CalculatorForm
         Me.TabPDaikuan.Controls.Add(Me.Panel2)
         Me.TabPDaikuan.Controls.Add(Me.Bqingchudai)
         Me.TabPDaikuan.Controls.Add(Me.Bjishuandai)
-        Me.TabPDaikuan.Controls.Add(Me.RateInputTextBox)
-        Me.TabPDaikuan.Controls.Add(Me.PaymentTextBox)
-        Me.TabPDaikuan.Controls.Add(Me.TermInputTextBox)
-        Me.TabPDaikuan.Controls.Add(Me.ResultTextBox)
-        Me.TabPDaikuan.Controls.Add(Me.PrincipalInputTextBox)
-        Me.TabPDaikuan.Controls.Add(Me.InterestOnlyRadio)
+        Me.TabPDaikuan.Controls.Add(Me.MonthlyInterestTextBox)
+        Me.TabPDaikuan.Controls.Add(Me.TotalRepaymentTextBox)
+        Me.TabPDaikuan.Controls.Add(Me.MonthlyPrincipalTextBox)
+        Me.TabPDaikuan.Controls.Add(Me.TotalInterestTextBox)
+        Me.TabPDaikuan.Controls.Add(Me.MonthlyPaymentTextBox)
+        Me.TabPDaikuan.Controls.Add(Me.MonthlyInterestRadio)
         Me.TabPDaikuan.Controls.Add(Me.RBDaize)
         Me.TabPDaikuan.Controls.Add(Me.RBDaiben)
         Me.TabPDaikuan.Controls.Add(Me.RBDaixiz)

@@ -21,9 +21,9 @@ Partial Friend Class CalculatorForm
         shuilv = Val(TextCunLv.Text) / 100  '换算为税率
         ' A zero or non-numeric amount exits without touching any output box.
         If base = 0 Then Exit Sub
-        S_year = DatePart(DateInterval.Year, DepositPickerSecond.Value)   '记录取款时间
+        S_year = DatePart(DateInterval.Year, WithdrawalDatePicker.Value)   '记录取款时间
         year2 = DatePart(DateInterval.Year, DepositDatePicker.Value)      '记录存入时间
-        S_month = DatePart(DateInterval.Month, DepositPickerSecond.Value)
+        S_month = DatePart(DateInterval.Month, WithdrawalDatePicker.Value)
         month = DatePart(DateInterval.Month, DepositDatePicker.Value)
         ' Day 31 counts as day 30, so 31 Jan to 15 Mar gives 0*360 + 2*30 + (15 - 30) = 45 days.
         If DatePart(DateInterval.Day, DepositDatePicker.Value) > 30 Then
@@ -32,10 +32,10 @@ Partial Friend Class CalculatorForm
             S_day = DatePart(DateInterval.Day, DepositDatePicker.Value)
         End If
 
-        If DatePart(DateInterval.Day, DepositPickerSecond.Value) > 30 Then
+        If DatePart(DateInterval.Day, WithdrawalDatePicker.Value) > 30 Then
             scale = 30
         Else
-            scale = DatePart(DateInterval.Day, DepositPickerSecond.Value)
+            scale = DatePart(DateInterval.Day, WithdrawalDatePicker.Value)
         End If
         ' This is Short arithmetic, so spans beyond about 91 years overflow and reach L0.
         shijian = (S_year - year2) * 360 + (S_month - month) * 30 + (scale - S_day)
@@ -191,40 +191,40 @@ L0:
             If EqualInterestRadio.Checked = True Then
                 ' Annuity payment P*r*(1+r)^n / ((1+r)^n - 1): 120000 at 6% over 12 months gives r
                 ' = 0.005 and about 10327.97 a month.
-                PrincipalInputTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) * shfu * (1 + shfu) ^ (Numnian.Value * 12) / ((1 + shfu) ^ (Numnian.Value * 12) - 1), 4))
-                PaymentTextBox.Text = CStr(Math.Round(Val(PrincipalInputTextBox.Text) * CDbl(Numnian.Value) * 12, 2))
-                ResultTextBox.Text = CStr(Val(PaymentTextBox.Text) - Val(TBdaikuan.Text))
+                MonthlyPaymentTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) * shfu * (1 + shfu) ^ (Numnian.Value * 12) / ((1 + shfu) ^ (Numnian.Value * 12) - 1), 4))
+                TotalRepaymentTextBox.Text = CStr(Math.Round(Val(MonthlyPaymentTextBox.Text) * CDbl(Numnian.Value) * 12, 2))
+                TotalInterestTextBox.Text = CStr(Val(TotalRepaymentTextBox.Text) - Val(TBdaikuan.Text))
                 ' The principal is split evenly over the months, and the next line reports the
                 ' monthly payment minus that share.
-                TermInputTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) / (Numnian.Value * 12), 4))
-                RateInputTextBox.Text = CStr(Val(PrincipalInputTextBox.Text) - Val(TermInputTextBox.Text))
+                MonthlyPrincipalTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) / (Numnian.Value * 12), 4))
+                MonthlyInterestTextBox.Text = CStr(Val(MonthlyPaymentTextBox.Text) - Val(MonthlyPrincipalTextBox.Text))
             Else
                 ' Payment for month NumYue is one principal share plus interest on the n - k + 1
                 ' shares still owed. For month 1 of 120000 over 12 months at 0.005, that is 10000
                 ' * (1 + 12 * 0.005) = 10600.
-                PrincipalInputTextBox.Text = CStr(Math.Round((Val(TBdaikuan.Text) / (Numnian.Value * 12)) * (1 + ((Numnian.Value * 12) - (NumYue.Value) + 1) * shfu), 4))
-                TermInputTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) / (Numnian.Value * 12), 4))
-                RateInputTextBox.Text = CStr(Val(PrincipalInputTextBox.Text) - Val(TermInputTextBox.Text))
+                MonthlyPaymentTextBox.Text = CStr(Math.Round((Val(TBdaikuan.Text) / (Numnian.Value * 12)) * (1 + ((Numnian.Value * 12) - (NumYue.Value) + 1) * shfu), 4))
+                MonthlyPrincipalTextBox.Text = CStr(Math.Round(Val(TBdaikuan.Text) / (Numnian.Value * 12), 4))
+                MonthlyInterestTextBox.Text = CStr(Val(MonthlyPaymentTextBox.Text) - Val(MonthlyPrincipalTextBox.Text))
                 ' Each month is rounded to 4 places before summing, then the total is rounded to
                 ' 2.
                 For x As Integer = 1 To CInt(Numnian.Value * 12)
                     tb0 = tb0 + Math.Round(Val(TBdaikuan.Text) / (Numnian.Value * 12) * (1 + ((Numnian.Value * 12 - x + 1)) * shfu), 4)
                 Next
-                PaymentTextBox.Text = CStr(Math.Round(tb0, 2))
-                ResultTextBox.Text = CStr(Val(PaymentTextBox.Text) - Val(TBdaikuan.Text))
+                TotalRepaymentTextBox.Text = CStr(Math.Round(tb0, 2))
+                TotalInterestTextBox.Text = CStr(Val(TotalRepaymentTextBox.Text) - Val(TBdaikuan.Text))
             End If
         End If
         If RBDaimei.Checked = True Then
-            _answer.RealPart = PrincipalInputTextBox.Text
+            _answer.RealPart = MonthlyPaymentTextBox.Text
         ElseIf RBDaiben.Checked = True Then
-            _answer.RealPart = TermInputTextBox.Text
-        ElseIf (InterestOnlyRadio.Checked = True) Then
-            _answer.RealPart = RateInputTextBox.Text
+            _answer.RealPart = MonthlyPrincipalTextBox.Text
+        ElseIf (MonthlyInterestRadio.Checked = True) Then
+            _answer.RealPart = MonthlyInterestTextBox.Text
         ElseIf RBDaixiz.Checked = True Then
-            _answer.RealPart = ResultTextBox.Text
+            _answer.RealPart = TotalInterestTextBox.Text
         Else
             ' This is the fallback when no other option is checked.
-            _answer.RealPart = PaymentTextBox.Text
+            _answer.RealPart = TotalRepaymentTextBox.Text
         End If
 
         Exit Sub
@@ -233,11 +233,11 @@ L0:
     End Sub
     Private Sub Bqingchudai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bqingchudai.Click
         TBdaikuan.Text = ""
-        PrincipalInputTextBox.Text = ""
-        TermInputTextBox.Text = ""
-        RateInputTextBox.Text = ""
-        ResultTextBox.Text = ""
-        PaymentTextBox.Text = ""
+        MonthlyPaymentTextBox.Text = ""
+        MonthlyPrincipalTextBox.Text = ""
+        MonthlyInterestTextBox.Text = ""
+        TotalInterestTextBox.Text = ""
+        TotalRepaymentTextBox.Text = ""
     End Sub
 
 End Class

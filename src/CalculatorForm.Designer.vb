@@ -17,7 +17,7 @@ Partial Class CalculatorForm
         Me.LabelJD03 = New System.Windows.Forms.Label
         Me.LabelHelp = New System.Windows.Forms.Label
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
-        Me.PairCheckBox = New System.Windows.Forms.CheckBox
+        Me.PiCheckBox = New System.Windows.Forms.CheckBox
         Me.LabelFs09 = New System.Windows.Forms.Label
         Me.LabelFs06 = New System.Windows.Forms.Label
         Me.LabelFs05 = New System.Windows.Forms.Label
@@ -26,13 +26,13 @@ Partial Class CalculatorForm
         Me.LabelFs08 = New System.Windows.Forms.Label
         Me.LabelFs13 = New System.Windows.Forms.Label
         Me.LabelFs02 = New System.Windows.Forms.Label
-        Me.ComplexRealBox2 = New System.Windows.Forms.TextBox
-        Me.ComplexRealBox = New System.Windows.Forms.TextBox
-        Me.ComplexXBox = New System.Windows.Forms.TextBox
+        Me.ComplexArgumentBox2 = New System.Windows.Forms.TextBox
+        Me.ComplexArgumentBox = New System.Windows.Forms.TextBox
+        Me.ComplexImaginaryBox = New System.Windows.Forms.TextBox
         Me.LabelFs03 = New System.Windows.Forms.Label
         Me.LabelFs01 = New System.Windows.Forms.Label
         Me.TBfur = New System.Windows.Forms.TextBox
-        Me.ComplexRealBox1 = New System.Windows.Forms.TextBox
+        Me.ComplexArgumentBox1 = New System.Windows.Forms.TextBox
         Me.TBfur1 = New System.Windows.Forms.TextBox
         Me.TBfus = New System.Windows.Forms.TextBox
         Me.LabelFs11 = New System.Windows.Forms.Label
@@ -41,11 +41,11 @@ Partial Class CalculatorForm
         Me.Tab_jsq = New System.Windows.Forms.TabControl
         Me.TabPMain = New System.Windows.Forms.TabPage
         Me.CheckCun = New System.Windows.Forms.CheckBox
-        Me.FeedbackPictureBox = New System.Windows.Forms.PictureBox
+        Me.FunctionFbButton = New System.Windows.Forms.PictureBox
         Me.PrecisionUpDown = New System.Windows.Forms.NumericUpDown
         Me.PiButton = New System.Windows.Forms.PictureBox
-        Me.ModeButton = New System.Windows.Forms.PictureBox
-        Me.SecondaryButton = New System.Windows.Forms.PictureBox
+        Me.ModuloButton = New System.Windows.Forms.PictureBox
+        Me.ExponentButton = New System.Windows.Forms.PictureBox
         Me.Check1 = New System.Windows.Forms.CheckBox
         Me.Frame2 = New System.Windows.Forms.GroupBox
         Me.Optionfu = New System.Windows.Forms.RadioButton
@@ -56,7 +56,7 @@ Partial Class CalculatorForm
         Me.Text2 = New System.Windows.Forms.TextBox
         Me.Com_sum = New System.Windows.Forms.PictureBox
         Me.Comdeng = New System.Windows.Forms.PictureBox
-        Me.FaButton = New System.Windows.Forms.PictureBox
+        Me.FunctionFaButton = New System.Windows.Forms.PictureBox
         Me.Com_atan = New System.Windows.Forms.PictureBox
         Me.Com_acos = New System.Windows.Forms.PictureBox
         Me.Com_asin = New System.Windows.Forms.PictureBox
@@ -69,18 +69,18 @@ Partial Class CalculatorForm
         Me.Com_Sums = New System.Windows.Forms.PictureBox
         Me.NaturalLogButton = New System.Windows.Forms.PictureBox
         Me.FunctionFdButton = New System.Windows.Forms.PictureBox
-        Me.MemoryClearButton = New System.Windows.Forms.PictureBox
-        Me.DegreeModeButton = New System.Windows.Forms.PictureBox
+        Me.MemoryAddButton = New System.Windows.Forms.PictureBox
+        Me.DegreesButton = New System.Windows.Forms.PictureBox
         Me.MemoryRecallButton = New System.Windows.Forms.PictureBox
         Me.FunctionFcButton = New System.Windows.Forms.PictureBox
         Me.Com_kailifang = New System.Windows.Forms.PictureBox
-        Me.FunctionFgButton = New System.Windows.Forms.PictureBox
+        Me.FunctionManagerButton = New System.Windows.Forms.PictureBox
         Me.Com_Copy = New System.Windows.Forms.PictureBox
         Me.Com_paste = New System.Windows.Forms.PictureBox
-        Me.DeleteButton = New System.Windows.Forms.PictureBox
-        Me.ClearButton = New System.Windows.Forms.PictureBox
-        Me.BackspaceButton = New System.Windows.Forms.PictureBox
-        Me.FunctionAButton = New System.Windows.Forms.PictureBox
+        Me.RangeArrowButton = New System.Windows.Forms.PictureBox
+        Me.MemoryWButton = New System.Windows.Forms.PictureBox
+        Me.MemoryVButton = New System.Windows.Forms.PictureBox
+        Me.MemoryUButton = New System.Windows.Forms.PictureBox
         Me.AnsButton = New System.Windows.Forms.PictureBox
         Me.ImaginaryUnitButton = New System.Windows.Forms.PictureBox
         Me.Com_dian = New System.Windows.Forms.PictureBox
@@ -192,7 +192,7 @@ Partial Class CalculatorForm
         Me.RBday = New System.Windows.Forms.RadioButton
         Me.TextTJG = New System.Windows.Forms.TextBox
         Me.ButtonTS = New System.Windows.Forms.Button
-        Me.DatePickerTwo = New System.Windows.Forms.DateTimePicker
+        Me.EndDatePicker = New System.Windows.Forms.DateTimePicker
         Me.StartDatePicker = New System.Windows.Forms.DateTimePicker
         Me.GroupTime1 = New System.Windows.Forms.GroupBox
         Me.ButtonWeek = New System.Windows.Forms.Button
@@ -272,7 +272,7 @@ Partial Class CalculatorForm
         Me.LabelCunZl = New System.Windows.Forms.Label
         Me.LabelCunLv = New System.Windows.Forms.Label
         Me.LabelCunLilv = New System.Windows.Forms.Label
-        Me.DepositPickerSecond = New System.Windows.Forms.DateTimePicker
+        Me.WithdrawalDatePicker = New System.Windows.Forms.DateTimePicker
         Me.LabelCunzi = New System.Windows.Forms.Label
         Me.DepositDatePicker = New System.Windows.Forms.DateTimePicker
         Me.LabelCun = New System.Windows.Forms.Label
@@ -300,12 +300,12 @@ Partial Class CalculatorForm
         Me.EqualInterestRadio = New System.Windows.Forms.RadioButton
         Me.Bqingchudai = New System.Windows.Forms.Button
         Me.Bjishuandai = New System.Windows.Forms.Button
-        Me.RateInputTextBox = New System.Windows.Forms.TextBox
-        Me.PaymentTextBox = New System.Windows.Forms.TextBox
-        Me.TermInputTextBox = New System.Windows.Forms.TextBox
-        Me.ResultTextBox = New System.Windows.Forms.TextBox
-        Me.PrincipalInputTextBox = New System.Windows.Forms.TextBox
-        Me.InterestOnlyRadio = New System.Windows.Forms.RadioButton
+        Me.MonthlyInterestTextBox = New System.Windows.Forms.TextBox
+        Me.TotalRepaymentTextBox = New System.Windows.Forms.TextBox
+        Me.MonthlyPrincipalTextBox = New System.Windows.Forms.TextBox
+        Me.TotalInterestTextBox = New System.Windows.Forms.TextBox
+        Me.MonthlyPaymentTextBox = New System.Windows.Forms.TextBox
+        Me.MonthlyInterestRadio = New System.Windows.Forms.RadioButton
         Me.RBDaize = New System.Windows.Forms.RadioButton
         Me.RBDaiben = New System.Windows.Forms.RadioButton
         Me.RBDaixiz = New System.Windows.Forms.RadioButton
@@ -335,7 +335,7 @@ Partial Class CalculatorForm
         Me.Option3 = New System.Windows.Forms.RadioButton
         Me.Option8 = New System.Windows.Forms.RadioButton
         Me.Textn = New System.Windows.Forms.TextBox
-        Me.PercentLabel = New System.Windows.Forms.Label
+        Me.PermutationLabel = New System.Windows.Forms.Label
         Me.Textr = New System.Windows.Forms.TextBox
         Me.TabPImage = New System.Windows.Forms.TabPage
         Me.ButtonClearBds = New System.Windows.Forms.Button
@@ -370,16 +370,16 @@ Partial Class CalculatorForm
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Tab_jsq.SuspendLayout()
         Me.TabPMain.SuspendLayout()
-        CType(Me.FeedbackPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FunctionFbButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PrecisionUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PiButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ModeButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondaryButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ModuloButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ExponentButton, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Frame2.SuspendLayout()
         Me.Frame1.SuspendLayout()
         CType(Me.Com_sum, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Comdeng, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FaButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FunctionFaButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_atan, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_acos, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_asin, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -392,18 +392,18 @@ Partial Class CalculatorForm
         CType(Me.Com_Sums, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NaturalLogButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FunctionFdButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MemoryClearButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DegreeModeButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MemoryAddButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DegreesButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MemoryRecallButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FunctionFcButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_kailifang, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FunctionFgButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FunctionManagerButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_Copy, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_paste, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DeleteButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ClearButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BackspaceButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FunctionAButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RangeArrowButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MemoryWButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MemoryVButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MemoryUButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AnsButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ImaginaryUnitButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Com_dian, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -590,17 +590,17 @@ Partial Class CalculatorForm
         Me.NumericUpDown1.TabIndex = 95
         Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'PairCheckBox
+        'PiCheckBox
         '
-        Me.PairCheckBox.AutoSize = True
-        Me.PairCheckBox.Checked = True
-        Me.PairCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.PairCheckBox.Location = New System.Drawing.Point(302, 22)
-        Me.PairCheckBox.Name = "PairCheckBox"
-        Me.PairCheckBox.Size = New System.Drawing.Size(48, 16)
-        Me.PairCheckBox.TabIndex = 7
-        Me.PairCheckBox.Text = "有π"
-        Me.PairCheckBox.UseVisualStyleBackColor = True
+        Me.PiCheckBox.AutoSize = True
+        Me.PiCheckBox.Checked = True
+        Me.PiCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.PiCheckBox.Location = New System.Drawing.Point(302, 22)
+        Me.PiCheckBox.Name = "PiCheckBox"
+        Me.PiCheckBox.Size = New System.Drawing.Size(48, 16)
+        Me.PiCheckBox.TabIndex = 7
+        Me.PiCheckBox.Text = "有π"
+        Me.PiCheckBox.UseVisualStyleBackColor = True
         '
         'LabelFs09
         '
@@ -679,31 +679,31 @@ Partial Class CalculatorForm
         Me.LabelFs02.TabIndex = 4
         Me.LabelFs02.Text = "i"
         '
-        'ComplexRealBox2
+        'ComplexArgumentBox2
         '
-        Me.ComplexRealBox2.BackColor = System.Drawing.SystemColors.Window
-        Me.ComplexRealBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ComplexRealBox2.Location = New System.Drawing.Point(256, 61)
-        Me.ComplexRealBox2.Name = "ComplexRealBox2"
-        Me.ComplexRealBox2.ReadOnly = True
-        Me.ComplexRealBox2.Size = New System.Drawing.Size(47, 14)
-        Me.ComplexRealBox2.TabIndex = 3
+        Me.ComplexArgumentBox2.BackColor = System.Drawing.SystemColors.Window
+        Me.ComplexArgumentBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ComplexArgumentBox2.Location = New System.Drawing.Point(256, 61)
+        Me.ComplexArgumentBox2.Name = "ComplexArgumentBox2"
+        Me.ComplexArgumentBox2.ReadOnly = True
+        Me.ComplexArgumentBox2.Size = New System.Drawing.Size(47, 14)
+        Me.ComplexArgumentBox2.TabIndex = 3
         '
-        'ComplexRealBox
+        'ComplexArgumentBox
         '
-        Me.ComplexRealBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ComplexRealBox.Location = New System.Drawing.Point(146, 61)
-        Me.ComplexRealBox.Name = "ComplexRealBox"
-        Me.ComplexRealBox.Size = New System.Drawing.Size(47, 14)
-        Me.ComplexRealBox.TabIndex = 3
+        Me.ComplexArgumentBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ComplexArgumentBox.Location = New System.Drawing.Point(146, 61)
+        Me.ComplexArgumentBox.Name = "ComplexArgumentBox"
+        Me.ComplexArgumentBox.Size = New System.Drawing.Size(47, 14)
+        Me.ComplexArgumentBox.TabIndex = 3
         '
-        'ComplexXBox
+        'ComplexImaginaryBox
         '
-        Me.ComplexXBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ComplexXBox.Location = New System.Drawing.Point(137, 25)
-        Me.ComplexXBox.Name = "ComplexXBox"
-        Me.ComplexXBox.Size = New System.Drawing.Size(47, 14)
-        Me.ComplexXBox.TabIndex = 3
+        Me.ComplexImaginaryBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ComplexImaginaryBox.Location = New System.Drawing.Point(137, 25)
+        Me.ComplexImaginaryBox.Name = "ComplexImaginaryBox"
+        Me.ComplexImaginaryBox.Size = New System.Drawing.Size(47, 14)
+        Me.ComplexImaginaryBox.TabIndex = 3
         '
         'LabelFs03
         '
@@ -732,15 +732,15 @@ Partial Class CalculatorForm
         Me.TBfur.TabIndex = 1
         Me.TBfur.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ComplexRealBox1
+        'ComplexArgumentBox1
         '
-        Me.ComplexRealBox1.BackColor = System.Drawing.SystemColors.Window
-        Me.ComplexRealBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ComplexRealBox1.Location = New System.Drawing.Point(110, 107)
-        Me.ComplexRealBox1.Name = "ComplexRealBox1"
-        Me.ComplexRealBox1.ReadOnly = True
-        Me.ComplexRealBox1.Size = New System.Drawing.Size(47, 14)
-        Me.ComplexRealBox1.TabIndex = 1
+        Me.ComplexArgumentBox1.BackColor = System.Drawing.SystemColors.Window
+        Me.ComplexArgumentBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ComplexArgumentBox1.Location = New System.Drawing.Point(110, 107)
+        Me.ComplexArgumentBox1.Name = "ComplexArgumentBox1"
+        Me.ComplexArgumentBox1.ReadOnly = True
+        Me.ComplexArgumentBox1.Size = New System.Drawing.Size(47, 14)
+        Me.ComplexArgumentBox1.TabIndex = 1
         '
         'TBfur1
         '
@@ -812,18 +812,18 @@ Partial Class CalculatorForm
         '
         Me.TabPMain.BackColor = System.Drawing.SystemColors.Control
         Me.TabPMain.Controls.Add(Me.CheckCun)
-        Me.TabPMain.Controls.Add(Me.FeedbackPictureBox)
+        Me.TabPMain.Controls.Add(Me.FunctionFbButton)
         Me.TabPMain.Controls.Add(Me.PrecisionUpDown)
         Me.TabPMain.Controls.Add(Me.PiButton)
-        Me.TabPMain.Controls.Add(Me.ModeButton)
-        Me.TabPMain.Controls.Add(Me.SecondaryButton)
+        Me.TabPMain.Controls.Add(Me.ModuloButton)
+        Me.TabPMain.Controls.Add(Me.ExponentButton)
         Me.TabPMain.Controls.Add(Me.Check1)
         Me.TabPMain.Controls.Add(Me.Frame2)
         Me.TabPMain.Controls.Add(Me.Frame1)
         Me.TabPMain.Controls.Add(Me.Text2)
         Me.TabPMain.Controls.Add(Me.Com_sum)
         Me.TabPMain.Controls.Add(Me.Comdeng)
-        Me.TabPMain.Controls.Add(Me.FaButton)
+        Me.TabPMain.Controls.Add(Me.FunctionFaButton)
         Me.TabPMain.Controls.Add(Me.Com_atan)
         Me.TabPMain.Controls.Add(Me.Com_acos)
         Me.TabPMain.Controls.Add(Me.Com_asin)
@@ -836,18 +836,18 @@ Partial Class CalculatorForm
         Me.TabPMain.Controls.Add(Me.Com_Sums)
         Me.TabPMain.Controls.Add(Me.NaturalLogButton)
         Me.TabPMain.Controls.Add(Me.FunctionFdButton)
-        Me.TabPMain.Controls.Add(Me.MemoryClearButton)
-        Me.TabPMain.Controls.Add(Me.DegreeModeButton)
+        Me.TabPMain.Controls.Add(Me.MemoryAddButton)
+        Me.TabPMain.Controls.Add(Me.DegreesButton)
         Me.TabPMain.Controls.Add(Me.MemoryRecallButton)
         Me.TabPMain.Controls.Add(Me.FunctionFcButton)
         Me.TabPMain.Controls.Add(Me.Com_kailifang)
-        Me.TabPMain.Controls.Add(Me.FunctionFgButton)
+        Me.TabPMain.Controls.Add(Me.FunctionManagerButton)
         Me.TabPMain.Controls.Add(Me.Com_Copy)
         Me.TabPMain.Controls.Add(Me.Com_paste)
-        Me.TabPMain.Controls.Add(Me.DeleteButton)
-        Me.TabPMain.Controls.Add(Me.ClearButton)
-        Me.TabPMain.Controls.Add(Me.BackspaceButton)
-        Me.TabPMain.Controls.Add(Me.FunctionAButton)
+        Me.TabPMain.Controls.Add(Me.RangeArrowButton)
+        Me.TabPMain.Controls.Add(Me.MemoryWButton)
+        Me.TabPMain.Controls.Add(Me.MemoryVButton)
+        Me.TabPMain.Controls.Add(Me.MemoryUButton)
         Me.TabPMain.Controls.Add(Me.AnsButton)
         Me.TabPMain.Controls.Add(Me.ImaginaryUnitButton)
         Me.TabPMain.Controls.Add(Me.Com_dian)
@@ -890,14 +890,14 @@ Partial Class CalculatorForm
         Me.CheckCun.Text = "存"
         Me.CheckCun.UseVisualStyleBackColor = True
         '
-        'FeedbackPictureBox
+        'FunctionFbButton
         '
-        Me.FeedbackPictureBox.BackgroundImage = CType(resources.GetObject("Com_Fb.BackgroundImage"), System.Drawing.Image)
-        Me.FeedbackPictureBox.Location = New System.Drawing.Point(55, 111)
-        Me.FeedbackPictureBox.Name = "FeedbackPictureBox"
-        Me.FeedbackPictureBox.Size = New System.Drawing.Size(41, 25)
-        Me.FeedbackPictureBox.TabIndex = 160
-        Me.FeedbackPictureBox.TabStop = False
+        Me.FunctionFbButton.BackgroundImage = CType(resources.GetObject("Com_Fb.BackgroundImage"), System.Drawing.Image)
+        Me.FunctionFbButton.Location = New System.Drawing.Point(55, 111)
+        Me.FunctionFbButton.Name = "FunctionFbButton"
+        Me.FunctionFbButton.Size = New System.Drawing.Size(41, 25)
+        Me.FunctionFbButton.TabIndex = 160
+        Me.FunctionFbButton.TabStop = False
         '
         'PrecisionUpDown
         '
@@ -917,23 +917,23 @@ Partial Class CalculatorForm
         Me.PiButton.TabIndex = 104
         Me.PiButton.TabStop = False
         '
-        'ModeButton
+        'ModuloButton
         '
-        Me.ModeButton.BackgroundImage = My.Resources.Resources.mo
-        Me.ModeButton.Location = New System.Drawing.Point(486, 175)
-        Me.ModeButton.Name = "ModeButton"
-        Me.ModeButton.Size = New System.Drawing.Size(41, 25)
-        Me.ModeButton.TabIndex = 158
-        Me.ModeButton.TabStop = False
+        Me.ModuloButton.BackgroundImage = My.Resources.Resources.mo
+        Me.ModuloButton.Location = New System.Drawing.Point(486, 175)
+        Me.ModuloButton.Name = "ModuloButton"
+        Me.ModuloButton.Size = New System.Drawing.Size(41, 25)
+        Me.ModuloButton.TabIndex = 158
+        Me.ModuloButton.TabStop = False
         '
-        'SecondaryButton
+        'ExponentButton
         '
-        Me.SecondaryButton.BackgroundImage = My.Resources.Resources.Ejia
-        Me.SecondaryButton.Location = New System.Drawing.Point(251, 111)
-        Me.SecondaryButton.Name = "SecondaryButton"
-        Me.SecondaryButton.Size = New System.Drawing.Size(41, 25)
-        Me.SecondaryButton.TabIndex = 157
-        Me.SecondaryButton.TabStop = False
+        Me.ExponentButton.BackgroundImage = My.Resources.Resources.Ejia
+        Me.ExponentButton.Location = New System.Drawing.Point(251, 111)
+        Me.ExponentButton.Name = "ExponentButton"
+        Me.ExponentButton.Size = New System.Drawing.Size(41, 25)
+        Me.ExponentButton.TabIndex = 157
+        Me.ExponentButton.TabStop = False
         '
         'Check1
         '
@@ -1071,14 +1071,14 @@ Partial Class CalculatorForm
         Me.Comdeng.TabIndex = 103
         Me.Comdeng.TabStop = False
         '
-        'FaButton
+        'FunctionFaButton
         '
-        Me.FaButton.BackgroundImage = CType(resources.GetObject("Com_Fa.BackgroundImage"), System.Drawing.Image)
-        Me.FaButton.Location = New System.Drawing.Point(8, 111)
-        Me.FaButton.Name = "FaButton"
-        Me.FaButton.Size = New System.Drawing.Size(41, 25)
-        Me.FaButton.TabIndex = 105
-        Me.FaButton.TabStop = False
+        Me.FunctionFaButton.BackgroundImage = CType(resources.GetObject("Com_Fa.BackgroundImage"), System.Drawing.Image)
+        Me.FunctionFaButton.Location = New System.Drawing.Point(8, 111)
+        Me.FunctionFaButton.Name = "FunctionFaButton"
+        Me.FunctionFaButton.Size = New System.Drawing.Size(41, 25)
+        Me.FunctionFaButton.TabIndex = 105
+        Me.FunctionFaButton.TabStop = False
         '
         'Com_atan
         '

@@ -236,12 +236,12 @@ Partial Class CalculatorForm
         LabelHelp.Text = " 数字键9；↑载入表达式" & My.Settings.Formula9
     End Sub
 
-    Private Sub FunctionAButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseDown
+    Private Sub MemoryUButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryUButton.MouseDown
         ' Any runtime error jumps to L0 and shows a generic message. Changes made before the
         ' failing line stay in place, and Check1 keeps its state because the clearing lines are
         ' skipped.
         On Error GoTo L0
-        FunctionAButton.Image = My.Resources.kuang2
+        MemoryUButton.Image = My.Resources.kuang2
 
         ' Here ↑ takes precedence, so the value is inserted and CheckCun is ignored and stays on.
         ' The digit keys instead treat ↑ plus CheckCun as a load.
@@ -298,12 +298,12 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub FunctionAButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionAButton.MouseLeave
-        FunctionAButton.Image = My.Resources.null
+    Private Sub MemoryUButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryUButton.MouseLeave
+        MemoryUButton.Image = My.Resources.null
     End Sub
 
-    Private Sub FunctionAButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionAButton.MouseMove
-        FunctionAButton.Image = My.Resources.kuang
+    Private Sub MemoryUButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryUButton.MouseMove
+        MemoryUButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器U（U）；↑直接输入数值（Shift+U）；赋值（Ctrl+U）；U = " & MemoryU.ToDisplayString()
     End Sub
 
@@ -311,9 +311,9 @@ L0:
     ''' This handler serves memory V, with the same rules as U. It uses settings vs and vx and types
     ''' the full-width ｖ.
     ''' </summary>
-    Private Sub BackspaceButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseDown
+    Private Sub MemoryVButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryVButton.MouseDown
         On Error GoTo L0
-        BackspaceButton.Image = My.Resources.kuang2
+        MemoryVButton.Image = My.Resources.kuang2
 
         If Check1.Checked = True Then
             If MemoryV.RealPart = "正无穷大" Then
@@ -357,12 +357,12 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub BackspaceButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackspaceButton.MouseLeave
-        BackspaceButton.Image = My.Resources.null
+    Private Sub MemoryVButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryVButton.MouseLeave
+        MemoryVButton.Image = My.Resources.null
     End Sub
 
-    Private Sub BackspaceButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackspaceButton.MouseMove
-        BackspaceButton.Image = My.Resources.kuang
+    Private Sub MemoryVButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryVButton.MouseMove
+        MemoryVButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器V（V）；↑直接输入数值（Shift+V）；赋值（Ctrl+V）；V = " & MemoryV.ToDisplayString()
     End Sub
 
@@ -370,9 +370,9 @@ L0:
     ''' This handler serves memory W, with the same rules as U. It uses settings ws and wx and types
     ''' the full-width ｗ.
     ''' </summary>
-    Private Sub ClearButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseDown
+    Private Sub MemoryWButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryWButton.MouseDown
         On Error GoTo L0
-        ClearButton.Image = My.Resources.kuang2
+        MemoryWButton.Image = My.Resources.kuang2
         If Check1.Checked = True Then
             If MemoryW.RealPart = "正无穷大" Then
                 Text1.Text &= "∞"
@@ -413,12 +413,12 @@ L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
-    Private Sub ClearButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.MouseLeave
-        ClearButton.Image = My.Resources.null
+    Private Sub MemoryWButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryWButton.MouseLeave
+        MemoryWButton.Image = My.Resources.null
     End Sub
 
-    Private Sub ClearButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseMove
-        ClearButton.Image = My.Resources.kuang
+    Private Sub MemoryWButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryWButton.MouseMove
+        MemoryWButton.Image = My.Resources.kuang
         LabelHelp.Text = " 存储器W（W）；↑直接输入数值（Shift+W）；赋值（Ctrl+W）；W = " & MemoryW.ToDisplayString()
     End Sub
 
@@ -426,8 +426,8 @@ L0:
     ''' This acts only when Optionshi is checked. Otherwise nothing is inserted, and Check1 stays on
     ''' with focus unchanged.
     ''' </summary>
-    Private Sub DeleteButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseDown
-        DeleteButton.Image = My.Resources.kuang2
+    Private Sub RangeArrowButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RangeArrowButton.MouseDown
+        RangeArrowButton.Image = My.Resources.kuang2
         If Optionshi.Checked = True Then
             ' With ↑ it types the step separator "|"; otherwise it types "→" between the lower and
             ' upper bound, as the help text shows.
@@ -445,12 +445,12 @@ L0:
         End If
     End Sub
 
-    Private Sub DeleteButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButton.MouseLeave
-        DeleteButton.Image = My.Resources.null
+    Private Sub RangeArrowButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RangeArrowButton.MouseLeave
+        RangeArrowButton.Image = My.Resources.null
     End Sub
 
-    Private Sub DeleteButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DeleteButton.MouseMove
-        DeleteButton.Image = My.Resources.kuang
+    Private Sub RangeArrowButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RangeArrowButton.MouseMove
+        RangeArrowButton.Image = My.Resources.kuang
         LabelHelp.Text = " 连接符：下限→上限（Shift+X）；↑|步长（Shift+\）（步长值可省略）"
     End Sub
 

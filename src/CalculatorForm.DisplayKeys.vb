@@ -110,9 +110,9 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 信息栏"
     End Sub
 
-    Private Sub SecondaryButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseDown
+    Private Sub ExponentButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExponentButton.MouseDown
 
-        SecondaryButton.Image = My.Resources.kuang2
+        ExponentButton.Image = My.Resources.kuang2
         ' Check1 works as the Shift toggle: when checked, the ↑ function runs and the toggle is
         ' cleared. Focus always goes back to Check1.
         If Check1.Checked = True Then
@@ -124,20 +124,20 @@ L1:     MsgBox("错误！", 48)
         Check1.Checked = False
     End Sub
 
-    Private Sub SecondaryButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.MouseLeave
+    Private Sub ExponentButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExponentButton.MouseLeave
 
-        SecondaryButton.Image = My.Resources.null
+        ExponentButton.Image = My.Resources.null
     End Sub
 
-    Private Sub SecondaryButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SecondaryButton.MouseMove
+    Private Sub ExponentButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExponentButton.MouseMove
 
-        SecondaryButton.Image = My.Resources.kuang
+        ExponentButton.Image = My.Resources.kuang
         LabelHelp.Text = " 采用科学计数法输入数值（；），如1.2345E+67表示1.2345*10^56；↑正无穷大（Shift+I）"
     End Sub
 
-    Private Sub ModeButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseDown
+    Private Sub ModuloButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModuloButton.MouseDown
 
-        ModeButton.Image = My.Resources.kuang2
+        ModuloButton.Image = My.Resources.kuang2
         ' Both symbols are inserted only in real mode. In complex mode the button does nothing and
         ' Check1 stays checked.
         If Optionshi.Checked Then
@@ -150,14 +150,14 @@ L1:     MsgBox("错误！", 48)
         Check1.Select()
     End Sub
 
-    Private Sub ModeButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModeButton.MouseLeave
+    Private Sub ModuloButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModuloButton.MouseLeave
 
-        ModeButton.Image = My.Resources.null
+        ModuloButton.Image = My.Resources.null
     End Sub
 
-    Private Sub ModeButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModeButton.MouseMove
+    Private Sub ModuloButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ModuloButton.MouseMove
 
-        ModeButton.Image = My.Resources.kuang
+        ModuloButton.Image = My.Resources.kuang
         LabelHelp.Text = " 取模运算（\），求两数相除后的余数；↑dx（Shift+3），积分：∫下限→上限[表达式]dx"
     End Sub
 
@@ -186,29 +186,29 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 实数运算，快捷键为Shift+F"
     End Sub
 
-    Private Sub FunctionFgButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseDown
+    Private Sub FunctionManagerButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionManagerButton.MouseDown
 
-        FunctionFgButton.Image = My.Resources.kuang2
+        FunctionManagerButton.Image = My.Resources.kuang2
         FunctionManagerForm.ShowDialog()
         Check1.Select()
         Check1.Checked = False
     End Sub
 
-    Private Sub FunctionFgButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFgButton.MouseLeave
+    Private Sub FunctionManagerButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionManagerButton.MouseLeave
 
-        FunctionFgButton.Image = My.Resources.null
+        FunctionManagerButton.Image = My.Resources.null
     End Sub
 
-    Private Sub FunctionFgButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFgButton.MouseMove
+    Private Sub FunctionManagerButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionManagerButton.MouseMove
 
-        FunctionFgButton.Image = My.Resources.kuang
+        FunctionManagerButton.Image = My.Resources.kuang
         LabelHelp.Text = " 自定义函数管理"
     End Sub
 
-    Private Sub MemoryClearButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseDown
+    Private Sub MemoryAddButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryAddButton.MouseDown
 
         On Error GoTo L1
-        MemoryClearButton.Image = My.Resources.kuang2
+        MemoryAddButton.Image = My.Resources.kuang2
         ' Shifted, this multiplies M by the result. Unshifted, it adds the result to M and feeds
         ' the statistics list.
         If Check1.Checked = True Then
@@ -221,7 +221,7 @@ L1:     MsgBox("错误！", 48)
                 End If
                 Text9.Text = "存储器变量：M = " & MemoryValue.RealPart & vbCrLf & Text9.Text
             Else
-                MemoryValue = fscheng(MemoryValue, _answer)
+                MemoryValue = MultiplyComplex(MemoryValue, _answer)
                 Text9.Text = "存储器变量：M = " & MemoryValue.ToDisplayString & vbCrLf & Text9.Text
             End If
             Check1.Checked = False
@@ -250,15 +250,15 @@ L1:     MsgBox("错误！", 48)
 L1:     MsgBox("错误！", 48)
     End Sub
 
-    Private Sub MemoryClearButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryClearButton.MouseLeave
+    Private Sub MemoryAddButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryAddButton.MouseLeave
 
-        MemoryClearButton.Image = My.Resources.null
+        MemoryAddButton.Image = My.Resources.null
 
     End Sub
 
-    Private Sub MemoryClearButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryClearButton.MouseMove
+    Private Sub MemoryAddButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemoryAddButton.MouseMove
 
-        MemoryClearButton.Image = My.Resources.kuang
+        MemoryAddButton.Image = My.Resources.kuang
         LabelHelp.Text = " 与存储器M相加并输入到统计计算中（J）；↑与存储器M相乘；" & "M = " & MemoryValue.ToDisplayString
     End Sub
 
@@ -415,8 +415,8 @@ L1:     MsgBox("错误！", 48)
         LabelHelp.Text = " 输出剪贴板中的数值（Z）"
     End Sub
 
-    Private Sub PairCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PairCheckBox.CheckedChanged
-        If PairCheckBox.Checked Then
+    Private Sub PiCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PiCheckBox.CheckedChanged
+        If PiCheckBox.Checked Then
             LabelFs04.Text = "π+"
             LabelFs06.Text = "π)"
             LabelFs09.Text = "π"
@@ -432,17 +432,17 @@ L1:     MsgBox("错误！", 48)
         On Error GoTo L1
         ' Each input box is rewritten with its Val first, so bad entries become 0 before
         ' conversion.
-        ComplexXBox.Text = Val(ComplexXBox.Text)
+        ComplexImaginaryBox.Text = Val(ComplexImaginaryBox.Text)
         TBfus.Text = Val(TBfus.Text)
         _answer.RealPart = TBfus.Text
-        _answer.ImaginaryPart = ComplexXBox.Text
+        _answer.ImaginaryPart = ComplexImaginaryBox.Text
         _answer.ComputePolar()
-        If PairCheckBox.Checked Then
+        If PiCheckBox.Checked Then
             ' The angle is shown in π units or plain units depending on the π checkbox. Both
             ' values are rounded to 5 decimals.
-            ComplexRealBox.Text = Round(_answer.ArgumentOverPi, 5)
+            ComplexArgumentBox.Text = Round(_answer.ArgumentOverPi, 5)
         Else
-            ComplexRealBox.Text = Round(_answer.Argument, 5)
+            ComplexArgumentBox.Text = Round(_answer.Argument, 5)
         End If
         TBfur.Text = Round(_answer.Modulus, 5)
         Exit Sub
@@ -452,33 +452,33 @@ L1:     MsgBox("复数转换错误！", 48)
     Private Sub Button_fu2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_fu2.Click
         On Error GoTo L1
         TBfur.Text = Val(TBfur.Text)
-        ComplexRealBox.Text = Val(ComplexRealBox.Text)
+        ComplexArgumentBox.Text = Val(ComplexArgumentBox.Text)
         _answer.Modulus = Val(TBfur.Text)
-        If PairCheckBox.Checked Then
-            _answer.ArgumentOverPi = Val(ComplexRealBox.Text)
+        If PiCheckBox.Checked Then
+            _answer.ArgumentOverPi = Val(ComplexArgumentBox.Text)
             ' The π checkbox decides whether hp or h is read back by the conversion.
             _answer.ToCartesianOverPi()
         Else
-            _answer.Argument = Val(ComplexRealBox.Text)
+            _answer.Argument = Val(ComplexArgumentBox.Text)
             _answer.ToCartesian()
         End If
         TBfus.Text = Round(Val(_answer.RealPart), 5)
-        ComplexXBox.Text = Round(Val(_answer.ImaginaryPart), 5)
+        ComplexImaginaryBox.Text = Round(Val(_answer.ImaginaryPart), 5)
         Exit Sub
 L1:     MsgBox("复数转换错误！", 48)
     End Sub
 
-    Private Sub ComplexRealBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComplexRealBox.TextChanged
+    Private Sub ComplexArgumentBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComplexArgumentBox.TextChanged
         ' The angle is mirrored into two other boxes so they always match.
-        ComplexRealBox2.Text = ComplexRealBox.Text
-        ComplexRealBox1.Text = ComplexRealBox.Text
+        ComplexArgumentBox2.Text = ComplexArgumentBox.Text
+        ComplexArgumentBox1.Text = ComplexArgumentBox.Text
     End Sub
 
     Private Sub Button_fu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_fu.Click
         TBfur.Text = ""
-        ComplexRealBox.Text = ""
+        ComplexArgumentBox.Text = ""
         TBfus.Text = ""
-        ComplexXBox.Text = ""
+        ComplexImaginaryBox.Text = ""
     End Sub
 
     Private Sub TBfur_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBfur.TextChanged

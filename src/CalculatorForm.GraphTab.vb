@@ -409,11 +409,11 @@ Errh:
                 If CheckTShou.Checked = True Then tt = tt - 1
                 If CheckTmo.Checked = True Then tt = tt - 1
                 If tt < 0 Then tt = 0
-                DatePickerTwo.Value = t.AddDays(tt)
+                EndDatePicker.Value = t.AddDays(tt)
             Case "m"
-                DatePickerTwo.Value = t.AddMonths(tt)
+                EndDatePicker.Value = t.AddMonths(tt)
             Case "yyyy"
-                DatePickerTwo.Value = t.AddYears(tt)
+                EndDatePicker.Value = t.AddYears(tt)
         End Select
         Exit Sub
 ' Any error lands here with the same message, including a result outside the range a
@@ -427,7 +427,7 @@ Errh:
         Dim t As New Date
         Dim tt As Long
         TextTJG.Text = Val(TextTJG.Text)
-        t = DatePickerTwo.Value
+        t = EndDatePicker.Value
         If datei = "d" Then
             tt = TextTJG.Text + 1
         Else
@@ -438,7 +438,7 @@ Errh:
                 If CheckTShou.Checked = True Then tt = tt - 1
                 If CheckTmo.Checked = True Then tt = tt - 1
                 If tt < 0 Then tt = 0
-                ' Same counting as ButtonT2_Click, applied backwards from DatePickerTwo.
+                ' Same counting as ButtonT2_Click, applied backwards from EndDatePicker.
                 StartDatePicker.Value = t.AddDays(-tt)
             Case "m"
                 StartDatePicker.Value = t.AddMonths(-tt)

@@ -265,9 +265,9 @@ Partial Class CalculatorForm
         If Check1.Checked Then
             Com_jiecheng.BackgroundImage = My.Resources.Bai
             Com_kailifang.BackgroundImage = My.Resources.Sqr
-            MemoryClearButton.BackgroundImage = My.Resources.MCheng
+            MemoryAddButton.BackgroundImage = My.Resources.MCheng
             NaturalLogButton.BackgroundImage = My.Resources.Lg
-            DegreeModeButton.BackgroundImage = My.Resources.Rad
+            DegreesButton.BackgroundImage = My.Resources.Rad
             Com_sin.BackgroundImage = My.Resources.Hsin
             Com_cos.BackgroundImage = My.Resources.Hcos
             Com_tan.BackgroundImage = My.Resources.Htan
@@ -278,21 +278,21 @@ Partial Class CalculatorForm
             RandomButton.BackgroundImage = My.Resources.Rd
             Com_abs.BackgroundImage = My.Resources.Sgn
             Com_sum.BackgroundImage = My.Resources.SumJi
-            FaButton.BackgroundImage = My.Resources.fe
-            FeedbackPictureBox.BackgroundImage = My.Resources.ff
+            FunctionFaButton.BackgroundImage = My.Resources.fe
+            FunctionFbButton.BackgroundImage = My.Resources.ff
             FunctionFcButton.BackgroundImage = My.Resources.fg
             FunctionFdButton.BackgroundImage = My.Resources.fh
-            DeleteButton.BackgroundImage = My.Resources.SumBu
-            SecondaryButton.BackgroundImage = My.Resources.WuQiong
+            RangeArrowButton.BackgroundImage = My.Resources.SumBu
+            ExponentButton.BackgroundImage = My.Resources.WuQiong
             Com_left.BackgroundImage = My.Resources.leftZ
             Com_right.BackgroundImage = My.Resources.rightZ
-            ModeButton.BackgroundImage = My.Resources.dx
+            ModuloButton.BackgroundImage = My.Resources.dx
         Else
             Com_jiecheng.BackgroundImage = My.Resources.JieCheng
             Com_kailifang.BackgroundImage = My.Resources.KaiFang
-            MemoryClearButton.BackgroundImage = My.Resources.MJia
+            MemoryAddButton.BackgroundImage = My.Resources.MJia
             NaturalLogButton.BackgroundImage = My.Resources.Ln
-            DegreeModeButton.BackgroundImage = My.Resources.Deg
+            DegreesButton.BackgroundImage = My.Resources.Deg
             Com_sin.BackgroundImage = My.Resources.Sin
             Com_cos.BackgroundImage = My.Resources.Cos
             Com_tan.BackgroundImage = My.Resources.Tan
@@ -303,15 +303,15 @@ Partial Class CalculatorForm
             RandomButton.BackgroundImage = My.Resources.Rnd
             Com_abs.BackgroundImage = My.Resources.Abs
             Com_sum.BackgroundImage = My.Resources.Sum
-            FaButton.BackgroundImage = My.Resources.fa
-            FeedbackPictureBox.BackgroundImage = My.Resources.fb
+            FunctionFaButton.BackgroundImage = My.Resources.fa
+            FunctionFbButton.BackgroundImage = My.Resources.fb
             FunctionFcButton.BackgroundImage = My.Resources.fc
             FunctionFdButton.BackgroundImage = My.Resources.fd
-            DeleteButton.BackgroundImage = My.Resources.SumZuo
-            SecondaryButton.BackgroundImage = My.Resources.Ejia
+            RangeArrowButton.BackgroundImage = My.Resources.SumZuo
+            ExponentButton.BackgroundImage = My.Resources.Ejia
             Com_left.BackgroundImage = My.Resources.left
             Com_right.BackgroundImage = My.Resources.right
-            ModeButton.BackgroundImage = My.Resources.mo
+            ModuloButton.BackgroundImage = My.Resources.mo
         End If
     End Sub
     Private Sub Check1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Check1.MouseMove

@@ -2,17 +2,17 @@ Partial Class CalculatorForm
     Inherits System.Windows.Forms.Form
     Public WithEvents NaturalLogButton As System.Windows.Forms.PictureBox
     Public WithEvents FunctionFdButton As System.Windows.Forms.PictureBox
-    Public WithEvents MemoryClearButton As System.Windows.Forms.PictureBox
-    Public WithEvents DegreeModeButton As System.Windows.Forms.PictureBox
+    Public WithEvents MemoryAddButton As System.Windows.Forms.PictureBox
+    Public WithEvents DegreesButton As System.Windows.Forms.PictureBox
     Public WithEvents MemoryRecallButton As System.Windows.Forms.PictureBox
     Public WithEvents FunctionFcButton As System.Windows.Forms.PictureBox
     Public WithEvents Com_kailifang As System.Windows.Forms.PictureBox
-    Public WithEvents FunctionFgButton As System.Windows.Forms.PictureBox
+    Public WithEvents FunctionManagerButton As System.Windows.Forms.PictureBox
     Public WithEvents Com_paste As System.Windows.Forms.PictureBox
-    Public WithEvents DeleteButton As System.Windows.Forms.PictureBox
-    Public WithEvents ClearButton As System.Windows.Forms.PictureBox
-    Public WithEvents BackspaceButton As System.Windows.Forms.PictureBox
-    Public WithEvents FunctionAButton As System.Windows.Forms.PictureBox
+    Public WithEvents RangeArrowButton As System.Windows.Forms.PictureBox
+    Public WithEvents MemoryWButton As System.Windows.Forms.PictureBox
+    Public WithEvents MemoryVButton As System.Windows.Forms.PictureBox
+    Public WithEvents MemoryUButton As System.Windows.Forms.PictureBox
     Public WithEvents AnsButton As System.Windows.Forms.PictureBox
     Public WithEvents ImaginaryUnitButton As System.Windows.Forms.PictureBox
     Public WithEvents Com_dian As System.Windows.Forms.PictureBox

@@ -305,7 +305,7 @@ Partial Class CalculatorForm
     ''' Forces the year, month and day boxes to whole numbers within 1900-2050, 1-12 and 1-31. The
     ''' day is not checked against the month's length.
     ''' </summary>
-    Private Sub JDay()
+    Private Sub ClampLunarDateInputs()
         Me.YearComboBox.Text = CInt(Val(Me.YearComboBox.Text))
         Me.CBMonth.Text = CInt(Val(Me.CBMonth.Text))
         Me.CBday.Text = CInt(Val(Me.CBday.Text))
@@ -322,7 +322,7 @@ Partial Class CalculatorForm
     ''' unknown term sets the rate to "0" and the term to 0, and keeps the previous maturity date.
     ''' Notice deposits change only the rate.
     ''' </summary>
-    Private Sub CB2bian()
+    Private Sub UpdateDepositTerm()
         '整存整取
         If Me.ComboCun.Text = "整存整取" Or Me.ComboCun.Text = "教育储蓄" Then
             Select Case Me.ComboCunN.Text

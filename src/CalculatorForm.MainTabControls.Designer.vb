@@ -6,9 +6,9 @@ Partial Class CalculatorForm
     Friend WithEvents LabelFs10 As System.Windows.Forms.Label
     Friend WithEvents LabelFs13 As System.Windows.Forms.Label
     Friend WithEvents LabelFs02 As System.Windows.Forms.Label
-    Friend WithEvents ComplexRealBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents ComplexRealBox As System.Windows.Forms.TextBox
-    Friend WithEvents ComplexXBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComplexArgumentBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents ComplexArgumentBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComplexImaginaryBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelFs03 As System.Windows.Forms.Label
     Friend WithEvents LabelFs01 As System.Windows.Forms.Label
     Friend WithEvents TBfur As System.Windows.Forms.TextBox
@@ -18,18 +18,18 @@ Partial Class CalculatorForm
     Friend WithEvents LabelFs04 As System.Windows.Forms.Label
     Friend WithEvents LabelFs07 As System.Windows.Forms.Label
     Friend WithEvents LabelFs08 As System.Windows.Forms.Label
-    Friend WithEvents ComplexRealBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComplexArgumentBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TBfur1 As System.Windows.Forms.TextBox
     Friend WithEvents LabelFs12 As System.Windows.Forms.Label
     Friend WithEvents LabelFs09 As System.Windows.Forms.Label
-    Friend WithEvents PairCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PiCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_jsq As System.Windows.Forms.TabControl
     Friend WithEvents TabPShuxue As System.Windows.Forms.TabPage
     Friend WithEvents GroupFushu As System.Windows.Forms.GroupBox
     Friend WithEvents TabPMain As System.Windows.Forms.TabPage
     Friend WithEvents PrecisionUpDown As System.Windows.Forms.NumericUpDown
-    Public WithEvents ModeButton As System.Windows.Forms.PictureBox
-    Public WithEvents SecondaryButton As System.Windows.Forms.PictureBox
+    Public WithEvents ModuloButton As System.Windows.Forms.PictureBox
+    Public WithEvents ExponentButton As System.Windows.Forms.PictureBox
     Public WithEvents Check1 As System.Windows.Forms.CheckBox
     Public WithEvents Frame2 As System.Windows.Forms.GroupBox
     Public WithEvents Optionfu As System.Windows.Forms.RadioButton
@@ -41,7 +41,7 @@ Partial Class CalculatorForm
     Public WithEvents Com_sum As System.Windows.Forms.PictureBox
     Public WithEvents Comdeng As System.Windows.Forms.PictureBox
     Public WithEvents PiButton As System.Windows.Forms.PictureBox
-    Public WithEvents FaButton As System.Windows.Forms.PictureBox
+    Public WithEvents FunctionFaButton As System.Windows.Forms.PictureBox
     Public WithEvents Com_atan As System.Windows.Forms.PictureBox
     Public WithEvents Com_acos As System.Windows.Forms.PictureBox
     Public WithEvents Com_asin As System.Windows.Forms.PictureBox

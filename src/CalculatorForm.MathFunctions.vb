@@ -277,10 +277,10 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
     Public Sub tongji()
         On Error GoTo out
         _sum = 0
-        _deltaSum = 0
-        _pendingValue = 0
+        _reciprocalSum = 0
+        _squareSum = 0
         _deviationSum = 0
-        _divisor = 0
+        _squaredDeviationSum = 0
         _product = 1
         ' An empty list gives -1 here. The loops then do not run, and the divisions below give NaN
         ' rather than an error.
@@ -293,8 +293,8 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
             _sum = num(i) + _sum '求和
             ' A zero entry makes this sum infinite without an exception, and the harmonic mean
             ' then shows 0.
-            _deltaSum = 1 / num(i) + _deltaSum '倒数和
-            _pendingValue = num(i) ^ 2 + _pendingValue '求平方和
+            _reciprocalSum = 1 / num(i) + _reciprocalSum '倒数和
+            _squareSum = num(i) ^ 2 + _squareSum '求平方和
             _product = num(i) * _product '求积
             If i > 0 Then
                 If num(i) > max Then max = num(i) '求最大数
@@ -305,21 +305,21 @@ out:    MsgBox("函数错误！", MsgBoxStyle.Exclamation)
             End If
         Next
         TextTJZH.Text = _sum
-        TextSquareSum.Text = _pendingValue
+        TextSquareSum.Text = _squareSum
         _average = _sum / (_index + 1)
         TextMean.Text = _average
-        TextSquareMean.Text = _pendingValue / (_index + 1)
-        TextHarmonicMean.Text = (_index + 1) / _deltaSum
+        TextSquareMean.Text = _squareSum / (_index + 1)
+        TextHarmonicMean.Text = (_index + 1) / _reciprocalSum
         TextGeometricMean.Text = _product ^ (1 / (_index + 1))
         TextMaximum.Text = max
         TextMinimum.Text = min
         For i = 0 To _index
             _deviationSum = Abs(num(i) - _average) + _deviationSum '求差和
-            _divisor = (num(i) - _average) ^ 2 + _divisor '求差方和
+            _squaredDeviationSum = (num(i) - _average) ^ 2 + _squaredDeviationSum '求差方和
         Next
         TextMeanDeviation.Text = _deviationSum / (_index + 1)
         ' Population deviation: the divisor is the count n, not n - 1.
-        TextStdDeviation.Text = Math.Sqrt(_divisor / (_index + 1))
+        TextStdDeviation.Text = Math.Sqrt(_squaredDeviationSum / (_index + 1))
         Exit Sub
 out:    MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub '统计

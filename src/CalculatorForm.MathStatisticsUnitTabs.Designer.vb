@@ -82,23 +82,23 @@ Partial Class CalculatorForm
         Me.FunctionFdButton.TabIndex = 118
         Me.FunctionFdButton.TabStop = False
         '
-        'MemoryClearButton
+        'MemoryAddButton
         '
-        Me.MemoryClearButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.MJia
-        Me.MemoryClearButton.Location = New System.Drawing.Point(196, 207)
-        Me.MemoryClearButton.Name = "Com_MJ"
-        Me.MemoryClearButton.Size = New System.Drawing.Size(41, 25)
-        Me.MemoryClearButton.TabIndex = 120
-        Me.MemoryClearButton.TabStop = False
+        Me.MemoryAddButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.MJia
+        Me.MemoryAddButton.Location = New System.Drawing.Point(196, 207)
+        Me.MemoryAddButton.Name = "Com_MJ"
+        Me.MemoryAddButton.Size = New System.Drawing.Size(41, 25)
+        Me.MemoryAddButton.TabIndex = 120
+        Me.MemoryAddButton.TabStop = False
         '
-        'DegreeModeButton
+        'DegreesButton
         '
-        Me.DegreeModeButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.Deg
-        Me.DegreeModeButton.Location = New System.Drawing.Point(149, 175)
-        Me.DegreeModeButton.Name = "Com_Deg"
-        Me.DegreeModeButton.Size = New System.Drawing.Size(41, 25)
-        Me.DegreeModeButton.TabIndex = 121
-        Me.DegreeModeButton.TabStop = False
+        Me.DegreesButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.Deg
+        Me.DegreesButton.Location = New System.Drawing.Point(149, 175)
+        Me.DegreesButton.Name = "Com_Deg"
+        Me.DegreesButton.Size = New System.Drawing.Size(41, 25)
+        Me.DegreesButton.TabIndex = 121
+        Me.DegreesButton.TabStop = False
         '
         'MemoryRecallButton
         '
@@ -127,14 +127,14 @@ Partial Class CalculatorForm
         Me.Com_kailifang.TabIndex = 124
         Me.Com_kailifang.TabStop = False
         '
-        'FunctionFgButton
+        'FunctionManagerButton
         '
-        Me.FunctionFgButton.BackgroundImage = CType(resources.GetObject("Com_FG.BackgroundImage"), System.Drawing.Image)
-        Me.FunctionFgButton.Location = New System.Drawing.Point(8, 143)
-        Me.FunctionFgButton.Name = "Com_FG"
-        Me.FunctionFgButton.Size = New System.Drawing.Size(41, 25)
-        Me.FunctionFgButton.TabIndex = 126
-        Me.FunctionFgButton.TabStop = False
+        Me.FunctionManagerButton.BackgroundImage = CType(resources.GetObject("Com_FG.BackgroundImage"), System.Drawing.Image)
+        Me.FunctionManagerButton.Location = New System.Drawing.Point(8, 143)
+        Me.FunctionManagerButton.Name = "Com_FG"
+        Me.FunctionManagerButton.Size = New System.Drawing.Size(41, 25)
+        Me.FunctionManagerButton.TabIndex = 126
+        Me.FunctionManagerButton.TabStop = False
         '
         'Com_Copy
         '
@@ -154,41 +154,41 @@ Partial Class CalculatorForm
         Me.Com_paste.TabIndex = 128
         Me.Com_paste.TabStop = False
         '
-        'DeleteButton
+        'RangeArrowButton
         '
-        Me.DeleteButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.SumZuo
-        Me.DeleteButton.Location = New System.Drawing.Point(8, 239)
-        Me.DeleteButton.Name = "Com_d"
-        Me.DeleteButton.Size = New System.Drawing.Size(41, 25)
-        Me.DeleteButton.TabIndex = 130
-        Me.DeleteButton.TabStop = False
+        Me.RangeArrowButton.BackgroundImage = Global.奇幻计算器.My.Resources.Resources.SumZuo
+        Me.RangeArrowButton.Location = New System.Drawing.Point(8, 239)
+        Me.RangeArrowButton.Name = "Com_d"
+        Me.RangeArrowButton.Size = New System.Drawing.Size(41, 25)
+        Me.RangeArrowButton.TabIndex = 130
+        Me.RangeArrowButton.TabStop = False
         '
-        'ClearButton
+        'MemoryWButton
         '
-        Me.ClearButton.BackgroundImage = CType(resources.GetObject("Com_c.BackgroundImage"), System.Drawing.Image)
-        Me.ClearButton.Location = New System.Drawing.Point(149, 239)
-        Me.ClearButton.Name = "Com_c"
-        Me.ClearButton.Size = New System.Drawing.Size(41, 25)
-        Me.ClearButton.TabIndex = 131
-        Me.ClearButton.TabStop = False
+        Me.MemoryWButton.BackgroundImage = CType(resources.GetObject("Com_c.BackgroundImage"), System.Drawing.Image)
+        Me.MemoryWButton.Location = New System.Drawing.Point(149, 239)
+        Me.MemoryWButton.Name = "Com_c"
+        Me.MemoryWButton.Size = New System.Drawing.Size(41, 25)
+        Me.MemoryWButton.TabIndex = 131
+        Me.MemoryWButton.TabStop = False
         '
-        'BackspaceButton
+        'MemoryVButton
         '
-        Me.BackspaceButton.BackgroundImage = CType(resources.GetObject("Com_b.BackgroundImage"), System.Drawing.Image)
-        Me.BackspaceButton.Location = New System.Drawing.Point(102, 239)
-        Me.BackspaceButton.Name = "Com_b"
-        Me.BackspaceButton.Size = New System.Drawing.Size(41, 25)
-        Me.BackspaceButton.TabIndex = 132
-        Me.BackspaceButton.TabStop = False
+        Me.MemoryVButton.BackgroundImage = CType(resources.GetObject("Com_b.BackgroundImage"), System.Drawing.Image)
+        Me.MemoryVButton.Location = New System.Drawing.Point(102, 239)
+        Me.MemoryVButton.Name = "Com_b"
+        Me.MemoryVButton.Size = New System.Drawing.Size(41, 25)
+        Me.MemoryVButton.TabIndex = 132
+        Me.MemoryVButton.TabStop = False
         '
-        'FunctionAButton
+        'MemoryUButton
         '
-        Me.FunctionAButton.BackgroundImage = CType(resources.GetObject("Com_a.BackgroundImage"), System.Drawing.Image)
-        Me.FunctionAButton.Location = New System.Drawing.Point(55, 239)
-        Me.FunctionAButton.Name = "Com_a"
-        Me.FunctionAButton.Size = New System.Drawing.Size(41, 25)
-        Me.FunctionAButton.TabIndex = 133
-        Me.FunctionAButton.TabStop = False
+        Me.MemoryUButton.BackgroundImage = CType(resources.GetObject("Com_a.BackgroundImage"), System.Drawing.Image)
+        Me.MemoryUButton.Location = New System.Drawing.Point(55, 239)
+        Me.MemoryUButton.Name = "Com_a"
+        Me.MemoryUButton.Size = New System.Drawing.Size(41, 25)
+        Me.MemoryUButton.TabIndex = 133
+        Me.MemoryUButton.TabStop = False
         '
         'AnsButton
         '
@@ -644,7 +644,7 @@ Partial Class CalculatorForm
         Me.GroupFushu.Controls.Add(Me.Button_fu)
         Me.GroupFushu.Controls.Add(Me.Button_fu2)
         Me.GroupFushu.Controls.Add(Me.Button_fu1)
-        Me.GroupFushu.Controls.Add(Me.PairCheckBox)
+        Me.GroupFushu.Controls.Add(Me.PiCheckBox)
         Me.GroupFushu.Controls.Add(Me.LabelFs10)
         Me.GroupFushu.Controls.Add(Me.LabelFs12)
         Me.GroupFushu.Controls.Add(Me.LabelFs11)
@@ -652,7 +652,7 @@ Partial Class CalculatorForm
         Me.GroupFushu.Controls.Add(Me.LabelFs09)
         Me.GroupFushu.Controls.Add(Me.TBfur1)
         Me.GroupFushu.Controls.Add(Me.LabelFs06)
-        Me.GroupFushu.Controls.Add(Me.ComplexRealBox1)
+        Me.GroupFushu.Controls.Add(Me.ComplexArgumentBox1)
         Me.GroupFushu.Controls.Add(Me.LabelFs05)
         Me.GroupFushu.Controls.Add(Me.TBfur)
         Me.GroupFushu.Controls.Add(Me.LabelFs04)
@@ -660,11 +660,11 @@ Partial Class CalculatorForm
         Me.GroupFushu.Controls.Add(Me.LabelFs07)
         Me.GroupFushu.Controls.Add(Me.LabelFs03)
         Me.GroupFushu.Controls.Add(Me.LabelFs08)
-        Me.GroupFushu.Controls.Add(Me.ComplexXBox)
+        Me.GroupFushu.Controls.Add(Me.ComplexImaginaryBox)
         Me.GroupFushu.Controls.Add(Me.LabelFs13)
-        Me.GroupFushu.Controls.Add(Me.ComplexRealBox)
+        Me.GroupFushu.Controls.Add(Me.ComplexArgumentBox)
         Me.GroupFushu.Controls.Add(Me.LabelFs02)
-        Me.GroupFushu.Controls.Add(Me.ComplexRealBox2)
+        Me.GroupFushu.Controls.Add(Me.ComplexArgumentBox2)
         Me.GroupFushu.Location = New System.Drawing.Point(6, 9)
         Me.GroupFushu.Name = "GroupFushu"
         Me.GroupFushu.Size = New System.Drawing.Size(356, 146)

@@ -598,9 +598,9 @@ err:
     ''' <summary>
     ''' (a+bi)(c+di) = (ac-bd) + (ad+bc)i. For example (1+2i)(3+4i) gives -5+10i.
     ''' </summary>
-    Function fscheng(ByVal fs1 As fushu, ByVal fs2 As fushu) As fushu
-        fscheng.RealPart = CStr(CDbl(fs1.RealPart) * CDbl(fs2.RealPart) - CDbl(fs1.ImaginaryPart) * CDbl(fs2.ImaginaryPart))
-        fscheng.ImaginaryPart = CStr(CDbl(fs1.RealPart) * CDbl(fs2.ImaginaryPart) + CDbl(fs1.ImaginaryPart) * CDbl(fs2.RealPart))
+    Function MultiplyComplex(ByVal fs1 As fushu, ByVal fs2 As fushu) As fushu
+        MultiplyComplex.RealPart = CStr(CDbl(fs1.RealPart) * CDbl(fs2.RealPart) - CDbl(fs1.ImaginaryPart) * CDbl(fs2.ImaginaryPart))
+        MultiplyComplex.ImaginaryPart = CStr(CDbl(fs1.RealPart) * CDbl(fs2.ImaginaryPart) + CDbl(fs1.ImaginaryPart) * CDbl(fs2.RealPart))
     End Function
 
 End Class

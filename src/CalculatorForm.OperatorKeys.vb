@@ -33,8 +33,8 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 小数点（.）；↑通过列表载入已存储的表达式（Shift+.）"
     End Sub
 
-    Private Sub FaButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseDown
-        FaButton.Image = My.Resources.kuang2
+    Private Sub FunctionFaButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFaButton.MouseDown
+        FunctionFaButton.Image = My.Resources.kuang2
         ' Custom functions exist only in real mode. In complex mode the button does nothing but
         ' move focus back to Check1.
         If Optionshi.Checked Then
@@ -78,12 +78,12 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub FaButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FaButton.MouseLeave
-        FaButton.Image = My.Resources.null
+    Private Sub FunctionFaButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFaButton.MouseLeave
+        FunctionFaButton.Image = My.Resources.null
     End Sub
 
-    Private Sub FaButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FaButton.MouseMove
-        FaButton.Image = My.Resources.kuang
+    Private Sub FunctionFaButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFaButton.MouseMove
+        FunctionFaButton.Image = My.Resources.kuang
         ' The help text for this button is read from the fas and fes settings rather than fixed
         ' text.
         LabelHelp.Text = " " & My.Settings.CotangentFunctionName & "，↑" & My.Settings.CustomFunctionEName
@@ -371,8 +371,8 @@ Partial Friend Class CalculatorForm
         LabelHelp.Text = " 正弦函数（S），↑双曲正弦（H）"
     End Sub
 
-    Private Sub DegreeModeButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseDown
-        DegreeModeButton.Image = My.Resources.kuang2
+    Private Sub DegreesButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreesButton.MouseDown
+        DegreesButton.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             If Check1.Checked = True Then
                 Text1.Text &= "rad"
@@ -384,12 +384,12 @@ Partial Friend Class CalculatorForm
         Check1.Select()
     End Sub
 
-    Private Sub DegreeModeButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreeModeButton.MouseLeave
-        DegreeModeButton.Image = My.Resources.null
+    Private Sub DegreesButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DegreesButton.MouseLeave
+        DegreesButton.Image = My.Resources.null
     End Sub
 
-    Private Sub DegreeModeButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreeModeButton.MouseMove
-        DegreeModeButton.Image = My.Resources.kuang
+    Private Sub DegreesButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DegreesButton.MouseMove
+        DegreesButton.Image = My.Resources.kuang
         LabelHelp.Text = " 弧度转角度函数（D），↑角度转弧度函数（Shift+D）"
     End Sub
 
@@ -552,12 +552,12 @@ Partial Friend Class CalculatorForm
     End Sub
 
     Private Sub Option3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option3.CheckedChanged
-        ' PercentLabel shows P or C depending on which of Option3 and Option8 is checked.
-        If Option3.Checked Then PercentLabel.Text = "P"
+        ' PermutationLabel shows P or C depending on which of Option3 and Option8 is checked.
+        If Option3.Checked Then PermutationLabel.Text = "P"
     End Sub
 
     Private Sub Option8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option8.CheckedChanged
-        If Option8.Checked Then PercentLabel.Text = "C"
+        If Option8.Checked Then PermutationLabel.Text = "C"
     End Sub
 
     Private Sub Text1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Text1.GotFocus

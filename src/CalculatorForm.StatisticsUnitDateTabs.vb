@@ -298,7 +298,7 @@ L0:
 
     Private Sub ButtonTyin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTyin.Click
         On Error GoTo L0
-        JDay()
+        ClampLunarDateInputs()
         Dim j As String
         Dim y, m, d As Int16
         Dim cy As String = ""
@@ -318,7 +318,7 @@ L0:
 
     Private Sub ButtonTyang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTyang.Click
         On Error GoTo L0
-        JDay()
+        ClampLunarDateInputs()
         Dim j As String
         Dim y, m, d As Int16
         Dim r As Boolean
@@ -349,14 +349,14 @@ L0:
             ' j starts at -1 so both end dates are excluded; each ticked box adds one end back.
             ' For example, Jan 1 to Jan 3 gives DateDiff 2, so the result is 1 with no boxes
             ' ticked and 3 with both. Abs makes the order of the two pickers irrelevant.
-            TextTJG.Text = Math.Abs(DateDiff(datei, StartDatePicker.Value, DatePickerTwo.Value)) + j
+            TextTJG.Text = Math.Abs(DateDiff(datei, StartDatePicker.Value, EndDatePicker.Value)) + j
             ' A zero-day span with neither box ticked comes out as -1, which is raised to 0 here.
             If TextTJG.Text < 0 Then TextTJG.Text = "0"
         Else
-            TextTJG.Text = Math.Abs(DateDiff(datei, StartDatePicker.Value, DatePickerTwo.Value))
+            TextTJG.Text = Math.Abs(DateDiff(datei, StartDatePicker.Value, EndDatePicker.Value))
         End If
         _answer.RealPart = TextTJG.Text
-        Text9.Text = "从 " & StartDatePicker.Text & " 到 " & DatePickerTwo.Text & " 总共 " & TextTJG.Text & Me.LabelTJG.Text & vbCrLf & Text9.Text
+        Text9.Text = "从 " & StartDatePicker.Text & " 到 " & EndDatePicker.Text & " 总共 " & TextTJG.Text & Me.LabelTJG.Text & vbCrLf & Text9.Text
         Exit Sub
 L0:
         MsgBox("错误！", MsgBoxStyle.Exclamation)

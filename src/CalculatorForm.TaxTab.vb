@@ -275,7 +275,7 @@ ErrorHandler:
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
                 TextCunHL.Text = My.Settings.InterestRateH
-                CB2bian()
+                UpdateDepositTerm()
             Case "整存整取"
                 ComboCunN.Enabled = True
                 ComboCunN.Text = "一年"
@@ -288,7 +288,7 @@ ErrorHandler:
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
                 TextCunHL.Text = My.Settings.InterestRateH
-                CB2bian()
+                UpdateDepositTerm()
             Case "零存整取"
                 ComboCunN.Enabled = True
                 ComboCunN.Text = "一年"
@@ -305,7 +305,7 @@ ErrorHandler:
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
                 TextCunHL.Text = My.Settings.InterestRateH
-                CB2bian()
+                UpdateDepositTerm()
             ' For this type, TextCunHL and its label hold the interest withdrawal interval in
             ' months (3 by default) instead of the demand rate.
             Case "存本取息"
@@ -322,7 +322,7 @@ ErrorHandler:
                 RadioCunLixi.Text = "逾期利息："
                 RadioCunXiSui.Text = "逾期利息税："
                 TextCunHL.Text = "3"
-                CB2bian()
+                UpdateDepositTerm()
             Case "教育储蓄"
                 ComboCunN.Enabled = True
                 ComboCunN.Text = "一年"
@@ -337,7 +337,7 @@ ErrorHandler:
                 RadioCunLixi.Text = "存款利息："
                 RadioCunXiSui.Text = "利 息 税："
                 TextCunHL.Text = My.Settings.InterestRateH
-                CB2bian()
+                UpdateDepositTerm()
             Case Else
                 ComboCunN.Enabled = False
                 TextCunLilv.Text = "0"

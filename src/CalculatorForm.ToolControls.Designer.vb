@@ -4,12 +4,12 @@ Partial Class CalculatorForm
     Friend WithEvents RBjin As System.Windows.Forms.RadioButton
     Friend WithEvents EqualInterestRadio As System.Windows.Forms.RadioButton
     Friend WithEvents LabelDaifs As System.Windows.Forms.Label
-    Friend WithEvents RateInputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents PaymentTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TermInputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ResultTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents PrincipalInputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents InterestOnlyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents MonthlyInterestTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalRepaymentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MonthlyPrincipalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalInterestTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MonthlyPaymentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MonthlyInterestRadio As System.Windows.Forms.RadioButton
     Friend WithEvents RBDaize As System.Windows.Forms.RadioButton
     Friend WithEvents RBDaiben As System.Windows.Forms.RadioButton
     Friend WithEvents RBDaixiz As System.Windows.Forms.RadioButton
@@ -42,7 +42,7 @@ Partial Class CalculatorForm
     Public WithEvents Option3 As System.Windows.Forms.RadioButton
     Public WithEvents Option8 As System.Windows.Forms.RadioButton
     Public WithEvents Textn As System.Windows.Forms.TextBox
-    Public WithEvents PercentLabel As System.Windows.Forms.Label
+    Public WithEvents PermutationLabel As System.Windows.Forms.Label
     Public WithEvents Textr As System.Windows.Forms.TextBox
     Friend WithEvents TextPailie As System.Windows.Forms.TextBox
     Friend WithEvents ButtonPailie As System.Windows.Forms.Button
@@ -81,7 +81,7 @@ Partial Class CalculatorForm
     Friend WithEvents GroupZi As System.Windows.Forms.GroupBox
     Friend WithEvents ButtonZi As System.Windows.Forms.Button
     Friend WithEvents TextZi As System.Windows.Forms.TextBox
-    Friend WithEvents FeedbackPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents FunctionFbButton As System.Windows.Forms.PictureBox
     Friend WithEvents TabPImage As System.Windows.Forms.TabPage
     Friend WithEvents PictureHan As System.Windows.Forms.PictureBox
     Friend WithEvents LabelHan As System.Windows.Forms.Label

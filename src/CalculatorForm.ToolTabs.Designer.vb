@@ -163,60 +163,60 @@ Partial Class CalculatorForm
         Me.Bjishuandai.Text = "计算(&J)"
         Me.Bjishuandai.UseVisualStyleBackColor = True
         '
-        'RateInputTextBox
+        'MonthlyInterestTextBox
         '
-        Me.RateInputTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.RateInputTextBox.Location = New System.Drawing.Point(378, 131)
-        Me.RateInputTextBox.Name = "RateInputTextBox"
-        Me.RateInputTextBox.ReadOnly = True
-        Me.RateInputTextBox.Size = New System.Drawing.Size(100, 21)
-        Me.RateInputTextBox.TabIndex = 16
+        Me.MonthlyInterestTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.MonthlyInterestTextBox.Location = New System.Drawing.Point(378, 131)
+        Me.MonthlyInterestTextBox.Name = "MonthlyInterestTextBox"
+        Me.MonthlyInterestTextBox.ReadOnly = True
+        Me.MonthlyInterestTextBox.Size = New System.Drawing.Size(100, 21)
+        Me.MonthlyInterestTextBox.TabIndex = 16
         '
-        'PaymentTextBox
+        'TotalRepaymentTextBox
         '
-        Me.PaymentTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.PaymentTextBox.Location = New System.Drawing.Point(378, 181)
-        Me.PaymentTextBox.Name = "PaymentTextBox"
-        Me.PaymentTextBox.ReadOnly = True
-        Me.PaymentTextBox.Size = New System.Drawing.Size(100, 21)
-        Me.PaymentTextBox.TabIndex = 15
+        Me.TotalRepaymentTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.TotalRepaymentTextBox.Location = New System.Drawing.Point(378, 181)
+        Me.TotalRepaymentTextBox.Name = "TotalRepaymentTextBox"
+        Me.TotalRepaymentTextBox.ReadOnly = True
+        Me.TotalRepaymentTextBox.Size = New System.Drawing.Size(100, 21)
+        Me.TotalRepaymentTextBox.TabIndex = 15
         '
-        'TermInputTextBox
+        'MonthlyPrincipalTextBox
         '
-        Me.TermInputTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.TermInputTextBox.Location = New System.Drawing.Point(378, 106)
-        Me.TermInputTextBox.Name = "TermInputTextBox"
-        Me.TermInputTextBox.ReadOnly = True
-        Me.TermInputTextBox.Size = New System.Drawing.Size(100, 21)
-        Me.TermInputTextBox.TabIndex = 17
+        Me.MonthlyPrincipalTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.MonthlyPrincipalTextBox.Location = New System.Drawing.Point(378, 106)
+        Me.MonthlyPrincipalTextBox.Name = "MonthlyPrincipalTextBox"
+        Me.MonthlyPrincipalTextBox.ReadOnly = True
+        Me.MonthlyPrincipalTextBox.Size = New System.Drawing.Size(100, 21)
+        Me.MonthlyPrincipalTextBox.TabIndex = 17
         '
-        'ResultTextBox
+        'TotalInterestTextBox
         '
-        Me.ResultTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.ResultTextBox.Location = New System.Drawing.Point(378, 156)
-        Me.ResultTextBox.Name = "ResultTextBox"
-        Me.ResultTextBox.ReadOnly = True
-        Me.ResultTextBox.Size = New System.Drawing.Size(100, 21)
-        Me.ResultTextBox.TabIndex = 19
+        Me.TotalInterestTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.TotalInterestTextBox.Location = New System.Drawing.Point(378, 156)
+        Me.TotalInterestTextBox.Name = "TotalInterestTextBox"
+        Me.TotalInterestTextBox.ReadOnly = True
+        Me.TotalInterestTextBox.Size = New System.Drawing.Size(100, 21)
+        Me.TotalInterestTextBox.TabIndex = 19
         '
-        'PrincipalInputTextBox
+        'MonthlyPaymentTextBox
         '
-        Me.PrincipalInputTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.PrincipalInputTextBox.Location = New System.Drawing.Point(378, 81)
-        Me.PrincipalInputTextBox.Name = "PrincipalInputTextBox"
-        Me.PrincipalInputTextBox.ReadOnly = True
-        Me.PrincipalInputTextBox.Size = New System.Drawing.Size(100, 21)
-        Me.PrincipalInputTextBox.TabIndex = 18
+        Me.MonthlyPaymentTextBox.BackColor = System.Drawing.SystemColors.Window
+        Me.MonthlyPaymentTextBox.Location = New System.Drawing.Point(378, 81)
+        Me.MonthlyPaymentTextBox.Name = "MonthlyPaymentTextBox"
+        Me.MonthlyPaymentTextBox.ReadOnly = True
+        Me.MonthlyPaymentTextBox.Size = New System.Drawing.Size(100, 21)
+        Me.MonthlyPaymentTextBox.TabIndex = 18
         '
-        'InterestOnlyRadio
+        'MonthlyInterestRadio
         '
-        Me.InterestOnlyRadio.AutoSize = True
-        Me.InterestOnlyRadio.Location = New System.Drawing.Point(272, 133)
-        Me.InterestOnlyRadio.Name = "InterestOnlyRadio"
-        Me.InterestOnlyRadio.Size = New System.Drawing.Size(107, 16)
-        Me.InterestOnlyRadio.TabIndex = 13
-        Me.InterestOnlyRadio.Text = "其 中  利 息："
-        Me.InterestOnlyRadio.UseVisualStyleBackColor = True
+        Me.MonthlyInterestRadio.AutoSize = True
+        Me.MonthlyInterestRadio.Location = New System.Drawing.Point(272, 133)
+        Me.MonthlyInterestRadio.Name = "MonthlyInterestRadio"
+        Me.MonthlyInterestRadio.Size = New System.Drawing.Size(107, 16)
+        Me.MonthlyInterestRadio.TabIndex = 13
+        Me.MonthlyInterestRadio.Text = "其 中  利 息："
+        Me.MonthlyInterestRadio.UseVisualStyleBackColor = True
         '
         'RBDaize
         '
@@ -442,7 +442,7 @@ Partial Class CalculatorForm
         Me.GroupPailei.Controls.Add(Me.Option3)
         Me.GroupPailei.Controls.Add(Me.Option8)
         Me.GroupPailei.Controls.Add(Me.Textn)
-        Me.GroupPailei.Controls.Add(Me.PercentLabel)
+        Me.GroupPailei.Controls.Add(Me.PermutationLabel)
         Me.GroupPailei.Controls.Add(Me.Textr)
         Me.GroupPailei.Location = New System.Drawing.Point(8, 6)
         Me.GroupPailei.Name = "GroupPailei"
@@ -512,18 +512,18 @@ Partial Class CalculatorForm
         Me.Textn.Size = New System.Drawing.Size(42, 14)
         Me.Textn.TabIndex = 55
         '
-        'PercentLabel
+        'PermutationLabel
         '
-        Me.PercentLabel.BackColor = System.Drawing.Color.Transparent
-        Me.PercentLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PercentLabel.Font = New System.Drawing.Font("Times New Roman", 42.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PercentLabel.ForeColor = System.Drawing.Color.Red
-        Me.PercentLabel.Location = New System.Drawing.Point(88, 17)
-        Me.PercentLabel.Name = "PercentLabel"
-        Me.PercentLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PercentLabel.Size = New System.Drawing.Size(41, 57)
-        Me.PercentLabel.TabIndex = 53
-        Me.PercentLabel.Text = "P"
+        Me.PermutationLabel.BackColor = System.Drawing.Color.Transparent
+        Me.PermutationLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.PermutationLabel.Font = New System.Drawing.Font("Times New Roman", 42.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PermutationLabel.ForeColor = System.Drawing.Color.Red
+        Me.PermutationLabel.Location = New System.Drawing.Point(88, 17)
+        Me.PermutationLabel.Name = "PermutationLabel"
+        Me.PermutationLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PermutationLabel.Size = New System.Drawing.Size(41, 57)
+        Me.PermutationLabel.TabIndex = 53
+        Me.PermutationLabel.Text = "P"
         '
         'Textr
         '
@@ -837,18 +837,18 @@ Partial Class CalculatorForm
         Me.Tab_jsq.ResumeLayout(False)
         Me.TabPMain.ResumeLayout(False)
         Me.TabPMain.PerformLayout()
-        CType(Me.FeedbackPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FunctionFbButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PrecisionUpDown, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PiButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ModeButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SecondaryButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ModuloButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ExponentButton, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Frame2.ResumeLayout(False)
         Me.Frame2.PerformLayout()
         Me.Frame1.ResumeLayout(False)
         Me.Frame1.PerformLayout()
         CType(Me.Com_sum, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Comdeng, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FaButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FunctionFaButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_atan, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_acos, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_asin, System.ComponentModel.ISupportInitialize).EndInit()
@@ -861,18 +861,18 @@ Partial Class CalculatorForm
         CType(Me.Com_Sums, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NaturalLogButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FunctionFdButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MemoryClearButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DegreeModeButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MemoryAddButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DegreesButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MemoryRecallButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FunctionFcButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_kailifang, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FunctionFgButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FunctionManagerButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_Copy, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_paste, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DeleteButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClearButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BackspaceButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FunctionAButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RangeArrowButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MemoryWButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MemoryVButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MemoryUButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AnsButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ImaginaryUnitButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Com_dian, System.ComponentModel.ISupportInitialize).EndInit()

@@ -308,8 +308,8 @@ L0:
     ''' Check1 picks ff instead of fb. CheckCun picks saving the current expression instead of
     ''' inserting the function name into the input.
     ''' </summary>
-    Private Sub FeedbackPictureBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseDown
-        FeedbackPictureBox.Image = My.Resources.kuang2
+    Private Sub FunctionFbButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFbButton.MouseDown
+        FunctionFbButton.Image = My.Resources.kuang2
         If Optionshi.Checked Then
             If Check1.Checked Then
                 If CheckCun.Checked Then
@@ -345,15 +345,15 @@ L0:
         End If
         Check1.Select()
     End Sub
-    Private Sub FeedbackPictureBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FeedbackPictureBox.MouseLeave
-        FeedbackPictureBox.Image = My.Resources.null
+    Private Sub FunctionFbButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionFbButton.MouseLeave
+        FunctionFbButton.Image = My.Resources.null
     End Sub
-    Private Sub FeedbackPictureBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FeedbackPictureBox.MouseMove
-        FeedbackPictureBox.Image = My.Resources.kuang
+    Private Sub FunctionFbButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FunctionFbButton.MouseMove
+        FunctionFbButton.Image = My.Resources.kuang
         LabelHelp.Text = " " & My.Settings.SecantFunctionName & "，↑" & My.Settings.CustomFunctionFName
     End Sub
     Private Sub ComboCunN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboCunN.TextChanged
-        CB2bian()
+        UpdateDepositTerm()
     End Sub
     Private Sub CheckCun_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CheckCun.MouseMove
         LabelHelp.Text = " 保存变量值、表达式及自定义函数"

@@ -15,15 +15,15 @@ Partial Class CalculatorForm
 
     Dim IsEnters As Boolean = False
     Dim _sum As Double = 0
-    Dim _deltaSum As Double = 0
-    Dim _pendingValue As Double = 0
+    Dim _reciprocalSum As Double = 0
+    Dim _squareSum As Double = 0
     ''' <summary>
     ''' Starts at 1, not 0, because 1 leaves the first factor unchanged; a start of 0 would make any
     ''' product 0.
     ''' </summary>
     Dim _product As Double = 1
     Dim _deviationSum As Double = 0
-    Dim _divisor As Double = 0
+    Dim _squaredDeviationSum As Double = 0
     ''' <summary>
     ''' VB gives the upper bound, not the length, so this array starts with one element, num(0),
     ''' rather than being empty.

@@ -6,7 +6,7 @@ Public Class CalculatorJobTests
         f.CheckCun.Checked = True
         Press(f.MemoryRecallButton)
         Assert.StartsWith("存储器变量：M = 6", f.Text9.Text)
-        Press(f.MemoryClearButton)
+        Press(f.MemoryAddButton)
         Assert.StartsWith("存储器变量：M = 12", f.Text9.Text)
         Assert.Equal("12", Calc(f, "ｍ"))
         Type(f, ChrW(19))
@@ -22,14 +22,14 @@ Public Class CalculatorJobTests
     Public Sub MemoriesUVWAreKeptInSettings()
         Dim f = NewForm()
         Calc(f, "7")
-        For Each key In {f.FunctionAButton, f.BackspaceButton, f.ClearButton}
+        For Each key In {f.MemoryUButton, f.MemoryVButton, f.MemoryWButton}
             f.CheckCun.Checked = True
             Press(key)
         Next
         Assert.Equal({"7", "7", "7"}, {App.Settings.UpperBoundS, App.Settings.WindowS, App.Settings.ViewS})
         Dim g = NewForm()
         g.Check1.Checked = True
-        Press(g.BackspaceButton)
+        Press(g.MemoryVButton)
         Assert.Equal("7", g.Text1.Text)
         Assert.Equal("21", Calc(g, "ｕ+ｖ+ｗ"))
     End Sub

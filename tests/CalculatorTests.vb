@@ -47,7 +47,7 @@ Public Class NumberSymbolTests
     Public Sub InfinityKeyAndDivisionByZero()
         Dim f = NewForm()
         f.Check1.Checked = True
-        Press(f.SecondaryButton)
+        Press(f.ExponentButton)
         Assert.Equal("∞", f.Text1.Text)
         Press(f.Comdeng)
         Assert.Equal("正无穷大", f.Text2.Text)
@@ -60,7 +60,7 @@ Public Class FunctionManagerTests
     <Fact>
     Public Sub BreakpointAndPieceAreSavedAndEvaluated()
         Dim f = NewForm()
-        OnModal(Sub() Press(f.FunctionFgButton), Sub(d)
+        OnModal(Sub() Press(f.FunctionManagerButton), Sub(d)
                                                      Dim m = DirectCast(d, FunctionManagerForm)
                                                      m.CombFx.SelectedIndex = 0
                                                      m.BreakpointTextBox.Text = "5"

@@ -50,22 +50,22 @@ Public Class ConversionTabTests
     <Fact>
     Public Sub ComplexRectangularAndPolar()
         Dim f = NewForm()
-        f.TBfus.Text = "1" : f.ComplexXBox.Text = "-1"
+        f.TBfus.Text = "1" : f.ComplexImaginaryBox.Text = "-1"
         Click(f.Button_fu1)
-        Assert.Equal({"1.41421", "-0.25"}, {f.TBfur.Text, f.ComplexRealBox.Text})
-        f.PairCheckBox.Checked = False
+        Assert.Equal({"1.41421", "-0.25"}, {f.TBfur.Text, f.ComplexArgumentBox.Text})
+        f.PiCheckBox.Checked = False
         Click(f.Button_fu1)
-        Assert.Equal("-0.7854", f.ComplexRealBox.Text)
-        f.PairCheckBox.Checked = True
-        f.TBfur.Text = "2" : f.ComplexRealBox.Text = "0.5"
+        Assert.Equal("-0.7854", f.ComplexArgumentBox.Text)
+        f.PiCheckBox.Checked = True
+        f.TBfur.Text = "2" : f.ComplexArgumentBox.Text = "0.5"
         Click(f.Button_fu2)
-        Assert.Equal({"0", "2"}, {f.TBfus.Text, f.ComplexXBox.Text})
-        f.PairCheckBox.Checked = False
-        f.TBfur.Text = "1" : f.ComplexRealBox.Text = CStr(0.75 * Math.PI)
+        Assert.Equal({"0", "2"}, {f.TBfus.Text, f.ComplexImaginaryBox.Text})
+        f.PiCheckBox.Checked = False
+        f.TBfur.Text = "1" : f.ComplexArgumentBox.Text = CStr(0.75 * Math.PI)
         Click(f.Button_fu2)
-        Assert.Equal({"-0.70711", "0.70711"}, {f.TBfus.Text, f.ComplexXBox.Text})
+        Assert.Equal({"-0.70711", "0.70711"}, {f.TBfus.Text, f.ComplexImaginaryBox.Text})
         Click(f.Button_fu)
-        Assert.Equal("", f.TBfur.Text & f.ComplexRealBox.Text & f.TBfus.Text & f.ComplexXBox.Text)
+        Assert.Equal("", f.TBfur.Text & f.ComplexArgumentBox.Text & f.TBfus.Text & f.ComplexImaginaryBox.Text)
     End Sub
 
     <Fact>

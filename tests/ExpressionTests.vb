@@ -30,7 +30,7 @@ Public Class ExpressionTests
         f.Text1.Text = "(x+1)^2"
         f.CheckCun.Checked = True
         f.Check1.Checked = True
-        Press(f.FaButton)
+        Press(f.FunctionFaButton)
         Assert.Equal("0<∞$(X+1)^2", App.Settings.CustomFunctionE)
         Assert.Equal("9", Calc(NewForm(), "fe2"))
     End Sub

@@ -22,7 +22,7 @@ Public Class FinanceTests
         f.ComboCunN.SelectedItem = "一年"
         Assert.Equal("3.87", f.TextCunLilv.Text)
         f.DepositDatePicker.Value = #1/1/2020#
-        f.DepositPickerSecond.Value = #1/1/2021#
+        f.WithdrawalDatePicker.Value = #1/1/2021#
         f.TextCunE.Text = "10000"
         Click(f.ButtonCun)
         Assert.Equal({"387", "10387"}, {f.TextCunLixi.Text, f.TextCunHe.Text})
@@ -38,18 +38,18 @@ Public Class FinanceTests
         Assert.Equal("7.2", f.TBlilv.Text)
         f.TBdaikuan.Text = "120000" : f.TBlilv.Text = "6"
         Click(f.Bjishuandai)
-        Assert.Equal(10327.97, Math.Round(Val(f.PrincipalInputTextBox.Text), 2))
+        Assert.Equal(10327.97, Math.Round(Val(f.MonthlyPaymentTextBox.Text), 2))
         f.RBjin.Checked = True
         f.NumYue.Value = 1
         Click(f.Bjishuandai)
-        Assert.Equal(10600, Val(f.PrincipalInputTextBox.Text))
-        Assert.Equal(3900, Val(f.ResultTextBox.Text))
+        Assert.Equal(10600, Val(f.MonthlyPaymentTextBox.Text))
+        Assert.Equal(3900, Val(f.TotalInterestTextBox.Text))
         OnModal(Sub() Click(f.ButtonDaiSave), Sub(box) box.Close())
         Assert.Equal(6.0, App.Settings.dailv1)
         f.RBGong.Checked = True
         Assert.Equal("4.32", f.TBlilv.Text)
         Click(f.Bqingchudai)
-        Assert.Equal("", f.TBdaikuan.Text & f.PrincipalInputTextBox.Text & f.ResultTextBox.Text)
+        Assert.Equal("", f.TBdaikuan.Text & f.MonthlyPaymentTextBox.Text & f.TotalInterestTextBox.Text)
     End Sub
 End Class
 
@@ -81,7 +81,7 @@ Public Class StatisticsAndDateTests
     Public Sub DaysMonthsAndDatesFromACount()
         Dim f = NewForm()
         f.StartDatePicker.Value = #1/1/2024#
-        f.DatePickerTwo.Value = #3/1/2024#
+        f.EndDatePicker.Value = #3/1/2024#
         Click(f.ButtonTS)
         Assert.Equal("61", f.TextTJG.Text)
         f.CheckTShou.Checked = False : f.CheckTmo.Checked = False
@@ -92,7 +92,7 @@ Public Class StatisticsAndDateTests
         Assert.Equal("2", f.TextTJG.Text)
         f.TextTJG.Text = "3"
         Click(f.ButtonT2)
-        Assert.Equal(#4/1/2024#, f.DatePickerTwo.Value.Date)
+        Assert.Equal(#4/1/2024#, f.EndDatePicker.Value.Date)
         f.RBday.Checked = True
         f.CheckTShou.Checked = True : f.CheckTmo.Checked = True
         f.TextTJG.Text = "10"
