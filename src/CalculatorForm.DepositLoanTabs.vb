@@ -44,10 +44,10 @@ Partial Friend Class CalculatorForm
             Case "活期储蓄"
                 ' Rates are annual percentages over a 360-day year: 10000 * 0.35 * 360 / 36000 =
                 ' 35.
-                TextCunLixi.Text = CStr(Math.Round(CDbl(base * year1 * shijian / 36000), 2))  '保留小数
+                TextCunLixi.Text = CStr(Math.Round(base * year1 * shijian / 36000, 2))  '保留小数
                 TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                 TextCunLixiS.Text = CStr(CDbl(TextCunLixi.Text) - CDbl(TextCunXiSui.Text))
-                TextCunHe.Text = CStr(CDbl(base) + CDbl(TextCunLixiS.Text))
+                TextCunHe.Text = CStr(base + CDbl(TextCunLixiS.Text))
                 Y_n = "☆  您在" & CStr(year2) & "年" & CStr(month) & "月" & CStr(S_day) & "日存入活期储蓄" & TextCunE.Text & "元，在" & CStr(S_year) & "年" & CStr(S_month) & "月" & CStr(scale) & "日取款时应得利息为" & TextCunLixiS.Text & "元"
 
             Case "定活两便"
@@ -56,27 +56,27 @@ Partial Friend Class CalculatorForm
                 ' TextCunLilv.
                 If shijian < 90 Then
                     TextCunLilv.Text = CStr(year1)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * year1 * shijian / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * year1 * shijian / 36000, 2))
                 ElseIf shijian < 180 Then
                     TextCunLilv.Text = CStr(My.Settings.DepositInterestRateB)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.DepositInterestRateB * 0.6 * shijian / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * My.Settings.DepositInterestRateB * 0.6 * shijian / 36000, 2))
                 ElseIf shijian < 360 Then
                     TextCunLilv.Text = CStr(My.Settings.DepositInterestRate)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.DepositInterestRate * 0.6 * shijian / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * My.Settings.DepositInterestRate * 0.6 * shijian / 36000, 2))
                 Else
                     TextCunLilv.Text = CStr(My.Settings.lilvd1)
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.lilvd1 * 0.6 * shijian / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * My.Settings.lilvd1 * 0.6 * shijian / 36000, 2))
                 End If
                 TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                 TextCunLixiS.Text = CStr(CDbl(TextCunLixi.Text) - CDbl(TextCunXiSui.Text))
-                TextCunHe.Text = CStr(CDbl(base) + CDbl(TextCunLixiS.Text))
+                TextCunHe.Text = CStr(base + CDbl(TextCunLixiS.Text))
                 Y_n = "☆  您在" & CStr(year2) & "年" & CStr(month) & "月" & CStr(S_day) & "日存入定活两便储蓄" & TextCunE.Text & "元，在" & CStr(S_year) & "年" & CStr(S_month) & "月" & CStr(scale) & "日取款时应得利息为" & TextCunLixiS.Text & "元"
 
             Case "通知存款"
-                TextCunLixi.Text = CStr(Math.Round(CDbl(base * lilv * shijian / 36000), 2))  '保留小数
+                TextCunLixi.Text = CStr(Math.Round(base * lilv * shijian / 36000, 2))  '保留小数
                 TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                 TextCunLixiS.Text = CStr(CDbl(TextCunLixi.Text) - CDbl(TextCunXiSui.Text))
-                TextCunHe.Text = CStr(CDbl(base) + CDbl(TextCunLixiS.Text))
+                TextCunHe.Text = CStr(base + CDbl(TextCunLixiS.Text))
                 Y_n = "☆  您在" & CStr(year2) & "年" & CStr(month) & "月" & CStr(S_day) & "日存入通知存款（" & ComboCunN.Text & "）" & TextCunE.Text & "元，在" & CStr(S_year) & "年" & CStr(S_month) & "月" & CStr(scale) & "日取款时应得利息为" & TextCunLixiS.Text & "元"
 
             Case "整存整取"
@@ -84,13 +84,13 @@ Partial Friend Class CalculatorForm
                 ' = 300) and only the days past maturity earn the current rate. An earlier
                 ' withdrawal earns the current rate throughout.
                 If shijian >= _depositTerm * 30 Then
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * lilv * _depositTerm / 1200 + base * year1 * (shijian - _depositTerm * 30) / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * lilv * _depositTerm / 1200 + base * year1 * (shijian - _depositTerm * 30) / 36000, 2))
                 Else
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * year1 * shijian / 36000), 2))
+                    TextCunLixi.Text = CStr(Math.Round(base * year1 * shijian / 36000, 2))
                 End If
                 TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                 TextCunLixiS.Text = CStr(CDbl(TextCunLixi.Text) - CDbl(TextCunXiSui.Text))
-                TextCunHe.Text = CStr(CDbl(base) + CDbl(TextCunLixiS.Text))
+                TextCunHe.Text = CStr(base + CDbl(TextCunLixiS.Text))
                 Y_n = "☆  您在" & CStr(year2) & "年" & CStr(month) & "月" & CStr(S_day) & "日存入整存整取" & ComboCunN.Text & "期储蓄" & TextCunE.Text & "元，到期时间为" & CStr(_maturityDate.Year) & "年" & CStr(_maturityDate.Month) & "月" & CStr(_maturityDate.Day) & "日，在" & CStr(S_year) & "年" & CStr(S_month) & "月" & CStr(scale) & "日取款时应得利息为" & TextCunLixiS.Text & "元"
 
             Case "零存整取"
@@ -119,23 +119,23 @@ Partial Friend Class CalculatorForm
                 ' (NaN), nothing is computed.
                 If (_depositTerm Mod CDbl(TextCunHL.Text) <> 0) Then Exit Sub
                 ' Interest per payout: 10000 * 3 * 2.4 / 1200 = 60.
-                TextCunJie.Text = CStr(Math.Round(CDbl(base * year1 * lilv / 1200), 2))  '每期支取利息
+                TextCunJie.Text = CStr(Math.Round(base * year1 * lilv / 1200, 2))  '每期支取利息
                 TextCunLei.Text = CStr(Math.Round(CDbl(TextCunJie.Text) * shuilv, 2)) '每期税额
                 ' Before maturity only the net box gets a value: current-rate interest scaled by
                 ' 0.8. Gross and tax show 0.
                 If (shijian < _depositTerm * 30) Then  '没有放够时间
                     TextCunLixi.Text = "0"
                     TextCunXiSui.Text = "0"
-                    TextCunLixiS.Text = CStr(Math.Round(CDbl(base * My.Settings.InterestRateH * shijian / 36000 * 0.8), 2))
+                    TextCunLixiS.Text = CStr(Math.Round(base * My.Settings.InterestRateH * shijian / 36000 * 0.8, 2))
                 Else
-                    TextCunLixi.Text = CStr(Math.Round(CDbl(base * My.Settings.InterestRateH * (shijian - _depositTerm * 30) / 36000 * 0.8), 2))  '这里实际上是到期后的利息。
+                    TextCunLixi.Text = CStr(Math.Round(base * My.Settings.InterestRateH * (shijian - _depositTerm * 30) / 36000 * 0.8, 2))  '这里实际上是到期后的利息。
                     TextCunXiSui.Text = CStr(Math.Round(CDbl(TextCunLixi.Text) * shuilv, 2))
                     ' Net payouts times the number of payouts (term / interval), plus net interest
                     ' for the days after maturity.
                     TextCunLixiS.Text = CStr((CDbl(TextCunJie.Text) - CDbl(TextCunLei.Text)) * (_depositTerm / year1) + CDbl(TextCunLixi.Text) - CDbl(TextCunXiSui.Text))
                 End If
 
-                TextCunHe.Text = CStr(CDbl(base) + CDbl(TextCunLixiS.Text))
+                TextCunHe.Text = CStr(base + CDbl(TextCunLixiS.Text))
                 Y_n = "☆  您在" & CStr(year2) & "年" & CStr(month) & "月" & CStr(S_day) & "日存入存本取息" & ComboCunN.Text & "期储蓄" & TextCunE.Text & "元，到期时间为" & CStr(_maturityDate.Year) & "年" & CStr(_maturityDate.Month) & "月" & CStr(_maturityDate.Day) & "日，每期支取利息" & TextCunJie.Text & "元，在" & CStr(S_year) & "年" & CStr(S_month) & "月" & CStr(scale) & "日取款时应得利息总和为" & TextCunLixiS.Text & "元"
 
             Case "教育储蓄"

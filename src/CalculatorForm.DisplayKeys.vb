@@ -11,8 +11,8 @@ Partial Class CalculatorForm
         ' Removes every line feed and carriage return so the expression stays on one line. The
         ' flag is cleared so later key-ups leave the text alone.
         If IsEnters = True Then
-            Text1.Text = Replace(Text1.Text, Chr(10), "")
-            Text1.Text = Replace(Text1.Text, Chr(13), "")
+            Text1.Text = Replace(Text1.Text, vbLf, "")
+            Text1.Text = Replace(Text1.Text, vbCr, "")
             IsEnters = False
         End If
 
@@ -92,7 +92,7 @@ Partial Class CalculatorForm
 
         End Select
         Exit Sub
-L1:     MsgBox("错误！", 48)
+L1:     MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Text2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Text2.LostFocus
@@ -247,7 +247,7 @@ L1:     MsgBox("错误！", 48)
         Check1.Select()
         Exit Sub
 
-L1:     MsgBox("错误！", 48)
+L1:     MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub MemoryAddButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryAddButton.MouseLeave
@@ -297,7 +297,7 @@ L1:     MsgBox("错误！", 48)
         End If
         Check1.Select()
         Exit Sub
-L1:     MsgBox("错误！", 48)
+L1:     MsgBox("错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub MemoryRecallButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemoryRecallButton.MouseLeave
@@ -446,7 +446,7 @@ L1:     MsgBox("错误！", 48)
         End If
         TBfur.Text = Round(_answer.Modulus, 5)
         Exit Sub
-L1:     MsgBox("复数转换错误！", 48)
+L1:     MsgBox("复数转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Button_fu2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_fu2.Click
@@ -465,7 +465,7 @@ L1:     MsgBox("复数转换错误！", 48)
         TBfus.Text = Round(Val(_answer.RealPart), 5)
         ComplexImaginaryBox.Text = Round(Val(_answer.ImaginaryPart), 5)
         Exit Sub
-L1:     MsgBox("复数转换错误！", 48)
+L1:     MsgBox("复数转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub ComplexArgumentBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComplexArgumentBox.TextChanged
@@ -506,7 +506,7 @@ L1:     MsgBox("复数转换错误！", 48)
             jinzhiming = "(十六进制）"
         End If
         Exit Sub
-L1:     MsgBox("十六进制转换错误！", 48)
+L1:     MsgBox("十六进制转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Radio_jz10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_jz10.CheckedChanged
@@ -523,7 +523,7 @@ L1:     MsgBox("十六进制转换错误！", 48)
             jinzhiming = "（十进制）"
         End If
         Exit Sub
-L1:     MsgBox("十进制转换错误！", 48)
+L1:     MsgBox("十进制转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Radio_jz8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_jz8.CheckedChanged
@@ -538,7 +538,7 @@ L1:     MsgBox("十进制转换错误！", 48)
             jinzhiming = "（八进制）"
         End If
         Exit Sub
-L1:     MsgBox("八进制转换错误！", 48)
+L1:     MsgBox("八进制转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Radio_jz2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_jz2.CheckedChanged
@@ -558,7 +558,7 @@ L1:     MsgBox("八进制转换错误！", 48)
             jinzhiming = "（二进制）"
         End If
         Exit Sub
-L1:     MsgBox("二进制转换错误！", 48)
+L1:     MsgBox("二进制转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
     ''' <summary>
@@ -601,7 +601,7 @@ L1:     MsgBox("二进制转换错误！", 48)
             Text_jiao3.Text & "." & Text_jiao4.Text & "″" & vbCrLf & Text9.Text
         End If
         Exit Sub
-L1:     MsgBox("角度转换错误！", 48)
+L1:     MsgBox("角度转换错误！", MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

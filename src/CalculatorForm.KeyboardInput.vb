@@ -193,7 +193,7 @@ Partial Class CalculatorForm
                 Text2.Text = "0"
             ' Operators are inserted with surrounding spaces, so one backspace removes only a
             ' single character: "3 + " becomes "3 +".
-            Case ChrW(8) : If Text1.Text = "" Then GoTo 2
+            Case vbBack : If Text1.Text = "" Then GoTo 2
                 Text1.Text = Microsoft.VisualBasic.Left(Text1.Text, (Text1.Text.Length - 1))
             Case vbCr, vbLf
                 ' The worker is started before CheckDuo is cleared. If RunWorkerAsync throws,

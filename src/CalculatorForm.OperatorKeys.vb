@@ -483,7 +483,7 @@ Partial Friend Class CalculatorForm
             CheckDuo.Enabled = False
             CheckDuo.Checked = False
         Else
-            Dim bd As String, x As String
+            Dim bd As String
             ' Both Latin X and x become the fullwidth ｘ before normalization, so the variable
             ' reaches NormalizeExpression in one form.
             Dim Ss As String = Text1.Text.Replace("X", "ｘ")
@@ -569,7 +569,7 @@ Partial Friend Class CalculatorForm
     Private Sub Text1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
         ' Both carriage return and line feed count as Enter. Ctrl+Enter delivers a line feed in
         ' KeyPress.
-        If e.KeyChar = Chr(10) Or e.KeyChar = vbCr Then
+        If e.KeyChar = vbLf Or e.KeyChar = vbCr Then
             Expression = NormalizeExpression(Text1.Text, False)
 
             ' Here the mapping to fullwidth ｘ runs after NormalizeExpression, so the normalizer

@@ -50,7 +50,7 @@ Partial Friend Class CalculatorForm
 					If hs(kh) <> "" Then sm = CStr(ApplyFunction(hs(kh), sm))
 					hs(kh) = ""
 					If jcf(kh) = "^" Then sm = CStr(jc(kh) ^ CDbl(sm))
-					If jcf(kh) = "√" Then sm = CStr((CDbl(sm)) ^ (1 / jc(kh)))
+					If jcf(kh) = "√" Then sm = CStr(CDbl(sm) ^ (1 / jc(kh)))
 					jcf(kh) = ""
 					jc(kh) = 1
 					If mdf(kh) = "*" Then sm = CStr(md(kh) * CDbl(sm)) '看看门牌上写的,处理前面的乘法
@@ -74,7 +74,7 @@ Partial Friend Class CalculatorForm
 					If hs(kh) <> "" Then sm = CStr(ApplyFunction(hs(kh), sm))
 					hs(kh) = ""
 					If jcf(kh) = "^" Then sm = CStr(jc(kh) ^ CDbl(sm))
-					If jcf(kh) = "√" Then sm = CStr((CDbl(sm)) ^ (1 / jc(kh)))
+					If jcf(kh) = "√" Then sm = CStr(CDbl(sm) ^ (1 / jc(kh)))
 					jcf(kh) = ""
 					jc(kh) = 1
 					If mdf(kh) = "*" Then sm = CStr(md(kh) * CDbl(sm))
@@ -95,7 +95,7 @@ Partial Friend Class CalculatorForm
 					' Powers fold to the left: 2^3^2 gives 64.
 					If jcf(kh) = "^" Then sm = CStr(jc(kh) ^ CDbl(sm))
 					' The left operand is the root degree: "3√8" gives 8^(1/3) = 2.
-					If jcf(kh) = "√" Then sm = CStr((CDbl(sm)) ^ (1 / jc(kh)))
+					If jcf(kh) = "√" Then sm = CStr(CDbl(sm) ^ (1 / jc(kh)))
 					jcf(kh) = c
 					jc(kh) = CDbl(sm)
 					sm = "0"
@@ -129,7 +129,7 @@ Partial Friend Class CalculatorForm
 						End If
 						If hs(kh) <> "" Then sm = CStr(ApplyFunction(hs(kh), sm))
 						If jcf(kh) = "^" Then sm = CStr(jc(kh) ^ CDbl(sm))
-						If jcf(kh) = "√" Then sm = CStr((CDbl(sm)) ^ (1 / jc(kh)))
+						If jcf(kh) = "√" Then sm = CStr(CDbl(sm) ^ (1 / jc(kh)))
 						If mdf(kh) = "*" Then sm = CStr(md(kh) * CDbl(sm))
 						If mdf(kh) = "/" Then sm = CStr(md(kh) / CDbl(sm))
 						If mdf(kh) = "\" Then sm = CStr(md(kh) Mod CDbl(sm))
@@ -299,7 +299,7 @@ Partial Friend Class CalculatorForm
 			End If
 			If hs(kh) <> "" Then sm = CStr(ApplyFunction(hs(kh), sm))
 			If jcf(kh) = "^" Then sm = CStr(jc(kh) ^ CDbl(sm))
-			If jcf(kh) = "√" Then sm = CStr((CDbl(sm)) ^ (1 / jc(kh)))
+			If jcf(kh) = "√" Then sm = CStr(CDbl(sm) ^ (1 / jc(kh)))
 			If mdf(kh) = "*" Then sm = CStr(md(kh) * CDbl(sm))
 			If mdf(kh) = "/" Then sm = CStr(md(kh) / CDbl(sm))
 			If mdf(kh) = "\" Then sm = CStr(md(kh) Mod CDbl(sm))

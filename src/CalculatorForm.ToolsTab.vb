@@ -82,11 +82,11 @@ Partial Friend Class CalculatorForm
         End If
         Exit Sub
 L0:
-        MsgBox("排列组合错误！", 48)
+        MsgBox("排列组合错误！", MsgBoxStyle.Exclamation)
     End Sub
     Private Sub ButtonShuiSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShuiSave.Click
         My.Settings.TaxPeriod = Math.Abs(Val(TextShui.Text))
-        MsgBox("起征点数更改为：" & TextShui.Text, 64)
+        MsgBox("起征点数更改为：" & TextShui.Text, MsgBoxStyle.Information)
     End Sub
     ''' <summary>
     ''' Chooses which rate setting to overwrite from the savings type and its period.
@@ -96,7 +96,7 @@ L0:
         If ComboCun.Text = "活期储蓄" Then
             My.Settings.InterestRateH = Val(TextCunLilv.Text)
             TextCunHL.Text = My.Settings.InterestRateH
-            MsgBox(ComboCun.Text & "利率更改为" & TextCunLilv.Text, 64)
+            MsgBox(ComboCun.Text & "利率更改为" & TextCunLilv.Text, MsgBoxStyle.Information)
         ElseIf ComboCun.Text = "整存整取" Or ComboCun.Text = "教育储蓄" Then
             ' A period not listed here saves no rate, but the confirmation message is still shown.
             Select Case ComboCunN.Text
@@ -115,7 +115,7 @@ L0:
                 Case "六年"
                     My.Settings.lilvd5 = Math.Abs(Val(TextCunLilv.Text))
             End Select
-            MsgBox(ComboCun.Text & ComboCunN.Text & "期利率更改为" & TextCunLilv.Text, 64)
+            MsgBox(ComboCun.Text & ComboCunN.Text & "期利率更改为" & TextCunLilv.Text, MsgBoxStyle.Information)
         ElseIf ComboCun.Text = "零存整取" Or ComboCun.Text = "存本取息" Then
             Select Case ComboCunN.Text
                 Case "一年"
@@ -125,7 +125,7 @@ L0:
                 Case "五年"
                     My.Settings.lilvl5 = Math.Abs(Val(TextCunLilv.Text))
             End Select
-            MsgBox(ComboCun.Text & ComboCunN.Text & "期利率更改为" & TextCunLilv.Text, 64)
+            MsgBox(ComboCun.Text & ComboCunN.Text & "期利率更改为" & TextCunLilv.Text, MsgBoxStyle.Information)
         ElseIf ComboCun.Text = "通知存款" Then
             Select Case ComboCunN.Text
                 Case "一天"
@@ -133,14 +133,14 @@ L0:
                 Case "七天"
                     My.Settings.lilvt7 = Math.Abs(Val(TextCunLilv.Text))
             End Select
-            MsgBox(ComboCunN.Text & "通知存款利率更改为" & TextCunLilv.Text, 64)
+            MsgBox(ComboCunN.Text & "通知存款利率更改为" & TextCunLilv.Text, MsgBoxStyle.Information)
         End If
         ' The ratio in TextCunLv is saved on every path, even when the savings type matched none
         ' of the branches above.
         My.Settings.InterestSum = Math.Abs(Val(TextCunLv.Text))
         Exit Sub
 L0:
-        MsgBox("请填入纯数字！", 48)
+        MsgBox("请填入纯数字！", MsgBoxStyle.Exclamation)
     End Sub
     ''' <summary>
     ''' Saves the rate into the band picked by the current loan type and year count. A negative
@@ -150,24 +150,24 @@ L0:
         If RBShang.Checked Then
             If Numnian.Value = 1 Then
                 My.Settings.dailv1 = Math.Abs(Val(TBlilv.Text))
-                MsgBox("商业贷款利率（一年）更改为：" & TBlilv.Text, 64)
+                MsgBox("商业贷款利率（一年）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             ElseIf Numnian.Value <= 3 Then
                 My.Settings.dailv3 = Math.Abs(Val(TBlilv.Text))
-                MsgBox("商业贷款利率（一至三年）更改为：" & TBlilv.Text, 64)
+                MsgBox("商业贷款利率（一至三年）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             ElseIf Numnian.Value <= 5 Then
                 My.Settings.dailv5 = Math.Abs(Val(TBlilv.Text))
-                MsgBox("商业贷款利率（三至五年）更改为：" & TBlilv.Text, 64)
+                MsgBox("商业贷款利率（三至五年）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             Else
                 My.Settings.dailv5s = Math.Abs(Val(TBlilv.Text))
-                MsgBox("商业贷款利率（五年以上）更改为：" & TBlilv.Text, 64)
+                MsgBox("商业贷款利率（五年以上）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             End If
         Else
             If Numnian.Value <= 5 Then
                 My.Settings.DailyRateG5 = Math.Abs(Val(TBlilv.Text))
-                MsgBox("公积金贷款利率（五年以下）更改为：" & TBlilv.Text, 64)
+                MsgBox("公积金贷款利率（五年以下）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             Else
                 My.Settings.DailyRateG5s = Math.Abs(Val(TBlilv.Text))
-                MsgBox("公积金贷款利率（五年以上）更改为：" & TBlilv.Text, 64)
+                MsgBox("公积金贷款利率（五年以上）更改为：" & TBlilv.Text, MsgBoxStyle.Information)
             End If
         End If
     End Sub
@@ -263,7 +263,7 @@ L0:
         TextFZ.Text = fzf
         Exit Sub
 L0:
-        MsgBox("数值不正确！", 48)
+        MsgBox("数值不正确！", MsgBoxStyle.Exclamation)
     End Sub
     Private Sub ButtonGongYue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGongYue.Click
         ' Inputs are rounded to whole numbers and written back before the positivity check. A
