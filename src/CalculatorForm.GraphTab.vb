@@ -543,7 +543,7 @@ Errh:
 
 #Region "定义"
     Private Enum TokenKind
-        Negative
+        [Operator]
         [Function]
         Num
         Bian
@@ -554,8 +554,8 @@ Errh:
 
     Private Enum SumXian
         LowerLimit
-        Shang
-        NoLimit
+        UpperLimit
+        StepSize
         Expression
     End Enum
 

@@ -165,7 +165,7 @@ Partial Class CalculatorForm
                 xk = TokenKind.Num
             ElseIf sumx = SumXian.LowerLimit Then '如果在表达式下方
                 xia = xia & x
-            ElseIf sumx = SumXian.Shang Then '如果在表达式上方
+            ElseIf sumx = SumXian.UpperLimit Then '如果在表达式上方
                 shang = shang & x
             Else
                 ' Digits typed after "|" collect in xs, the fourth value passed to Sum,
@@ -181,10 +181,10 @@ Partial Class CalculatorForm
             Else
                 If sumstate = Sumnum.None Or sumx = SumXian.Expression Then '如果不在表达式中，或在求和定义域中
                     NormalizeExpression = NormalizeExpression & x
-                    xk = TokenKind.Negative
+                    xk = TokenKind.[Operator]
                 ElseIf sumx = SumXian.LowerLimit Then '如果在表达式下方
                     xia = xia & x
-                ElseIf sumx = SumXian.Shang Then '如果在表达式上方
+                ElseIf sumx = SumXian.UpperLimit Then '如果在表达式上方
                     shang = shang & x
                 End If
             End If
@@ -192,11 +192,11 @@ Partial Class CalculatorForm
 普通乘除幂:
             ' These operators need an operand on their left. They are rejected at the start, after
             ' "(", after another operator and after a function name.
-            If xk = TokenKind.Negative Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
+            If xk = TokenKind.[Operator] Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
                 GoTo err
             Else
                 NormalizeExpression = NormalizeExpression & x
-                xk = TokenKind.Negative
+                xk = TokenKind.[Operator]
             End If
             GoTo br
 普通根号:
@@ -205,11 +205,11 @@ Partial Class CalculatorForm
             Else
                 ' Where no operand precedes it, "√" is a prefix function: "√4" becomes "sqr4".
                 ' After an operand it stays an infix operator, as in "3√8".
-                If xk = TokenKind.Negative Or xk = TokenKind.Bracket Then
+                If xk = TokenKind.[Operator] Or xk = TokenKind.Bracket Then
                     GoTo errsqr
                 Else
                     NormalizeExpression = NormalizeExpression & "√"
-                    xk = TokenKind.Negative
+                    xk = TokenKind.[Operator]
                 End If
                 GoTo br
 errsqr:
@@ -233,7 +233,7 @@ errsqr:
             ' A ")" needs an unmatched "(" and an operand before it, so "()" and "(2+)" are both
             ' rejected.
             If nn > 0 Then
-                If xk = TokenKind.Negative Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
+                If xk = TokenKind.[Operator] Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
                     GoTo err
                 Else
                     NormalizeExpression = NormalizeExpression & ")"
@@ -245,7 +245,7 @@ errsqr:
             End If
             GoTo br
 普通阶乘或百分数:
-            If xk = TokenKind.Negative Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
+            If xk = TokenKind.[Operator] Or xk = TokenKind.[Function] Or xk = TokenKind.Bracket Then
                 GoTo err
             Else
                 NormalizeExpression = NormalizeExpression & x
@@ -438,7 +438,7 @@ errsqr:
             GoTo br
 求和上标:
             If z = False And sumstate <> Sumnum.None Then
-                sumx = SumXian.Shang
+                sumx = SumXian.UpperLimit
                 shang = ""
             Else
                 GoTo err
@@ -446,7 +446,7 @@ errsqr:
             GoTo br
 求和下标:
             If z = False And sumstate <> Sumnum.None Then
-                sumx = SumXian.NoLimit
+                sumx = SumXian.StepSize
                 xs = ""
             Else
                 GoTo err
